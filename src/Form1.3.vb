@@ -328,4 +328,65 @@ buraya:
 
     End Sub
 
+    ' Sends Mesajlar(0 .. Mesaj_Adeti - 1) to Numaralar from Gonderen_Adi's account, as the SMS forms do; returns the
+    ' gateway's code and sets Mesaj_ID.
+    Public Function Mesaj_Gonder()
+        Dim XML, JSONcevap As String
+        Dim Numara_Listesi As String = ""
+        Dim i As Integer
+
+        For i = 0 To Mesaj_Adeti - 1
+            Numara_Listesi = Numara_Listesi & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(i) & """},"
+        Next i
+        Numara_Listesi = Numara_Listesi.Remove(Numara_Listesi.Length - 1)
+        Numara_Listesi = """Sms"":{""ToMsisdns"":[" & Numara_Listesi & "],"
+
+        XML = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
+        XML = XML & Numara_Listesi & """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"","
+        XML = XML & """RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"","
+        XML = XML & """SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+
+        Dim objHTTP = CreateObject("MSXML2.ServerXMLHTTP")
+        objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+        objHTTP.setRequestHeader("Content-Type", "application/json")
+        objHTTP.send(XML)
+        JSONcevap = objHTTP.ResponseText
+
+        Mesaj_ID = JSONcevap.Substring(13, JSONcevap.IndexOf(",") - 13)
+        Return Kod_Bul(JSONcevap)
+    End Function
+
+    Public Function Kod_Bul(ByVal Yazi As String)
+        Dim Baslangic_Yeri As Integer = Yazi.IndexOf("Code") + 6
+        Return Yazi.Substring(Baslangic_Yeri, 3)
+    End Function
+
+    Function TRKarakterTemizle(ByVal GelenStr As String) As String
+        Dim YeniStr As String
+
+        YeniStr = Replace(GelenStr, "İ", "I")
+        YeniStr = Replace(YeniStr, "ı", "i")
+        YeniStr = Replace(YeniStr, "Ğ", "G")
+        YeniStr = Replace(YeniStr, "ğ", "g")
+        YeniStr = Replace(YeniStr, "Ş", "S")
+        YeniStr = Replace(YeniStr, "ş", "s")
+        YeniStr = Replace(YeniStr, "Ç", "C")
+        YeniStr = Replace(YeniStr, "ç", "c")
+        YeniStr = Replace(YeniStr, "Ü", "U")
+        YeniStr = Replace(YeniStr, "ü", "u")
+
+        Return YeniStr
+    End Function
+
+    Function OzelKarakterTemizle(ByVal Gelen As String) As String
+        Dim Yeni As String
+
+        Yeni = Replace(Gelen, "&", "|31|")
+        Yeni = Replace(Yeni, "<", "|42|")
+        Yeni = Replace(Yeni, ">", "|44|")
+        Yeni = Replace(Yeni, """", "'")
+
+        Return Yeni
+    End Function
+
 End Class

@@ -708,7 +708,7 @@ Public Class Form47
             ExcelBekle.Visible = False
             Exit Sub
         ElseIf Yanit = "200" Then
-            toplammesaj = Year(Now) & Month(Now) & Day(Now) & Hour(Now) & Minute(Now) & Second(Now) & Now.Millisecond
+            toplammesaj = Year(Now) & Month(Now) & Now.Day & Hour(Now) & Minute(Now) & Second(Now) & Now.Millisecond
             GMesajID = 1
             Dakika = Hour(Now)
             If Len(Trim(Dakika)) = 1 Then

@@ -526,7 +526,7 @@ Public Class Form61
 
                     ' Joins the date and time parts without zero padding, so the code's length
                     ' varies; for example, hour 9, minute 5 and second 7 contribute "957".
-                    Tarih = Year(Now()) & Month(Now()) & Day(Now()) & Hour(Now()) & Minute(Now()) & Second(Now()) & Millisecond(Now())
+                    Tarih = Year(Now()) & Month(Now()) & Now.Day & Hour(Now()) & Minute(Now()) & Second(Now()) & Now.Millisecond
                     Islem_Kodu = Tarih
 
                     ' The credit stored for the batch is the number of ticked rows that have a
@@ -606,7 +606,7 @@ Public Class Form61
 
                     Dim Islem_Kodu, Tarih, Saat, Dakika As String
 
-                    Tarih = Year(Now()) & Month(Now()) & Day(Now()) & Hour(Now()) & Minute(Now()) & Second(Now()) & Millisecond(Now())
+                    Tarih = Year(Now()) & Month(Now()) & Now.Day & Hour(Now()) & Minute(Now()) & Second(Now()) & Now.Millisecond
                     Islem_Kodu = Tarih
 
                     Dim Kullanilan_Kredi As Integer = Toplam_Secilen - Mesajini_Gonderecegimiz_Sayi

@@ -1,0 +1,4 @@
+' Manuel Ogrenci Kaydi: joins the build as a form with only what its callers use; the directory issue writes it in full.
+Public Class Form5
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,4 @@
+' Excelden Ogrenci Kaydi (Toplu): joins the build as a form with only what its callers use; the Excel issue writes it in full.
+Public Class Form8
+    Inherits System.Windows.Forms.Form
+End Class

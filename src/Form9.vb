@@ -1,0 +1,4 @@
+' Ogrenci Kayit Guncelleme: joins the build as a form with only what its callers use; the directory issue writes it in full.
+Public Class Form9
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,42 @@
+' Stand-in server: the dispatch table saying which handler answers which host and path.
+' Adding a service is one line in Routes (its handler goes in its own file).
+Module Services
+    ''' <summary>Every host the program names; the certificate covers all of them. Other hosts get 404.</summary>
+    Public ReadOnly Hosts As String() = {"yoklama.example", "api2.ekomesaj.com", "online-yoklama.evrivex.example",
+        "cloud-backup.example", "e-okul.meb.gov.tr", "mebbis.meb.gov.tr", "lisans.example", "panel.vatansms.com"}
+
+    ''' <summary>Host, path (a path ending in * matches every path starting with the rest), handler.</summary>
+    Private ReadOnly Routes As New List(Of Route) From {
+        New Route("lisans.example", "/lisans_kontrol.php", AddressOf Lisans.Kontrol),
+        New Route("yoklama.example", "/sorgu_otomatik.php", AddressOf Yoklama.Otomatik),
+        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak)
+    }
+
+    Public Class Route
+        Public Host, Path As String
+        Public Handler As Func(Of Request, Response)
+        Sub New(host As String, path As String, handler As Func(Of Request, Response))
+            Me.Host = host : Me.Path = path : Me.Handler = handler
+        End Sub
+        Function Matches(req As Request) As Boolean
+            If Not String.Equals(Host, req.Host, StringComparison.OrdinalIgnoreCase) Then Return False
+            If Path.EndsWith("*") Then Return req.Path.StartsWith(Path.TrimEnd("*"c), StringComparison.OrdinalIgnoreCase)
+            Return String.Equals(Path, req.Path, StringComparison.OrdinalIgnoreCase)
+        End Function
+    End Class
+
+    Function AllHosts() As List(Of String)
+        Return Hosts.Concat(Routes.Select(Function(r) r.Host.ToLowerInvariant())).Distinct().ToList()
+    End Function
+
+    Function KnowsHost(host As String) As Boolean
+        Return AllHosts().Contains(host.ToLowerInvariant())
+    End Function
+
+    ''' <summary>The answer of the first matching route; 404 when none matches.</summary>
+    Function Dispatch(req As Request) As Response
+        Dim r = Routes.FirstOrDefault(Function(x) x.Matches(req))
+        If r Is Nothing Then Return Response.NotFound()
+        Return r.Handler(req)
+    End Function
+End Module
