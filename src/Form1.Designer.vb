@@ -683,6 +683,7 @@ Partial Class Form1
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(68, 68)
         Me.Label1.TabIndex = 450
+        Me.Label1.Text = "Eski Yoklamalar"
         '
         'Label2
         '
@@ -692,6 +693,7 @@ Partial Class Form1
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(250, 35)
         Me.Label2.TabIndex = 451
+        Me.Label2.Text = "Kullanici Servis Bilgileri"
         '
         'Label3
         '
@@ -701,6 +703,7 @@ Partial Class Form1
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(250, 35)
         Me.Label3.TabIndex = 452
+        Me.Label3.Text = "Rehber Islemleri"
         '
         'Label5
         '
@@ -710,6 +713,7 @@ Partial Class Form1
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(250, 35)
         Me.Label5.TabIndex = 453
+        Me.Label5.Text = "Siniflar - Branslar - Gruplar"
         '
         'Label9
         '
@@ -719,6 +723,7 @@ Partial Class Form1
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(250, 35)
         Me.Label9.TabIndex = 454
+        Me.Label9.Text = "Gonderim Gecmisi ve Sorgulama"
         '
         'Label10
         '
@@ -728,6 +733,7 @@ Partial Class Form1
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(250, 35)
         Me.Label10.TabIndex = 455
+        Me.Label10.Text = "Ogrenciye / Veliye SMS Gonderme"
         '
         'Label11
         '
@@ -737,6 +743,7 @@ Partial Class Form1
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(250, 35)
         Me.Label11.TabIndex = 456
+        Me.Label11.Text = "Ogretmene SMS Gonderme"
         '
         'Label12
         '
@@ -746,6 +753,7 @@ Partial Class Form1
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(250, 35)
         Me.Label12.TabIndex = 457
+        Me.Label12.Text = "Kisi Gruplarina SMS Gonderme"
         '
         'Label13
         '
@@ -755,6 +763,7 @@ Partial Class Form1
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(250, 35)
         Me.Label13.TabIndex = 458
+        Me.Label13.Text = "Dogum Gunu SMS"
         '
         'Label14
         '
@@ -764,6 +773,7 @@ Partial Class Form1
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(250, 35)
         Me.Label14.TabIndex = 459
+        Me.Label14.Text = "Devamsizlik Bilgilendirme (Liseler Icin)"
         '
         'Label15
         '
@@ -773,6 +783,7 @@ Partial Class Form1
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(250, 35)
         Me.Label15.TabIndex = 460
+        Me.Label15.Text = "Devamsizlik Bilgilendirme (Ortaokullar Icin)"
         '
         'Label8
         '
@@ -782,6 +793,7 @@ Partial Class Form1
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(250, 35)
         Me.Label8.TabIndex = 461
+        Me.Label8.Text = "Yoklama Islemleri"
         '
         'Label16
         '
@@ -791,6 +803,7 @@ Partial Class Form1
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(250, 35)
         Me.Label16.TabIndex = 462
+        Me.Label16.Text = "Ogrenci Senkronizasyon"
         '
         'Label17
         '
@@ -800,6 +813,7 @@ Partial Class Form1
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(250, 35)
         Me.Label17.TabIndex = 463
+        Me.Label17.Text = "Sinif Atama ve Eslestirme"
         '
         'Label18
         '
@@ -809,6 +823,7 @@ Partial Class Form1
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(250, 35)
         Me.Label18.TabIndex = 464
+        Me.Label18.Text = "Ders Saatleri Duzenleme"
         '
         'Label19
         '
@@ -818,6 +833,7 @@ Partial Class Form1
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(250, 35)
         Me.Label19.TabIndex = 465
+        Me.Label19.Text = "Ders Programi Yukleme"
         '
         'Label20
         '
@@ -827,6 +843,7 @@ Partial Class Form1
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(250, 35)
         Me.Label20.TabIndex = 466
+        Me.Label20.Text = "Devamsizlik Ozeti"
         '
         'Label21
         '
@@ -836,6 +853,7 @@ Partial Class Form1
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(190, 18)
         Me.Label21.TabIndex = 467
+        Me.Label21.Text = "Ogretmene Sifre Gonderme"
         '
         'Label22
         '
@@ -845,6 +863,7 @@ Partial Class Form1
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(190, 18)
         Me.Label22.TabIndex = 468
+        Me.Label22.Text = "Yedekten Geri Getir"
         '
         'Label23
         '
@@ -854,6 +873,7 @@ Partial Class Form1
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(190, 18)
         Me.Label23.TabIndex = 469
+        Me.Label23.Text = "Eski Versiyondan Veri Cekme"
         '
         'PictureBox1
         '
@@ -874,6 +894,7 @@ Partial Class Form1
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(190, 22)
         Me.Label6.TabIndex = 471
+        Me.Label6.Text = "Devamsizlik Mektubu"
         '
         'Label24
         '
@@ -883,6 +904,7 @@ Partial Class Form1
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(96, 20)
         Me.Label24.TabIndex = 472
+        Me.Label24.Text = "Yenile"
         '
         'Label25
         '
@@ -892,6 +914,7 @@ Partial Class Form1
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(80, 20)
         Me.Label25.TabIndex = 473
+        Me.Label25.Text = "Cikis"
         '
         'WebBrowser3
         '

@@ -161,4 +161,13 @@ Public Class Form30
             BEKLE()
         End If
     End Sub
+
+    ' A double-click on a history row opens its delivery report (Form31 reads the message id from Label9).
+    Private Sub Gonderim_gecmisiDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Gonderim_gecmisiDataGridView.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Form31.Label7.Text = Format(Gonderim_gecmisiDataGridView.Rows(e.RowIndex).Cells(1).Value, "dd.MM.yyyy")
+        Form31.Label8.Text = Gonderim_gecmisiDataGridView.Rows(e.RowIndex).Cells(2).Value
+        Form31.Label9.Text = Gonderim_gecmisiDataGridView.Rows(e.RowIndex).Cells(4).Value
+        Form31.ShowDialog()
+    End Sub
 End Class

@@ -4,6 +4,25 @@ Imports Mono.Data.Sqlite
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+' The base of the tests: a fresh database before each test; after it, the program's default form instances
+' (My.Forms) are disposed on the test's thread, as the program disposes them when it ends.
+Public MustInherit Class ProgramTesti
+    Implements IDisposable
+
+    Protected ReadOnly Klasor As String = YeniVeritabani()
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Dim formlar As Object = BeldaZa.My.MyProject.Forms
+        For Each alan As Reflection.FieldInfo In formlar.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+            Dim f As Form = TryCast(alan.GetValue(formlar), Form)
+            If f IsNot Nothing Then
+                f.Dispose()
+                alan.SetValue(formlar, Nothing)
+            End If
+        Next
+    End Sub
+End Class
+
 Public Module Ortam
 
     Public Function YeniVeritabani() As String
@@ -19,6 +38,16 @@ Public Module Ortam
         Environment.CurrentDirectory = klasor
         Return klasor
     End Function
+
+    ' Raises a control's Click as a user's click does (labels and pictures have no PerformClick).
+    Public Sub Tikla(ByVal kontrol As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(kontrol, {EventArgs.Empty})
+    End Sub
+
+    ' Runs a form's private handler (a timer's Tick, a grid's event) with the arguments given.
+    Public Sub Calistir(ByVal nesne As Object, ByVal ad As String, ByVal ParamArray argumanlar() As Object)
+        nesne.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(nesne, argumanlar)
+    End Sub
 
     ' One value read straight from the database file, to check what a form or adapter wrote.
     Public Function Sorgula(ByVal sql As String) As Object

@@ -2,10 +2,7 @@
 Imports BeldaZa.smsdataDataSetTableAdapters
 
 Public Class VeriKatmaniTests
-
-    Public Sub New()
-        YeniVeritabani()
-    End Sub
+    Inherits ProgramTesti
 
     <Fact>
     Public Sub IlkKurulumSatirlariVar()

@@ -193,7 +193,8 @@ Namespace Mono.WebKit
             Return Nothing
         End Function
 
-        ''' <summary>A textarea's text is its current value; other elements give their rendered text.</summary>
+        ''' <summary>A textarea's text is its current value (an input's is empty; setting it sets the value);
+        ''' other elements give their rendered text.</summary>
         Public Property InnerText As String
             Get
                 If TypeOf E Is IHtmlTextAreaElement Then Return DirectCast(E, IHtmlTextAreaElement).Value
@@ -203,6 +204,8 @@ Namespace Mono.WebKit
             Set(value As String)
                 If TypeOf E Is IHtmlTextAreaElement Then
                     DirectCast(E, IHtmlTextAreaElement).Value = value
+                ElseIf TypeOf E Is IHtmlInputElement Then
+                    DirectCast(E, IHtmlInputElement).Value = value
                 Else
                     N.TextContent = value
                 End If

@@ -7,6 +7,6 @@ port=${STANDIN_PORT:-3128}
 answers() { curl -s -o /dev/null -x "http://127.0.0.1:$port" http://yoklama.example/sms_atilacak.php; }
 if [ "$1" = "--reset" ]; then pkill -f "mono StandInServer.exe" || true; sleep 0.5; elif answers; then exit 0; fi
 [ -f bin/Debug/net48/StandInServer.exe ] || dotnet build StandInServer.vbproj -v q -nologo >/dev/null
-(cd bin/Debug/net48 && nohup mono StandInServer.exe "$@" > ../../../state.log 2>&1 &)
+(cd bin/Debug/net48 && exec mono StandInServer.exe "$@") > state.log 2>&1 < /dev/null &
 for i in $(seq 1 60); do answers && exit 0; sleep 0.5; done
 echo "stand-in server did not start, see stubs/Server/state.log" >&2; exit 1
