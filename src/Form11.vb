@@ -1,4 +1,99 @@
-' Excelden Ogretmen Kaydi (Brans Bazinda): joins the build as a form with only what its callers use; the Excel issue writes it in full.
+''' <summary>
+''' Excelden Ogretmen Kaydi (Brans Bazinda). Button1 picks the workbook, Button2 lists its rows in
+''' DataGridView1 and Button3 saves them as teachers of the branch chosen in ComboBox1. The sheet: a
+''' header row, then one row per teacher: name, birth date, phone, user name.
+''' </summary>
 Public Class Form11
-    Inherits System.Windows.Forms.Form
+
+    Private Sub Form11_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.BranslarTableAdapter.Fill(Me.SmsdataDataSet.branslar)
+        DataGridView1.Rows.Clear()
+        ExcelBekle.Visible = False
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        OpenFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+        OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
+        Dim Sonuc As DialogResult = OpenFD.ShowDialog()
+        If Sonuc = Windows.Forms.DialogResult.OK Then
+            If OpenFD.CheckFileExists = True And OpenFD.CheckPathExists = True Then
+                TextBox1.Text = OpenFD.FileName
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads from row 2 down to the first row whose name and birth date are both empty.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Trim(TextBox1.Text) = "" Then
+            MsgBox("Lutfen Bilgilerin Alinacagi Excel Dosyasini Seciniz. (Yukaridaki 'Gozat' Butonuna Basarak Excel Dosyanizi Bulunuz)", , "Excel Dosyasi Secilmemis")
+            Exit Sub
+        End If
+
+        ExcelBekle.Visible = True
+        ExcelBekle.Refresh()
+
+        Dim Excel As Object = CreateObject("Excel.Application")
+        Excel.Visible = False
+        Excel.Workbooks.Open(Trim(TextBox1.Text))
+
+        DataGridView1.Rows.Clear()
+        Dim Satir As Integer = 2
+        Do While Len(HucreYazi(Excel.Cells(Satir, 1).Value)) > 0 Or Len(HucreYazi(Excel.Cells(Satir, 2).Value)) > 0
+            DataGridView1.Rows.Add(HucreYazi(Excel.Cells(Satir, 1).Value), HucreYazi(Excel.Cells(Satir, 2).Value), HucreYazi(Excel.Cells(Satir, 3).Value), _
+                                   HucreYazi(Excel.Cells(Satir, 4).Value))
+            Satir = Satir + 1
+        Loop
+
+        Excel.Workbooks.Close()
+        Excel.Quit()
+        ExcelBekle.Visible = False
+        Label4.Text = DataGridView1.Rows.Count
+    End Sub
+
+    ''' <summary>
+    ''' Saves every listed teacher into the chosen branch with a new code. A row without a name, or
+    ''' with a user name already saved (or saved earlier in this list), is not saved and is named in
+    ''' the last message.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If DataGridView1.Rows.Count = 0 Then
+            MsgBox("          Excel Dosyanizdan Henuz Hicbir Ogretmen Alinmamis.", , "Ogretmen Yok")
+            Exit Sub
+        End If
+
+        If Len(Trim(ComboBox1.Text)) = 0 Then
+            MsgBox("          Ogretmenleriniz Icin Hicbir Brans Secmemissiniz!. Ogretmen Kaydetmeye Baslamadan Once Programin Ana Menusundeki (Siniflar - Branslar - Gruplar) Bolumune Girip, Kurumunuza Ait Tum Branslarin Bir Listesini Sisteme Eklemeniz Gerekmektedir. Bu Islemi Tamamladiktan Sonra, Listeden Ogretmenlerin Brans Adini Secmeniz Yeterli Olacaktir.", , "Brans Secilmemis")
+            Exit Sub
+        End If
+
+        If MsgBox("          Listelenen " & DataGridView1.Rows.Count & " Ogretmen " & Trim(ComboBox1.Text) & " Bransina Kaydedilecektir. Devam Etmek Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.No Then Exit Sub
+
+        ExcelBekle.Visible = True
+        ExcelBekle.Refresh()
+
+        Dim Kaydedilen As Integer = 0
+        Dim Kaydedilmeyen As String = ""
+        For Each Satir As DataGridViewRow In DataGridView1.Rows
+            Dim Adi As String = Trim(Satir.Cells(0).Value)
+            Dim KullaniciAdi As String = Trim(Satir.Cells(3).Value)
+            If Len(Adi) = 0 OrElse (Len(KullaniciAdi) > 0 AndAlso OgretmenlerTableAdapter.TC_Say(KullaniciAdi) > 0) Then
+                Kaydedilmeyen = Kaydedilmeyen & Adi & " " & KullaniciAdi & vbCr
+            Else
+                OgretmenlerTableAdapter.Insert(YeniKod(Satir.Index), Adi, Trim(ComboBox1.Text), KayitTarihi(Satir.Cells(1).Value), CepNo(Satir.Cells(2).Value), KullaniciAdi)
+                Kaydedilen = Kaydedilen + 1
+            End If
+        Next
+
+        DataGridView1.Rows.Clear()
+        Label4.Text = "0"
+        ExcelBekle.Visible = False
+        If Kaydedilmeyen = "" Then
+            MsgBox("          " & Kaydedilen & " Ogretmen Sisteme Basariyla Kaydedildi.!", , "Islem Basarili")
+        Else
+            MsgBox("          " & Kaydedilen & " Ogretmen Sisteme Basariyla Kaydedildi. Asagidaki Ogretmenlerin Adi Bos veya Bu Kullanici Adiyla Kayitli Bir Ogretmen Zaten Oldugu Icin Kaydedilmediler:" & vbCr & vbCr & Kaydedilmeyen, , "Kaydedilmeyen Ogretmenler Var")
+        End If
+    End Sub
 End Class
