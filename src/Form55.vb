@@ -108,8 +108,8 @@ Public Class Form55
         Dim ticari_yere As String = My.Computer.FileSystem.CurrentDirectory & "\smsdata.MDB"
         Dim TypeCODE As New Guid("00000100-0000-0010-8000-00AA006D2EA4")
         Dim DB2 As DAO.DBEngine
-        ' DAO's DBEngine is created by COM class id rather than by a registered ProgID.
-        DB2 = DirectCast(Activator.CreateInstance(Type.GetTypeFromCLSID(TypeCODE)), DAO.DBEngine)
+        ' DAO's DBEngine is created as Form54 creates it (no COM class lookup here).
+        DB2 = New DAO.DBEngine()
         Dim MYDB1 As DAO.Database = DB2.OpenDatabase(ticari_yere)
         Dim MyField(10) As DAO.Field
         Dim ADI As String
