@@ -80,7 +80,9 @@ Public Class Workbooks
                 If String.Equals(Path.GetFileName(dosya), Path.GetFileName(yol), StringComparison.OrdinalIgnoreCase) Then yol = dosya
             Next
         End If
-        Dim kitap As New Workbook(WorkbookFactory.Create(New MemoryStream(File.ReadAllBytes(yol))), False)
+        Dim npoi As IWorkbook = Nothing
+        SaglayicisizCalistir(Sub() npoi = WorkbookFactory.Create(New MemoryStream(File.ReadAllBytes(yol))))
+        Dim kitap As New Workbook(npoi, False)
         kitap.Yol = yol
         Uygulama.Acik.Add(kitap)
         Return kitap
@@ -142,9 +144,26 @@ Public Class Workbook
             n += 1
         End While
         Using akis As New FileStream(yol, FileMode.CreateNew)
-            Kitap.Write(akis)
+            SaglayicisizCalistir(Sub() Kitap.Write(akis))
         End Using
         Yol = yol
         MsgBox("Excel kitabi su dosyaya kaydedildi:" & vbCrLf & yol, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, "Excel")
     End Sub
 End Class
+
+' Mono asks the registered encoding providers first. The browser stand-in's HTML parser (AngleSharp) registers the
+' Windows build of CodePagesEncodingProvider, whose answer for code page 0 calls a Windows API that Mono lacks; SharpZipLib
+' asks for code page 0 each time NPOI reads or writes an .xlsx. So that work runs with the providers set aside.
+Friend Module Kodlamalar
+    Private ReadOnly Saglayicilar As Reflection.FieldInfo = GetType(Text.EncodingProvider).GetField("s_providers", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+
+    Friend Sub SaglayicisizCalistir(ByVal islem As Action)
+        Dim eski As Object = Saglayicilar?.GetValue(Nothing)
+        Saglayicilar?.SetValue(Nothing, Nothing)
+        Try
+            islem()
+        Finally
+            Saglayicilar?.SetValue(Nothing, eski)
+        End Try
+    End Sub
+End Module
