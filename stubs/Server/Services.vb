@@ -9,7 +9,10 @@ Module Services
     Private ReadOnly Routes As New List(Of Route) From {
         New Route("lisans.example", "/lisans_kontrol.php", AddressOf Lisans.Kontrol),
         New Route("yoklama.example", "/sorgu_otomatik.php", AddressOf Yoklama.Otomatik),
-        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak)
+        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak),
+        New Route("api2.ekomesaj.com", "/json/syncreply/GetCredit", AddressOf Sms.GetCredit),
+        New Route("api2.ekomesaj.com", "/json/syncreply/GetSenders", AddressOf Sms.GetSenders),
+        New Route("api2.ekomesaj.com", "/json/syncreply/SendInstantSms", AddressOf Sms.SendInstantSms)
     }
 
     Public Class Route
