@@ -1,7 +1,8 @@
 ' Stand-in server: the TLS certificate it ends tunnels with. At first start it makes, with openssl, a
 ' CA of its own and a server certificate signed by it naming every host of the dispatch table, and
-' keeps both under state/cert/. The CA is trusted for Mono with `cert-sync --user state/cert/ca.pem`,
-' which this also runs at every start. A changed host list only remakes the server certificate.
+' keeps both under state/cert/. The CA is trusted for Mono with `cert-sync --user state/cert/standin-ca.pem`,
+' which this also runs at every start. A changed host list only remakes the server certificate. Each CA's name is
+' its own, so that the trust store (which files CAs by name) keeps the CAs of several servers side by side.
 Imports System.Security.Cryptography.X509Certificates
 
 Module Certificates
@@ -10,11 +11,11 @@ Module Certificates
     Function Prepare(hosts As List(Of String)) As X509Certificate2
         Dim dir = Path.Combine(StateDir, "cert")
         Directory.CreateDirectory(dir)
-        Dim ca = Path.Combine(dir, "ca.pem"), caKey = Path.Combine(dir, "ca.key")
+        Dim ca = Path.Combine(dir, "standin-ca.pem"), caKey = Path.Combine(dir, "standin-ca.key")
         Dim key = Path.Combine(dir, "server.key"), csr = Path.Combine(dir, "server.csr"), pem = Path.Combine(dir, "server.pem")
         Dim ext = Path.Combine(dir, "server.ext"), pfx = Path.Combine(dir, "server.pfx"), made = Path.Combine(dir, "server.hosts")
         If Not File.Exists(ca) OrElse Not File.Exists(caKey) Then
-            Run("openssl", $"req -x509 -newkey rsa:2048 -nodes -sha256 -days 3650 -subj ""/CN=Stand-in Server CA"" -keyout ""{caKey}"" -out ""{ca}"" " &
+            Run("openssl", $"req -x509 -newkey rsa:2048 -nodes -sha256 -days 3650 -subj ""/CN=Stand-in Server CA {Guid.NewGuid():N}"" -keyout ""{caKey}"" -out ""{ca}"" " &
                 "-addext basicConstraints=critical,CA:TRUE -addext keyUsage=critical,keyCertSign,cRLSign")
             If File.Exists(made) Then File.Delete(made)
         End If
