@@ -12,7 +12,11 @@ Module Services
         New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak),
         New Route("api2.ekomesaj.com", "/json/syncreply/GetCredit", AddressOf Sms.GetCredit),
         New Route("api2.ekomesaj.com", "/json/syncreply/GetSenders", AddressOf Sms.GetSenders),
-        New Route("api2.ekomesaj.com", "/json/syncreply/SendInstantSms", AddressOf Sms.SendInstantSms)
+        New Route("api2.ekomesaj.com", "/json/syncreply/SendInstantSms", AddressOf Sms.SendInstantSms),
+        New Route("yoklama.example", "/sorgu_ogretmen_senk.php", AddressOf YoklamaDers.OgretmenSenk),
+        New Route("yoklama.example", "/sorgu_sinif_atama.php", AddressOf YoklamaDers.SinifAtama),
+        New Route("yoklama.example", "/sorgu_ders_saatleri.php", AddressOf YoklamaDers.DersSaatleri),
+        New Route("yoklama.example", "/sorgu_dp.php", AddressOf YoklamaDers.DersProgrami)
     }
 
     Public Class Route

@@ -1,0 +1,46 @@
+' What the tests of the lesson pages of the online attendance service share (web2, web4, web5, web7): the stored
+' online account, the sample timetables copied to Guncel\ as Form2 imports them, and a form started behind its
+' subscription check.
+Imports BeldaZa.smsdataDataSetTableAdapters
+
+Public Module YoklamaDersOrtam
+
+    Public Sub YoklamaHesabi(ByVal kurum As String, ByVal kullanici As String, ByVal sifre As String)
+        Dim y As New yoklama_bilgiTableAdapter
+        y.TumunuSil()
+        y.Insert(kurum, "Ornek Ortaokulu", kullanici, sifre)
+    End Sub
+
+    ' A sample workbook of tests/Veri copied to Guncel\<ad> under the current directory.
+    Public Sub Guncel(ByVal ornek As String, ByVal ad As String)
+        Dim d As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until IO.Directory.Exists(IO.Path.Combine(d.FullName, "Veri"))
+            d = d.Parent
+        Loop
+        IO.Directory.CreateDirectory("Guncel")
+        IO.File.Copy(IO.Path.Combine(d.FullName, "Veri", ornek), IO.Path.Combine("Guncel", ad), True)
+    End Sub
+
+    ' The form shown as the program shows it, but without its Shown handler: Shown signs in and asks the service for
+    ' the subscription, which is over (BITTI). Tests of what lies behind that check call the form's later steps.
+    Public Function Arkasinda(Of T As Form)(ByVal f As T, ByVal shown As String) As T
+        RemoveHandler f.Shown, CType([Delegate].CreateDelegate(GetType(EventHandler), f, shown), EventHandler)
+        f.Show()
+        Return f
+    End Function
+
+    ' Opens a section from the main window's menu as a user's click does. When the section's form closes itself in its
+    ' Shown (the service refused), Mono's ShowDialog then throws ObjectDisposedException: Mono raises Shown before its
+    ' modal loop, which asks the disposed form for its handle (reported; the program ends there when run). That one
+    ' exception is let through here, so the tests see what the form did before it.
+    Public Sub MenudenAc(ByVal etiket As Control)
+        Try
+            Tikla(etiket)
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
+        End Try
+    End Sub
+
+    Public Function Sutun(ByVal grid As DataGridView, ByVal sutunNo As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(sutunNo).Value)).ToArray()
+    End Function
+End Module
