@@ -68,9 +68,82 @@ Partial Public Class Form1
         Form62.ShowDialog()
     End Sub
 
+    ' Teachers' login SMS: Form60 gets the online teacher list of the web2 page, as Form47 Button8 fills Form61.
     Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
-        Form60.ShowDialog()
+        If Ogretmen_Senk_Giris() AndAlso Ogretmen_Listesi_Doldur() Then Form60.ShowDialog()
     End Sub
+
+    ' Signs in on the web2 page (WebBrowser1) with the stored online account and asks for the subscription, as
+    ' Form47 does; False, after saying why, when the service refuses.
+    Public Function Ogretmen_Senk_Giris() As Boolean
+        Me.Yoklama_bilgiTableAdapter.Fill(Me.SmsdataDataSet.yoklama_bilgi)
+        If CStr(Yoklama_bilgiDataGridView.Rows(0).Cells(0).Value) = "-" Then
+            MsgBox("          Henuz Online Sistem Kullanici Bilgilerinizi Programa Tanitmamissiniz. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Bilgilerinizi Programa Giriniz.", , "Bilgi Girilmemis")
+            Return False
+        End If
+        ExcelBekle.Visible = True
+        ExcelBekle.Refresh()
+        WebBrowser1.Navigate(web2)
+        BEKLE()
+        WebBrowser1.Document.GetElementById("durum").InnerText = ""
+        WebBrowser1.Document.GetElementById("kurum_id").InnerText = CStr(Yoklama_bilgiDataGridView.Rows(0).Cells(0).Value)
+        WebBrowser1.Document.GetElementById("kullanici_adi").InnerText = CStr(Yoklama_bilgiDataGridView.Rows(0).Cells(2).Value)
+        WebBrowser1.Document.GetElementById("sifresi").InnerText = CStr(Yoklama_bilgiDataGridView.Rows(0).Cells(3).Value)
+        WebBrowser1.Document.All.Item("tikla1").InvokeMember("click")
+        Dim durum As String = ""
+        Do
+            durum = WebBrowser1.Document.GetElementById("durum").InnerText
+            System.Windows.Forms.Application.DoEvents()
+        Loop Until Len(durum) > 0
+        ExcelBekle.Visible = False
+        If durum = "HATA" Then
+            MsgBox("          Ogretmen Bilgileriniz Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "OGRETMENLER ALINAMADI")
+        ElseIf durum = "YOK" Then
+            MsgBox("          Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz.", , "HATALI BILGI")
+        ElseIf durum = "BITTI" Then
+            MsgBox("          Online Yoklama Kullanimi Lisans Sureniz Dolmustur. Detayli Bilgi ve Lisans Suresi Uzatma Islemleri Icin Lutfen Musteri Hizmetlerimizi Arayiniz.", , "LISANS SURENIZ DOLMUS!")
+        Else
+            Return True
+        End If
+        Return False
+    End Function
+
+    ' After the sign-in: the web2 page's teachers (parallel "|" lists of ids, names, branches, user names and
+    ' passwords; "-" when none) become Form60's rows, each with its login text and the app-address text; the
+    ' phone column stays empty for Form60 to fill from the local teachers when it loads.
+    Public Function Ogretmen_Listesi_Doldur() As Boolean
+        WebBrowser1.Document.GetElementById("kullanici_id").InnerText = ""
+        WebBrowser1.Document.All.Item("tikla2").InvokeMember("click")
+        Dim idler As String = ""
+        Do
+            idler = WebBrowser1.Document.GetElementById("kullanici_id").InnerText
+            System.Windows.Forms.Application.DoEvents()
+        Loop Until Len(idler) > 0
+        If idler = "HATA" Then
+            MsgBox("          Ogretmen Bilgileriniz Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "OGRETMENLER ALINAMADI")
+            Return False
+        End If
+        If idler = "-" Then
+            MsgBox("          Online Sisteme Kayitli Hicbir Ogretmeniniz Yoktur.", , "UYARI")
+            Return False
+        End If
+        Dim id() As String = idler.Split("|"c)
+        Dim ad() As String = WebBrowser1.Document.GetElementById("adi_soyadi").InnerText.Split("|"c)
+        Dim brans() As String = WebBrowser1.Document.GetElementById("bransi").InnerText.Split("|"c)
+        Dim kadi() As String = WebBrowser1.Document.GetElementById("kadisi").InnerText.Split("|"c)
+        Dim sifre() As String = WebBrowser1.Document.GetElementById("sifreleri").InnerText.Split("|"c)
+        Dim Bilgilendirme As String = "Online yoklama sistemine online-yoklama.example/giris.php baglantisindan veya cep telefonu uygulamasindan girerek ogrencilerinizin yoklamasini alabilirsiniz. "
+        Dim BilgMes As String = "Android Uygulamasi: https://play.google.com/store/apps/details?id=com.example.onlineyoklama IOS Uygulamasi: https://apps.apple.com/us/app/online-yoklama/id0000000000"
+        Form60.DataGridView1.Rows.Clear()
+        For i As Integer = 0 To id.Length - 1
+            Form60.DataGridView1.Rows.Add(False, id(i), ad(i), brans(i), "", Bilgilendirme & "(Kullanici Adiniz:" & kadi(i) & " Sifreniz:" & sifre(i) & ") ", BilgMes)
+        Next
+        Form60.Label12.Text = "0"
+        Form60.SMSTuru.SelectedIndex = 0
+        Form60.CheckBox1.Checked = True
+        Form60.CheckBox2.Checked = True
+        Return True
+    End Function
 
     Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label22.Click
         Form40.ShowDialog()

@@ -74,6 +74,7 @@ Partial Public Class Form52
             ExcelObj.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory & "\Guncel\" & "guncel.xlsx")
             WebBrowser1.Document.GetElementById("ders_sayisi").InnerText = ders_sayisi
             Dim ogrt_sayisi As Integer = 1
+            Dim gonderildi As Boolean = True
             ' Example: 10 ticked and 2 unmatched gives 8, shown as "1/8" up to "8/8".
             eklenecek_kayit_sayisi = secilen_ogretmen_sayisi - atılabilir_ogretmen_sayisi
             For i = 0 To DataGridView1.Rows.Count - 1
@@ -173,13 +174,14 @@ Partial Public Class Form52
                     ' sent; the counter only advances on success.
                     If program_gonder(SayfaAdi) = False Then
                         MsgBox("          Ogretmen Programlariniz Gonderilmeye Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", MsgBoxStyle.OkOnly, "PROGRAM GONDERILEMEDI")
+                        gonderildi = False
                         Exit For
                     Else
                         ogrt_sayisi = ogrt_sayisi + 1
                     End If
                 End If
             Next
-            MsgBox("          Ogretmenlerinize Ait Ders Programlari Basariyla Online Sisteme Gonderildi.", MsgBoxStyle.OkOnly, "Islem Basarili")
+            If gonderildi Then MsgBox("          Ogretmenlerinize Ait Ders Programlari Basariyla Online Sisteme Gonderildi.", MsgBoxStyle.OkOnly, "Islem Basarili")
             ExcelBekle.Text = "Lutfen Bekleyiniz..."
             ExcelBekle.Visible = False
             ' Excel is closed only at this point; the earlier exits return before the workbook was

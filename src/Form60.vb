@@ -135,7 +135,7 @@ Public Class Form60
         For I = 0 To DataGridView1.Rows.Count - 1
 
             Tarayici_Kisi = Trim(DataGridView1.Rows(I).Cells(2).Value)
-            Tarayici_Cep_Tel = "-"
+            Tarayici_Cep_Tel = ""
 
             For II = 0 To OgretmenlerDataGridView.Rows.Count - 1
                 If Trim(OgretmenlerDataGridView.Rows(II).Cells(1).Value) = Tarayici_Kisi Then

@@ -40,6 +40,18 @@ Public Module YoklamaDersOrtam
         End Try
     End Sub
 
+    ' Runs islem once the dialog's Shown has finished: Mono raises Shown before the modal loop, so Diyalog may hand the
+    ' dialog over while Shown still waits for its pages. The wait notice Shown hides at its end (bekle) tells.
+    Public Sub Hazirken(ByVal bekle As Control, ByVal islem As Action)
+        Dim saat As New Timer With {.Interval = 50}
+        AddHandler saat.Tick, Sub()
+                                  If bekle.Visible Then Return
+                                  saat.Dispose()
+                                  islem()
+                              End Sub
+        saat.Start()
+    End Sub
+
     Public Function Sutun(ByVal grid As DataGridView, ByVal sutunNo As Integer) As String()
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(sutunNo).Value)).ToArray()
     End Function
