@@ -508,6 +508,7 @@ Public Class Form48
             islemyap = False
             eoy_getir()
             Ogretmen_Getir()
+            If Not Visible Then Exit Sub
             If Label7.Visible = False Then
                 eslesme_getir()
             End If

@@ -280,7 +280,7 @@ Public Class Form49
             Sayfa_Ac_Kontrol_Et()
             ' Sayfa_Ac_Kontrol_Et may have disposed the form on a failed login. Without this
             ' check, Saat_Getir would run against a disposed WebBrowser.
-            If IsDisposed Then Exit Sub
+            If IsDisposed OrElse Not Visible Then Exit Sub
             Saat_Getir()
 
         Else

@@ -18,7 +18,7 @@ Public Class DersProgramiTests
             YoklamaHesabi("1001", "ornekokul", hesap(0))
             Using d As New Diyalog
                 d.Acilinca(Of BeldaZa.Form52)(Sub(f) f.Tag = Nothing)
-                MenudenAc(ana.Label19)
+                Tikla(ana.Label19)
                 Assert.Single(d.Mesajlar)
                 Assert.StartsWith(hesap(1), d.SonMesaj)
             End Using

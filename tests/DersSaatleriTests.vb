@@ -30,7 +30,7 @@ Public Class DersSaatleriTests
                                               Tikla(f.Button2)
                                               f.Close()
                                           End Sub))
-            MenudenAc(ana.Label18)
+            Tikla(ana.Label18)
             Assert.True(ilkAcilis)
             Assert.Equal({"Girmis Oldugunuz Saatler Online Sisteme Kaydedilecektir. Devam Edip Islemin Tamamlanmasini Onayliyor Musunuz?",
                           "Ders Saatleri Kayit Isleminiz Basariyla Gerceklestirildi."}, d.Mesajlar)
@@ -43,7 +43,7 @@ Public Class DersSaatleriTests
                                                         f.NumericUpDown3.Value, f.NumericUpDown4.Value, f.NumericUpDown5.Value, f.NumericUpDown6.Value}
                                               f.Close()
                                           End Sub))
-            MenudenAc(ana.Label18)
+            Tikla(ana.Label18)
             Assert.Empty(d.Mesajlar)
         End Using
         Assert.Equal(New Object() {"08:30", "13:00", "00:00", True, 1D, 2D, 3D, 4D}, okunan)
@@ -56,7 +56,7 @@ Public Class DersSaatleriTests
         Dim ana = AnaPencere()
         Using d As New Diyalog
             d.Acilinca(Of BeldaZa.Form49)(Sub(f) f.Tag = Nothing)
-            MenudenAc(ana.Label18)
+            Tikla(ana.Label18)
             Assert.Equal({"Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz."}, d.Mesajlar)
         End Using
     End Sub

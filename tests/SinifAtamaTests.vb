@@ -21,7 +21,7 @@ Public Class SinifAtamaTests
             Using d As New Diyalog
                 ' Left open: the form closes itself.
                 d.Acilinca(Of BeldaZa.Form48)(Sub(f) f.Tag = Nothing)
-                MenudenAc(ana.Label17)
+                Tikla(ana.Label17)
                 Assert.Equal({hesap(1)}, d.Mesajlar)
                 Assert.Equal({GetType(BeldaZa.Form48)}, d.Acilanlar)
             End Using

@@ -29,17 +29,6 @@ Public Module YoklamaDersOrtam
         Return f
     End Function
 
-    ' Opens a section from the main window's menu as a user's click does. When the section's form closes itself in its
-    ' Shown (the service refused), Mono's ShowDialog then throws ObjectDisposedException: Mono raises Shown before its
-    ' modal loop, which asks the disposed form for its handle (reported; the program ends there when run). That one
-    ' exception is let through here, so the tests see what the form did before it.
-    Public Sub MenudenAc(ByVal etiket As Control)
-        Try
-            Tikla(etiket)
-        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
-        End Try
-    End Sub
-
     ' Runs islem once the dialog's Shown has finished: Mono raises Shown before the modal loop, so Diyalog may hand the
     ' dialog over while Shown still waits for its pages. The wait notice Shown hides at its end (bekle) tells.
     Public Sub Hazirken(ByVal bekle As Control, ByVal islem As Action)
