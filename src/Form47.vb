@@ -225,6 +225,7 @@ Public Class Form47
     End Sub
 
     Private Sub Form47_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        If IsDisposed Then Exit Sub
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()
@@ -443,9 +444,9 @@ Public Class Form47
                 MsgBox("          Online Sisteme Kayit Esnasinda Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")
                 Exit Sub
             End If
+            KadiCakismasi = WebBrowser1.Document.GetElementById("kadi_cakismasi").InnerText
             ogrenci_getir()
             ExcelBekle.Visible = False
-            KadiCakismasi = WebBrowser1.Document.GetElementById("kadi_cakismasi").InnerText
             If Len(KadiCakismasi) = 0 Then
                 MsgBox("          Isleminiz Basariyla Tamamlandi.", , "SONUC")
             Else

@@ -9,7 +9,9 @@ Module Services
     Private ReadOnly Routes As New List(Of Route) From {
         New Route("lisans.example", "/lisans_kontrol.php", AddressOf Lisans.Kontrol),
         New Route("yoklama.example", "/sorgu_otomatik.php", AddressOf Yoklama.Otomatik),
-        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak)
+        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak),
+        New Route("yoklama.example", "/sorgu_kurum_adlari.php", AddressOf YoklamaOgrenci.KurumAdlari),
+        New Route("yoklama.example", "/sorgu_ogrenci_senk.php", AddressOf YoklamaOgrenci.OgrenciSenk)
     }
 
     Public Class Route

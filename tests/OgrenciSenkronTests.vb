@@ -1,0 +1,186 @@
+' Form47 (student sync with the online attendance service, web3). From the main window the form asks for the
+' subscription (tikla1) and stops at BITTI; the other tests start behind it: the form is shown without its Shown
+' step, eoy_getir fetches the years and the student limit, and the online list the login step would have put in
+' DataGridView3 is taken from the stand-in's state (OgrenciServisi.Satirlar), then the form's own buttons run.
+Imports System.Xml.Linq
+Imports BeldaZa.smsdataDataSetTableAdapters
+
+' The stand-in server's state (stubs/Server/state/data.xml, written after every change), to check what the pages stored.
+Public Module OgrenciServisi
+    Public Function Satirlar(ByVal tablo As String) As List(Of Dictionary(Of String, String))
+        Dim yol = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "Server", "state", "data.xml")
+        Return XDocument.Load(yol).Root.Elements(tablo).Select(Function(e) e.Attributes().ToDictionary(Function(a) a.Name.LocalName, Function(a) a.Value)).ToList()
+    End Function
+
+    Public Function Ogrenciler(ByVal kurum As String, ByVal eoy As String) As List(Of Dictionary(Of String, String))
+        Return Satirlar("yoklama_ogrenci").Where(Function(r) r("kurum_id") = kurum AndAlso r("eoy") = eoy).ToList()
+    End Function
+
+    Public Sub OnlineHesapKaydet(ByVal kurum As String, ByVal kullanici As String, ByVal sifre As String)
+        Dim y As New yoklama_bilgiTableAdapter
+        y.TumunuSil()
+        y.Insert(kurum, "Okul " & kurum, kullanici, sifre)
+    End Sub
+
+    ' A click on a main-window menu label. When the form it opens closes itself (the service refused), Mono's ShowDialog
+    ' asks the disposed form for its handle and throws ObjectDisposedException (reported); that one is let through.
+    Public Sub MenuTikla(ByVal etiket As Control)
+        Try
+            Tikla(etiket)
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
+        End Try
+    End Sub
+
+    ' Shows the form without its Shown handler (the step that asks for the subscription) and runs its year step.
+    Public Sub BittiSonrasiAc(ByVal f As Form, ByVal shown As String)
+        RemoveHandler f.Shown, CType([Delegate].CreateDelegate(GetType(EventHandler), f, shown), EventHandler)
+        f.Show()
+        CallByName(f, "eoy_getir", CallType.Method)
+    End Sub
+End Module
+
+Public Class OgrenciSenkronTests
+    Inherits ProgramTesti
+
+    Private Const Yil As String = "2026-2027"
+
+    ' Behind BITTI with the online list of the current year in DataGridView3, as ogrenci_getir fills it.
+    Private Function Senkron(Optional ByVal sifre As String = "yoklama1001", Optional ByVal kurum As String = "1001", Optional ByVal kullanici As String = "ornekokul") As BeldaZa.Form47
+        OnlineHesapKaydet(kurum, kullanici, sifre)
+        Dim f = BeldaZa.My.MyProject.Forms.Form47
+        BittiSonrasiAc(f, "Form47_Shown")
+        For Each o In Ogrenciler(kurum, f.ComboBox1.Text)
+            f.DataGridView3.Rows.Add(o("ogrenci_id"), o("numara"), o("adi_soyadi"), o("sinif"), o("kullanici_adi"), o("sifre"))
+            f.kadi_bul_yaz(o("numara"), o("kullanici_adi"))
+        Next
+        f.Label9.Text = f.DataGridView3.Rows.Count
+        Return f
+    End Function
+
+    Private Shared Sub OgrenciEkle(ByVal no As String, ByVal ad As String, ByVal sinif As String, Optional ByVal veliCep As String = "")
+        Call New OgrencilerTableAdapter().Insert(no, ad, sinif, Today, "", "Veli " & ad, "Annesi", Today, veliCep)
+    End Sub
+
+    Private Shared Sub Sec(ByVal f As BeldaZa.Form47, ByVal ParamArray nolar() As String)
+        For Each r As DataGridViewRow In f.DataGridView1.Rows
+            r.Cells(0).Value = nolar.Contains(CStr(r.Cells(1).Value))
+        Next
+    End Sub
+
+    ' From the main window: no account saved ("-"), a wrong password (YOK) and a valid account (BITTI) each stop the form.
+    <Fact>
+    Public Sub AcilistaHesapVeAbonelikDurumu()
+        Dim ana = BeldaZa.My.MyProject.Forms.Form1
+        Using d As New Diyalog
+            MenuTikla(ana.Label16)
+            Assert.StartsWith("Henuz Online Sistem Kullanici Bilgilerinizi Programa Tanitmamissiniz", d.Mesajlar(0))
+            OnlineHesapKaydet("1001", "ornekokul", "yanlis")
+            MenuTikla(ana.Label16)
+            Assert.StartsWith("Kullanici Adi ve Sifre Bilgileriniz Hatali", d.SonMesaj)
+            OnlineHesapKaydet("1001", "ornekokul", "yoklama1001")
+            MenuTikla(ana.Label16)
+            Assert.StartsWith("Online Yoklama Kullanimi Lisans Sureniz Dolmustur", d.SonMesaj)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub YillarVeSinir()
+        Dim f = Senkron()
+        Assert.Equal({"2025-2026", "2026-2027"}, f.ComboBox1.Items.Cast(Of String))
+        Assert.Equal(Yil, f.ComboBox1.Text)
+        Assert.Equal("10", f.Label8.Text)
+    End Sub
+
+    ' New students are added with their user names, a student already online gets the new name and class, and a
+    ' user name another student of the year already has is refused and named in the answer.
+    <Fact>
+    Public Sub SeciliOgrencileriAktarir()
+        OgrenciEkle("101", "Ayse Yilmaz Kara", "5-B")
+        OgrenciEkle("301", "Zeynep Sahin", "6-A")
+        OgrenciEkle("302", "Mert Can", "6-A")
+        OgrenciEkle("303", "Ali Veli", "6-A")
+        Dim f = Senkron()
+        Using d As New Diyalog
+            Sec(f, "101", "301", "302", "303")
+            f.Button1.PerformClick()
+            Assert.StartsWith("Online Sisteme Aktarmak Istediginiz Ogrenciler Arasinda Kullanici Adi Olmayan", d.SonMesaj)
+            f.Button3.PerformClick()
+            Dim satir303 = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "303")
+            satir303.Cells(4).Value = "mehmetdemir"
+            f.Button1.PerformClick()
+            Assert.Contains(d.Mesajlar, Function(m) m.Contains("YENI KAYIT : 3") AndAlso m.Contains("GUNCELLENECEK KAYIT : 1"))
+            Assert.StartsWith("Isleminiz Basariyla Tamamlandi. Ancak", d.SonMesaj)
+            Assert.EndsWith("Ali Veli", d.SonMesaj)
+        End Using
+        Dim online = Ogrenciler("1001", Yil)
+        Dim ayse = online.Single(Function(o) o("numara") = "101")
+        Assert.Equal({"Ayse Yilmaz Kara", "5-B", "ayseyilmaz"}, {ayse("adi_soyadi"), ayse("sinif"), ayse("kullanici_adi")})
+        For Each no In {"301", "302"}
+            Dim o = online.Single(Function(x) x("numara") = no)
+            Assert.Equal("6-A", o("sinif"))
+            Assert.Matches("^[a-z]+[0-9]*$", o("kullanici_adi"))
+        Next
+        Assert.DoesNotContain(online, Function(o) o("numara") = "303")
+    End Sub
+
+    ' The limit counts the year's online students and the new ones; nothing is sent when it would be passed.
+    <Fact>
+    Public Sub OgrenciSiniriAsilmaz()
+        For i = 1 To 8
+            OgrenciEkle(CStr(400 + i), "Ogrenci " & i, "7-A")
+        Next
+        Dim f = Senkron()
+        Dim once = Ogrenciler("1001", Yil).Count
+        Using d As New Diyalog
+            f.Button5.PerformClick()
+            f.Button3.PerformClick()
+            f.Button1.PerformClick()
+            Assert.StartsWith("OGRENCI SINIRINIZ : 10" & vbCr & "KAYITLI OGRENCI SAYINIZ : " & once & vbCr & "YENI KAYDEDILECEK OGRENCI SAYISI : 8", d.SonMesaj)
+        End Using
+        Assert.Equal(once, Ogrenciler("1001", Yil).Count)
+    End Sub
+
+    ' On the second institution: two students pushed, one deleted, then all of the year.
+    <Fact>
+    Public Sub OgrenciVeYilinTumOgrencileriSilinir()
+        OgrenciEkle("801", "Can Ak", "9-A")
+        OgrenciEkle("802", "Ece Su", "9-A")
+        Dim f = Senkron("yoklama1002", "1002", "denemelise")
+        Using d As New Diyalog
+            f.DataGridView1.Rows(0).Cells(4).Value = "canak801"
+            f.DataGridView1.Rows(1).Cells(4).Value = "ecesu802"
+            f.Button5.PerformClick()
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal(2, Ogrenciler("1002", Yil).Count)
+
+        f = Senkron("yoklama1002", "1002", "denemelise")
+        Dim silinecek = CStr(f.DataGridView3.Rows(0).Cells(0).Value)
+        Using d As New Diyalog
+            f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(1)
+            f.Button7.PerformClick()
+            Assert.Equal("Ogrenciniz ve Ogrencinize Ait Tum Yoklama Bilgileri, Online Sistemden Basariyla Silindi.", d.SonMesaj)
+        End Using
+        Assert.Equal({"802"}, Ogrenciler("1002", Yil).Select(Function(o) o("numara")))
+
+        f = Senkron("yoklama1002", "1002", "denemelise")
+        Using d As New Diyalog
+            f.Button2.PerformClick()
+            Assert.Equal("Tum Ogrencileriniz ve Bu Ogrencilere Ait Yoklama Bilgileri Online Sistemden Basariyla Silindi.", d.SonMesaj)
+        End Using
+        Assert.Empty(Ogrenciler("1002", Yil))
+    End Sub
+
+    ' The page's actions check the account the page carries: a wrong password gives HATA and changes nothing.
+    <Fact>
+    Public Sub YanlisHesaplaIslemHataVerir()
+        Dim f = Senkron("yanlis")
+        Dim once = Ogrenciler("1001", Yil).Count
+        Using d As New Diyalog
+            f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(1)
+            f.Button7.PerformClick()
+            Assert.StartsWith("Online Sistemeden Ogrenci Silme Esnasinda, Sistemden Kaynakli Bir Sorun Olustu", d.SonMesaj)
+        End Using
+        Assert.Equal(once, Ogrenciler("1001", Yil).Count)
+    End Sub
+End Class
