@@ -33,8 +33,8 @@ Partial Public Class Form29
     ''' Colours a ticked row: column 0 gets SecAnaRenk, the other coloured cells get SecAltRenk.
     ''' Unticking resets every cell to Color.Empty.
     ''' </summary>
-    Dim SecAnaRenk As Color
-    Dim SecAltRenk As Color
+    Dim SecAnaRenk As Color = Color.FromArgb(28, 113, 170)
+    Dim SecAltRenk As Color = Color.FromArgb(140, 198, 236)
     ''' <summary>
     ''' Number of SMS parts, 1 to 6, for TextBox4's text. The two DIGER counters set it on each
     ''' recount, and it only changes when the total falls into one of their six bands.

@@ -1,7 +1,7 @@
 Partial Public Class Form29
     Inherits System.Windows.Forms.Form
 
-    Public Numaralar(), Mesajlar() As String
+    Public Numaralar(9999), Mesajlar(9999) As String
     Public Mesaj_Adeti As Integer
     Public Kullanici_Adi As String
     Public Sifresi As String

@@ -432,6 +432,7 @@ Partial Class Form44
         '
         'Gonderen_adlariComboBox
         '
+        Me.Gonderen_adlariComboBox.DataSource = Me.Gonderen_adlariBindingSource
         Me.Gonderen_adlariComboBox.DisplayMember = "gonderen_adi"
         Me.Gonderen_adlariComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Gonderen_adlariComboBox.FormattingEnabled = True

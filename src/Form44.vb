@@ -481,7 +481,55 @@ Public Class Form44
             ExcelBekle.Visible = False
             Exit Sub
         End If
-        ' Reached only after every check passes; the wait label is hidden and the handler ends.
+        ' After the checks the send ends as Form22's does: each ticked row's parent phone gets its
+        ' Ana Mesaj and Ek Metin, one request carries them all, and a sent batch is kept in the history.
+        If MsgBox("- HER BIR MESAJIN BOYUTU : " & KacMesaj & " SMS" & Chr(13) & "- GONDERILECEK KISI SAYISI : " & Label13.Text & Chr(13) & "- GONDEREN ADINIZ : " & gonderenadi & Chr(13) & Chr(13) & "          Devam Edip Mesajlarin Gonderilmesi Islemini Onayliyor Musunuz?", MsgBoxStyle.YesNo, "GONDERIM ONAYI ALMA!") = MsgBoxResult.No Then
+            ExcelBekle.Visible = False
+            Exit Sub
+        End If
+        Kullanici_Adi = uyelikkodu
+        Sifresi = uyelikadi
+        Gonderen_Adi = gonderenadi
+        Mesaj_Adeti = 0
+        For i = 0 To DataGridView1.Rows.Count - 1
+            If DataGridView1.Rows(i).Cells(0).Value = True Then
+                Dim Metin As String = Trim(DataGridView1.Rows(i).Cells(6).Value & " " & DataGridView1.Rows(i).Cells(7).Value)
+                If SMSTuru.SelectedIndex = 0 Then Metin = TRKarakterTemizle(Metin)
+                Numaralar(Mesaj_Adeti) = Trim(DataGridView1.Rows(i).Cells(5).Value)
+                Mesajlar(Mesaj_Adeti) = OzelKarakterTemizle(Metin)
+                Mesaj_Adeti += 1
+            End If
+        Next
+        Dim Cevap_Kodu As String = Mesaj_Gonder()
         ExcelBekle.Visible = False
+        If Cevap_Kodu = "400" Then
+            MsgBox("          Mesajlariniz Gonderilmeye Calisilirken Hata Olustu. 'Gonderen Adi' Bilginizin Dogru Oldugundan Emin Olun.  Lutfen Programin Ana Sayfasindaki (Kullanici Servis Bilgileri) Bolumunden Sms Uyelik Bilgilerinizi Kontrol Ediniz.", MsgBoxStyle.OkOnly, "Mesaj Gonderilemedi")
+        ElseIf Cevap_Kodu = "402" Then
+            MsgBox("          Krediniz Mesajlarinizi Gondermek Icin Yeterli Degildir. Lutfen Kredi Yukleyin veya Daha Az Kisiye Mesaj Gondermeyi Deneyin.", MsgBoxStyle.OkOnly, "Yetersiz Kredi")
+        ElseIf Cevap_Kodu <> "200" Then
+            MsgBox("          Mesajlariniz Gonderilmeye Calisilirken Bir Hata Olustu. Lutfen Mesajlarinizi Kontrol Ediniz. Mesajlarinizin Icinde Yazi Karakterleri Disinda Farkli Karakterler Varsa Siliniz. Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "Mesaj Gonderilemedi")
+        Else
+            Me.Gonderim_gecmisiTableAdapter.Insert(Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond, Today.Date, Now.ToString("HH:mm"), "Velinin Cebine", Mesaj_ID, Mesaj_Adeti)
+            MsgBox("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!" & Chr(13) & Chr(13) & "          SMS SORGULAMA NO : " & Mesaj_ID & Chr(13) & Chr(13) & "(Mesaj gonderim detaylariniz, gonderim gecmisinize kaydedildi. Ana Sayfadaki (Gonderim Gecmisi ve Sorgulama) bolumunden mesajlarinizin gonderilim detaylarini inceleyebilirsiniz.)", MsgBoxStyle.OkOnly, "GONDERIM BASARILI")
+        End If
     End Sub
+
+    Public Numaralar(9999), Mesajlar(9999) As String, Mesaj_Adeti As Integer, Kullanici_Adi, Sifresi, Gonderen_Adi, Mesaj_ID As String
+
+    ' Sends Mesajlar(0 .. Mesaj_Adeti - 1) to Numaralar in one request, as Form22's Mesaj_Gonder does; returns the
+    ' gateway's code and sets Mesaj_ID.
+    Public Function Mesaj_Gonder()
+        Dim Alicilar As String = ""
+        For i = 0 To Mesaj_Adeti - 1
+            Alicilar &= "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(i) & """},"
+        Next
+        Dim Govde As String = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},""Sms"":{""ToMsisdns"":[" & Alicilar.TrimEnd(","c) & "],""ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+        Dim objHTTP = CreateObject("MSXML2.ServerXMLHTTP")
+        objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+        objHTTP.setRequestHeader("Content-Type", "application/json")
+        objHTTP.send(Govde)
+        Dim Cevap As String = objHTTP.ResponseText
+        Mesaj_ID = Cevap.Substring(13, Cevap.IndexOf(",") - 13)
+        Return Cevap.Substring(Cevap.IndexOf("Code") + 6, 3)
+    End Function
 End Class

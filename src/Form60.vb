@@ -507,7 +507,7 @@ Public Class Form60
 
                 Saat = I2 & ":" & Dakika
 
-                Gonderim_gecmisiTableAdapter.Insert(Trim(Tarayici_ID), Today.Date, Saat, "Velinin Cebine", Mesaj_ID, Gonderilen_Sms_Sonuc)
+                Gonderim_gecmisiTableAdapter.Insert(Trim(Tarayici_ID), Today.Date, Saat, "Ogretmenin Cebine", Mesaj_ID, Gonderilen_Sms_Sonuc)
 
                 MsgBox("KISAYOL OLUSTURMA METNI MESAJLARINIZ BASARIYLA GONDERILDI!" & Chr(13) & Chr(13) & "          SMS SORGULAMA NO : " & Mesaj_ID & Chr(13) & Chr(13) & "(Mesaj gonderim detaylariniz, gonderim gecmisinize kaydedildi. Ana Sayfadaki (Gonderim Gecmisi ve Sorgulama) bolumunden mesajlarinizin gonderilim detaylarini inceleyebilirsiniz.)", MsgBoxStyle.OkOnly, "GONDERIM BASARILI")
 

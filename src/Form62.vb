@@ -27,10 +27,10 @@ Partial Public Class Form62
     Friend WithEvents Gonderim_gecmisiBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Gonderim_gecmisiTableAdapter As BeldaZa.smsdataDataSetTableAdapters.gonderim_gecmisiTableAdapter
 
-    Dim SecAnaRenk, SecAltRenk As Color
+    Dim SecAnaRenk As Color = Color.FromArgb(28, 113, 170), SecAltRenk As Color = Color.FromArgb(140, 198, 236)
     Dim kurumid, kullaniciadi, sifre As String
     Dim islemyap As Boolean
-    Public Numaralar(), Mesajlar() As String
+    Public Numaralar(9999), Mesajlar(9999) As String
     Public Mesaj_Adeti As Integer
     Public Kullanici_Adi, Sifresi, Gonderen_Adi As String
     Public Mesaj_ID As String

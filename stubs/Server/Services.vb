@@ -12,7 +12,8 @@ Module Services
         New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak),
         New Route("api2.ekomesaj.com", "/json/syncreply/GetCredit", AddressOf Sms.GetCredit),
         New Route("api2.ekomesaj.com", "/json/syncreply/GetSenders", AddressOf Sms.GetSenders),
-        New Route("api2.ekomesaj.com", "/json/syncreply/SendInstantSms", AddressOf Sms.SendInstantSms)
+        New Route("api2.ekomesaj.com", "/json/syncreply/SendInstantSms", AddressOf Sms.SendInstantSms),
+        New Route("panel.vatansms.com", "/webservis/service.asmx", AddressOf Sms.Panel)
     }
 
     Public Class Route

@@ -6,6 +6,9 @@
 ' teslim_zamani). Each reply starts with the field the program cuts out by position ({"Credit":N,
 ' {"MessageId":N,) and holds "Code":NNN (200, 401 wrong account, 400 sender name not owned, 402
 ' credit short).
+' It also stands for the same provider's SOAP web service (https://panel.vatansms.com/webservis/service.asmx,
+' namespace http://panel.vatansms.com/): UyeBilgisiSorgula, OrjinatorSorgula and RaporSorgula over the
+' same accounts (musteri_no, kullanici_adi, sifre) and sent messages.
 Module Sms
     ''' <summary>The account with this user name and password, or Nothing.</summary>
     Function Hesap(kullanici As String, sifre As String) As Dictionary(Of String, String)
@@ -109,6 +112,38 @@ Module Sms
         h("kredi") = CStr(kredi - gereken)
         Store.Save()
         Return Cevap("MessageId", CStr(id), 200, "OK")
+    End Function
+
+    ''' <summary>The SOAP service: the method is the Body's element, its parameters that element's children.</summary>
+    Function Panel(req As Request) As Response
+        Dim ns As XNamespace = "http://panel.vatansms.com/"
+        Dim cagri = XDocument.Parse(req.Body).Descendants().First(Function(e) e.Name.LocalName = "Body").Elements().First()
+        Dim p = Function(ad As String) If(cagri.Elements().FirstOrDefault(Function(e) e.Name.LocalName = ad)?.Value, "").Trim()
+        Dim h = Store.Rows("sms_hesap").FirstOrDefault(Function(r) Store.Value(r, "musteri_no") = p("musteriNo") AndAlso
+            Store.Value(r, "kullanici_adi") = p("kullaniciAdi") AndAlso Store.Value(r, "sifre") = p("sifre"))
+        Dim sonuc As String
+        If h Is Nothing Then
+            sonuc = "HATA:Kullanici bulunamadi"
+        ElseIf cagri.Name.LocalName = "UyeBilgisiSorgula" Then
+            sonuc = "Musteri No: " & Store.Value(h, "musteri_no") & "<br>Kullanici Adi: " & Store.Value(h, "kullanici_adi") & "<br>Kalan Kredi: " & Store.Value(h, "kredi")
+        ElseIf cagri.Name.LocalName = "OrjinatorSorgula" Then
+            sonuc = If(Gondericiler(Store.Value(h, "kullanici_adi")).Contains(p("orjinator")), "OK:" & p("orjinator"), "HATA:Orjinator yok !")
+        ElseIf cagri.Name.LocalName = "RaporSorgula" Then
+            Dim satirlar = Mesajlari(p("kullaniciAdi"), p("sifre"), p("mesajId")).Where(Function(r) p("numara") = "" OrElse Store.Value(r, "numara") = p("numara")).ToList()
+            If satirlar.Count = 0 Then
+                sonuc = "HATA:Mesaj bulunamadi"
+            Else
+                sonuc = "Mesaj ID: " & p("mesajId") & "<br>Gonderen Adi: " & Store.Value(satirlar(0), "gonderen_adi") & "<br>Gonderim Zamani: " & Store.Value(satirlar(0), "zaman") &
+                    "<br>Numara: " & satirlar.Count & ", iletilen: " & satirlar.Where(Function(r) Store.Value(r, "hata") = "0").Count() & ", kredi: " & satirlar.Sum(Function(r) CInt(Store.Value(r, "kredi"))) &
+                    String.Concat(satirlar.Select(Function(r) "<br>" & Store.Value(r, "numara") & " - " & If(Store.Value(r, "hata") = "0", "Iletildi " & Store.Value(r, "teslim_zamani"), Store.Value(r, "hata")) & " - " & Store.Value(r, "metin")))
+            End If
+        Else
+            Return Response.Xml("<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body><soap:Fault><faultcode>soap:Client</faultcode><faultstring>Bilinmeyen islem</faultstring></soap:Fault></soap:Body></soap:Envelope>", 500)
+        End If
+        Dim soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
+        Dim zarf As New XElement(soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", soap.NamespaceName),
+            New XElement(soap + "Body", New XElement(ns + (cagri.Name.LocalName & "Response"), New XElement(ns + (cagri.Name.LocalName & "Result"), sonuc))))
+        Return Response.Xml("<?xml version=""1.0"" encoding=""utf-8""?>" & zarf.ToString(SaveOptions.DisableFormatting))
     End Function
 
     ''' <summary>A Turkish mobile number: 5xxxxxxxxx, with or without a leading 0 or 90.</summary>
