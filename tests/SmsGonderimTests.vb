@@ -145,4 +145,51 @@ Public Class SmsGonderimTests
         Assert.EndsWith("rica ederim. Devamsiz gunler: 11.03, 12.03", gelen(0))
         Assert.Equal("Velinin Cebine|" & SonMesajId() & "|1", SonGecmis())
     End Sub
+
+    ' An e-Okul absence report (tests/Veri) read into the form, the rows with a parent phone ticked (Button7), the
+    ' texts made for a total between the limits (Button3) and sent (Button5).
+    Private Shared Function DevamsizlikSms(ByVal f As Form, ByVal rapor As String, ByVal turu As Integer, ByVal alt As Decimal, ByVal ust As Decimal) As String
+        f.Show()
+        Dim bul = Function(ad As String) f.Controls.Find(ad, True)(0)
+        CType(bul("TextBox1"), TextBox).Text = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "Veri", rapor))
+        CType(bul("SMSTuru"), ComboBox).SelectedIndex = turu
+        Using d As New Diyalog
+            CType(bul("Button2"), Button).PerformClick()
+            CType(bul("Button7"), Button).PerformClick()
+            CType(bul("NumericUpDown6"), NumericUpDown).Value = alt
+            CType(bul("NumericUpDown5"), NumericUpDown).Value = ust
+            CType(bul("Button3"), Button).PerformClick()
+            CType(bul("Button5"), Button).PerformClick()
+            Return d.SonMesaj
+        End Using
+    End Function
+
+    ' Form37: high-school report (three-row blocks), TURKCE SMS; 102's total (2) is below the limits, 104 has no phone.
+    <Fact>
+    Public Sub LiseDevamsizlikSms()
+        SmsHesabi()
+        Dim ogr As New OgrencilerTableAdapter
+        For Each no In {"101", "102", "103"}
+            ogr.Insert(no, "Ogrenci " & no, "9-A", Today, "", "Veli " & no, "Babasi", Today, "5321000" & no)
+        Next
+        ogr.Insert("104", "Zeynep ÇELİK", "9-A", Today, "", "Veli 104", "Annesi", Today, "")
+        Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", DevamsizlikSms(BeldaZa.My.MyProject.Forms.Form37, "eokul_lise_devamsizlik.xls", 1, 4, 12))
+        Assert.Equal({"5321000101|ORNEKOKUL|Değerli velimiz, Öğrencimiz Ali YILMAZ için devamsızlık bilgisi, ÖZÜRSÜZ:3.5 gün ÖZÜRLÜ:1 gün TOPLAM:4.5 gündür. Bilginize sunarız.",
+                      "5321000103|ORNEKOKUL|Değerli velimiz, Öğrencimiz Mert DEMİR için devamsızlık bilgisi, ÖZÜRSÜZ:7.5 gün ÖZÜRLÜ:4 gün TOPLAM:11.5 gündür. Bilginize sunarız."}, Gelenler(SonMesajId()))
+        Assert.Equal("Velinin Cebine|" & SonMesajId() & "|2", SonGecmis())
+    End Sub
+
+    ' Form42: middle-school report (a row per student), NORMAL SMS.
+    <Fact>
+    Public Sub OrtaokulDevamsizlikSms()
+        SmsHesabi()
+        Dim ogr As New OgrencilerTableAdapter
+        For Each no In {"501", "602", "603"}
+            ogr.Insert(no, "Ogrenci " & no, "6-A", Today, "", "Veli " & no, "Annesi", Today, "5321000" & no)
+        Next
+        Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", DevamsizlikSms(BeldaZa.My.MyProject.Forms.Form42, "eokul_ortaokul_devamsizlik.xls", 0, 3, 10))
+        Assert.Equal({"5321000501|ORNEKOKUL|Degerli velimiz, Ögrencimiz Can KOC icin devamsizlik bilgisi, ÖZURSUZ:1 gun ÖZURLU:2 gun TOPLAM:3 gundur. Bilginize sunariz.",
+                      "5321000602|ORNEKOKUL|Degerli velimiz, Ögrencimiz Naz ERDOGAN icin devamsizlik bilgisi, ÖZURSUZ:7 gun ÖZURLU:3 gun TOPLAM:10 gundur. Bilginize sunariz."}, Gelenler(SonMesajId()))
+        Assert.Equal("Velinin Cebine|" & SonMesajId() & "|2", SonGecmis())
+    End Sub
 End Class
