@@ -119,8 +119,10 @@ Module Sms
         Dim ns As XNamespace = "http://panel.vatansms.com/"
         Dim cagri = XDocument.Parse(req.Body).Descendants().First(Function(e) e.Name.LocalName = "Body").Elements().First()
         Dim p = Function(ad As String) If(cagri.Elements().FirstOrDefault(Function(e) e.Name.LocalName = ad)?.Value, "").Trim()
-        Dim h = Store.Rows("sms_hesap").FirstOrDefault(Function(r) Store.Value(r, "musteri_no") = p("musteriNo") AndAlso
-            Store.Value(r, "kullanici_adi") = p("kullaniciAdi") AndAlso Store.Value(r, "sifre") = p("sifre"))
+        ' The program keeps the customer number in a box off Form2's visible area, so it often comes empty: the
+        ' account is then found by user name and password alone; a number given must be the account's.
+        Dim h = Hesap(p("kullaniciAdi"), p("sifre"))
+        If h IsNot Nothing AndAlso p("musteriNo") <> "" AndAlso p("musteriNo") <> Store.Value(h, "musteri_no") Then h = Nothing
         Dim sonuc As String
         If h Is Nothing Then
             sonuc = "HATA:Kullanici bulunamadi"
