@@ -204,8 +204,10 @@ Namespace Mono.WebKit
             End Get
         End Property
 
+        ''' <summary>Mono's Control.OnEnabledChanged calls WebBrowser.Refresh, so every modal message box reloads: the
+        ''' page is shown again as it stands (filled fields kept), not fetched again.</summary>
         Public Sub Reload(opt As Object)
-            If Current IsNot Nothing Then Start(DocumentRequest.Get(New Url(Current.Url)), False)
+            If Current IsNot Nothing Then Move(0)
         End Sub
 
         Public Sub [Stop]()
