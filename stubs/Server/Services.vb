@@ -9,7 +9,16 @@ Module Services
     Private ReadOnly Routes As New List(Of Route) From {
         New Route("lisans.example", "/lisans_kontrol.php", AddressOf Lisans.Kontrol),
         New Route("yoklama.example", "/sorgu_otomatik.php", AddressOf Yoklama.Otomatik),
-        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak)
+        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak),
+        New Route("mebbis.meb.gov.tr", "/", AddressOf EOkul.Mebbis),
+        New Route("e-okul.meb.gov.tr", "/logineokul.aspx", AddressOf EOkul.Giris),
+        New Route("e-okul.meb.gov.tr", "/main.aspx", AddressOf EOkul.Ana),
+        New Route("e-okul.meb.gov.tr", "/IlkOgretim/DEV/IOD01001.aspx", AddressOf EOkul.DevamsizlikIlk),
+        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/DEV/OOD01001.aspx", AddressOf EOkul.DevamsizlikOrta),
+        New Route("e-okul.meb.gov.tr", "/IlkOgretim/OGR/IOG01001.aspx", AddressOf EOkul.OgrenciAraIlk),
+        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01001.aspx", AddressOf EOkul.OgrenciAraOrta),
+        New Route("e-okul.meb.gov.tr", "/IlkOgretim/OGR/IOG01002.aspx", AddressOf EOkul.Veli),
+        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01002.aspx", AddressOf EOkul.Veli)
     }
 
     Public Class Route
