@@ -225,7 +225,7 @@ Public Class Form47
     End Sub
 
     Private Sub Form47_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
-        If IsDisposed Then Exit Sub
+        If kurumid = "-" Then Dispose() : Exit Sub
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()

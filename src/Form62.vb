@@ -249,6 +249,7 @@ Partial Public Class Form62
 
     End Sub
     Private Sub Form62_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        If kurumid = "-" Then Dispose() : Exit Sub
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()

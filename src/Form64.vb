@@ -160,6 +160,7 @@ Public Class Form64
     End Sub
 
     Private Sub Form64_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        If kurumid = "-" Then Dispose() : Exit Sub
         If My.Computer.Network.IsAvailable Then
             islemyap = False
             eoy_getir()

@@ -216,6 +216,7 @@ Public Class Form65
     ''' available; otherwise the form is closed.
     ''' </summary>
     Private Sub Form65_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
+        If kurumid = "-" Then Dispose() : Exit Sub
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()

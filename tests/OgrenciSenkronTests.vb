@@ -22,15 +22,6 @@ Public Module OgrenciServisi
         y.Insert(kurum, "Okul " & kurum, kullanici, sifre)
     End Sub
 
-    ' A click on a main-window menu label. When the form it opens closes itself (the service refused), Mono's ShowDialog
-    ' asks the disposed form for its handle and throws ObjectDisposedException (reported); that one is let through.
-    Public Sub MenuTikla(ByVal etiket As Control)
-        Try
-            Tikla(etiket)
-        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
-        End Try
-    End Sub
-
     ' Shows the form without its Shown handler (the step that asks for the subscription) and runs its year step.
     Public Sub BittiSonrasiAc(ByVal f As Form, ByVal shown As String)
         RemoveHandler f.Shown, CType([Delegate].CreateDelegate(GetType(EventHandler), f, shown), EventHandler)
@@ -72,13 +63,14 @@ Public Class OgrenciSenkronTests
     Public Sub AcilistaHesapVeAbonelikDurumu()
         Dim ana = BeldaZa.My.MyProject.Forms.Form1
         Using d As New Diyalog
-            MenuTikla(ana.Label16)
+            Tikla(ana.Label16)
+            Assert.Equal(1, d.Mesajlar.Count)
             Assert.StartsWith("Henuz Online Sistem Kullanici Bilgilerinizi Programa Tanitmamissiniz", d.Mesajlar(0))
             OnlineHesapKaydet("1001", "ornekokul", "yanlis")
-            MenuTikla(ana.Label16)
+            Tikla(ana.Label16)
             Assert.StartsWith("Kullanici Adi ve Sifre Bilgileriniz Hatali", d.SonMesaj)
             OnlineHesapKaydet("1001", "ornekokul", "yoklama1001")
-            MenuTikla(ana.Label16)
+            Tikla(ana.Label16)
             Assert.StartsWith("Online Yoklama Kullanimi Lisans Sureniz Dolmustur", d.SonMesaj)
         End Using
     End Sub
@@ -182,5 +174,51 @@ Public Class OgrenciSenkronTests
             Assert.StartsWith("Online Sistemeden Ogrenci Silme Esnasinda, Sistemden Kaynakli Bir Sorun Olustu", d.SonMesaj)
         End Using
         Assert.Equal(once, Ogrenciler("1001", Yil).Count)
+    End Sub
+    ' Behind BITTI: the parent's password becomes the user name, and the parent is told by SMS through the gateway.
+    <Fact>
+    Public Sub SifreSifirlanirVeliyeSmsGider()
+        SmsHesabi()
+        OgrenciEkle("103", "Elif Kaya", "5-A", "5321000103")
+        Dim f = Senkron()
+        Dim satir = f.DataGridView3.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "103")
+        Using d As New Diyalog
+            f.DataGridView3.CurrentCell = satir.Cells(1)
+            f.Button9.PerformClick()
+            Assert.StartsWith("BASARILI : SMS MESAJINIZ BASARIYLA GONDERILDI!", d.SonMesaj)
+        End Using
+        Assert.Equal("elifkaya", Ogrenciler("1001", Yil).Single(Function(o) o("numara") = "103")("sifre"))
+        Assert.Equal("Velinin Cebine|" & SonMesajId() & "|1", SonGecmis())
+        Assert.Equal({"5321000103|ORNEKOKUL|Sayin Veli Elif Kaya. Ogrenciniz Elif Kaya Icin E-Yoklama Sifresi Sifirlanmistir. Kullanici Adiniz:elifkaya Yeni Sifreniz:elifkaya Olarak Guncellenmistir."},
+                     Gelenler(SonMesajId()))
+    End Sub
+
+    ' Behind BITTI: Button8 lists the online students in Form61 with their login texts; the parents with a phone in the
+    ' program get both texts (a student without one is named and skipped).
+    <Fact>
+    Public Sub GirisBilgileriVelilereGider()
+        SmsHesabi()
+        OgrenciEkle("102", "Mehmet Demir", "5-A")
+        OgrenciEkle("103", "Elif Kaya", "5-A", "5321000103")
+        Dim f = Senkron()
+        Dim elif = Ogrenciler("1001", Yil).Single(Function(o) o("numara") = "103")
+        Dim ilkId As String = ""
+        Using d As New Diyalog
+            d.Acilinca(Of BeldaZa.Form61)(Sub(f61)
+                                              Assert.Equal(f.DataGridView3.Rows.Count, f61.DataGridView1.Rows.Count)
+                                              f61.Button1.PerformClick()
+                                              f61.Button5.PerformClick()
+                                              f61.Close()
+                                          End Sub)
+            f.Button8.PerformClick()
+            Assert.Contains(d.Mesajlar, Function(m) m.Contains("Telefon Numaralari Yoktur") AndAlso m.Contains("Mehmet Demir"))
+            Assert.StartsWith("CEP TELEFONU UYGULAMASI ADRESLERI MESAJLARINIZ BASARIYLA GONDERILDI!", d.SonMesaj)
+            ilkId = d.Mesajlar.First(Function(m) m.StartsWith("KULLANICI ADI / SIFRE")).Split({"SMS SORGULAMA NO : "}, StringSplitOptions.None)(1).Split(CChar(vbCr))(0)
+        End Using
+        Assert.Equal({"5321000103|ORNEKOKUL|Nordazo e-yoklama sistemine online-yoklama.example/giris.php baglantisindan veya cep telefonu uygulamasindan girerek ogrencinize ait bilgilere ulasabilirsiniz. (Kullanici Adiniz:elifkaya Sifreniz:" & elif("sifre") & ")"},
+                     Gelenler(ilkId))
+        Assert.Single(Gelenler(SonMesajId()))
+        Assert.StartsWith("5321000103|ORNEKOKUL|Android Uygulamasi: ", Gelenler(SonMesajId())(0))
+        Assert.Equal(2L, Sorgula("SELECT COUNT(*) FROM gonderim_gecmisi WHERE gonderim_grubu = 'Velinin Cebine'"))
     End Sub
 End Class

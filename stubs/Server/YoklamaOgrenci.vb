@@ -237,9 +237,14 @@ Module YoklamaOgrenci
         For Each s In satirlar
             Store.Rows("yoklama_eski_toplam").RemoveAll(Function(r) Store.Value(r, "kurum_id") = kurumId AndAlso Store.Value(r, "eoy") = eoy AndAlso Store.Value(r, "ogrenci_no") = s(0))
             Store.Add("yoklama_eski_toplam", "kurum_id", kurumId, "eoy", eoy, "ogrenci_no", s(0), "tarih", gun.ToString("dd.MM.yyyy", Globalization.CultureInfo.InvariantCulture),
-                      "ozurlu", s(1), "ozursuz", s(2), "toplam", s(3))
+                      "ozurlu", Sayi(s(1)), "ozursuz", Sayi(s(2)), "toplam", Sayi(s(3)))
         Next
         Return "TAMAM"
+    End Function
+
+    ''' <summary>A number as the service keeps it ("350.0" is 350).</summary>
+    Private Function Sayi(metin As String) As String
+        Return Val(metin).ToString(Globalization.CultureInfo.InvariantCulture)
     End Function
 
     ''' <summary>A field of every row, joined with "|".</summary>
