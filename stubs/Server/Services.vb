@@ -24,7 +24,8 @@ Module Services
         New Route("e-okul.meb.gov.tr", "/IlkOgretim/OGR/IOG01002.aspx", AddressOf EOkul.Veli),
         New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01002.aspx", AddressOf EOkul.Veli),
         New Route("yoklama.example", "/sorgu_kurum_adlari.php", AddressOf YoklamaOgrenci.KurumAdlari),
-        New Route("yoklama.example", "/sorgu_ogrenci_senk.php", AddressOf YoklamaOgrenci.OgrenciSenk)
+        New Route("yoklama.example", "/sorgu_ogrenci_senk.php", AddressOf YoklamaOgrenci.OgrenciSenk),
+        New Route("yoklama.example", "/sorgu_sms.php", AddressOf YoklamaOgrenci.SmsSorgu)
     }
 
     Public Class Route

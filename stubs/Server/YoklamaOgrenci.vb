@@ -1,13 +1,13 @@
 ' Stand-in for the online attendance service's pages (host yoklama.example) that Form1.web1, web3 and
 ' web10 name: the institution list and account check (sorgu_kurum_adlari.php, Form2), the student
 ' synchronisation page (sorgu_ogrenci_senk.php: Form47, Form62, Form64, Form65) and the SMS report
-' page (sorgu_sms.php, Form30). Its state tables: yoklama_eoy (eoy) the school years,
-' yoklama_sinir (kurum_id, sinir) the student limits, yoklama_ogrenci (ogrenci_id, kurum_id, eoy,
-' numara, adi_soyadi, sinif, kullanici_adi, sifre) the students Form47 pushes, yoklama_eski_toplam
-' (kurum_id, eoy, ogrenci_no, tarih, ozurlu, ozursuz, toplam) the old absence totals Form64/Form65
-' push. It reads the lesson hours of YoklamaDers (yoklama_ders_saati) and the attendance records of
-' YoklamaKayit (yoklama_kayit). Where the program asks for the subscription (web3 tikla1) the answer
-' is Yoklama.Durum: BITTI for a valid account.
+' page (sorgu_sms.php, Form30, from the SMS gateway's records: Sms.Mesajlari). Its state tables:
+' yoklama_eoy (eoy) the school years, yoklama_sinir (kurum_id, sinir) the student limits,
+' yoklama_ogrenci (ogrenci_id, kurum_id, eoy, numara, adi_soyadi, sinif, kullanici_adi, sifre) the
+' students Form47 pushes, yoklama_eski_toplam (kurum_id, eoy, ogrenci_no, tarih, ozurlu, ozursuz,
+' toplam) the old absence totals Form64/Form65 push. It reads the lesson hours of YoklamaDers
+' (yoklama_ders_saati) and the attendance records of YoklamaKayit (yoklama_kayit). Where the program
+' asks for the subscription (web3 tikla1) the answer is Yoklama.Durum: BITTI for a valid account.
 Module YoklamaOgrenci
     Private ReadOnly KurumPage As New FormPage("Kurum Adlari", "",
         "adlar idler kontrol_kurum_id kontrol_kullanici_adi kontrol_sifresi kontrol_sonuc", "tikla")
@@ -21,6 +21,9 @@ Module YoklamaOgrenci
         "yok_eski_ozursuzler yok_eski_tarihler detaybak_ogrid detaybak_cevap detaybak_tarihler detaybak_saatler detaybak_ozurler " &
         "detaybak_adet eski_gun eski_ay eski_yil eski_eoy eski_ogrnolar eski_ogrnolar_parantez eski_ozurlu eski_ozursuz eski_toplam eski_cevap",
         "tikla tikla1 tikla2 tikla3 tikla4 tikla5 tikla6 tikla7 tikla8")
+
+    Private ReadOnly SmsPage As New FormPage("SMS Sorgulama", "",
+        "kontrol_kullanici_adi kontrol_sifresi kontrol_smsid kontrol_sonuc bulunan_kayit_sayisi msgler errorler creditler targetler deliveryDateler", "tikla")
 
     ''' <summary>The code Form47 Button2 sends to confirm deleting every student of a year.</summary>
     Private Const TumunuSilKodu As String = "TUMUNU_SIL_KODU"
@@ -60,6 +63,27 @@ Module YoklamaOgrenci
                                         If req.Form.ContainsKey("tikla7") Then v("detaybak_cevap") = If(hesap, Detay(v, kurumId), "HATA")
                                         If req.Form.ContainsKey("tikla8") Then v("eski_cevap") = If(hesap, EskiKaydet(v, kurumId), "HATA")
                                     End Sub)
+    End Function
+
+    ' ---- web10: tikla gives the delivery detail of one sent SMS from what the SMS gateway recorded ----
+    Function SmsSorgu(req As Request) As Response
+        Return SmsPage.Answer(req, Sub(v)
+                                       If Not req.Form.ContainsKey("tikla") Then Return
+                                       Dim mesajlar = Sms.Mesajlari(v("kontrol_kullanici_adi"), v("kontrol_sifresi"), v("kontrol_smsid"))
+                                       If mesajlar Is Nothing Then
+                                           v("kontrol_sonuc") = "Kullanici adi veya sifre hatali"
+                                       ElseIf mesajlar.Count = 0 Then
+                                           v("kontrol_sonuc") = v("kontrol_smsid").Trim() & " numarali gonderim bulunamadi"
+                                       Else
+                                           v("kontrol_sonuc") = "BASARI"
+                                           v("bulunan_kayit_sayisi") = CStr(mesajlar.Count)
+                                           v("msgler") = Liste(mesajlar, "metin")
+                                           v("errorler") = Liste(mesajlar, "hata")
+                                           v("creditler") = Liste(mesajlar, "kredi")
+                                           v("targetler") = Liste(mesajlar, "numara")
+                                           v("deliveryDateler") = Liste(mesajlar, "teslim_zamani")
+                                       End If
+                                   End Sub)
     End Function
 
     ''' <summary>tikla: the school years and the institution's student limit; HATA for an unknown institution.</summary>
