@@ -205,9 +205,10 @@ Namespace Mono.WebKit
         End Property
 
         ''' <summary>Mono's Control.OnEnabledChanged calls WebBrowser.Refresh, so every modal message box reloads: the
-        ''' page is shown again as it stands (filled fields kept), not fetched again.</summary>
+        ''' page is shown again as it stands (filled fields kept), not fetched again, and at once: Refresh empties
+        ''' WebBrowser.Document until the load events come, and the program reads it right after the box.</summary>
         Public Sub Reload(opt As Object)
-            If Current IsNot Nothing Then Move(0)
+            If Current IsNot Nothing Then Show(Current, Seq, False)
         End Sub
 
         Public Sub [Stop]()
