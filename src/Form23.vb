@@ -15,7 +15,7 @@ Public Class Form23
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' Cancel closes the form and leaves every target text box unchanged.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -163,7 +163,7 @@ Public Class Form23
             End If
             ' Reached only after a successful copy or when no mode matched, because every
             ' rejection returned earlier with the form still open.
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 End Class

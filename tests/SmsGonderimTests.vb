@@ -5,18 +5,27 @@ Imports BeldaZa.smsdataDataSetTableAdapters
 Public Class SmsGonderimTests
     Inherits ProgramTesti
 
-    ' Form21 (classes) -> Form22: parents of the ticked class, TURKCE SMS.
+    ' Form21 (classes) -> Form22: parents of the ticked class, TURKCE SMS, the text from a template (Form23), previewed
+    ' (Form24) and sent.
     <Fact>
     Public Sub VelilereSinifSms()
         SmsHesabi()
+        Sorgula("INSERT INTO sablonlar VALUES ('s1', 'Gezi', 'Sayın [AdSoyadV], öğrenciniz [AdSoyadO] yarın gezide & dönüş 17:00''de.')")
         Dim ogr As New OgrencilerTableAdapter
         ogr.Insert("1203", "Zeynep Şahin", "9-A", Today, "5301112233", "Ali Şahin", "Babasi", Today, "5321112233")
         ogr.Insert("1204", "Mert Çelik", "9-A", Today, "5301112234", "Ayşe Çelik", "Annesi", Today, "5321112234")
         ogr.Insert("1511", "Can Ak", "10-B", Today, "5301112235", "Veli Ak", "Babasi", Today, "5321112235")
+        Dim onizleme As String() = {}
         Using d As New Diyalog
+            d.Acilinca(Of BeldaZa.Form23)(Sub(s) s.Button4.PerformClick())
+            d.Acilinca(Of BeldaZa.Form24)(Sub(o)
+                                              onizleme = o.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value & "|" & r.Cells(1).Value)).ToArray()
+                                              o.Close()
+                                          End Sub)
             d.Acilinca(Of BeldaZa.Form22)(Sub(f)
                                               f.SMSTuru.SelectedIndex = 1
-                                              f.TextBox1.Text = "Sayın [AdSoyadV], öğrenciniz [AdSoyadO] yarın gezide."
+                                              f.Button3.PerformClick()
+                                              f.Button4.PerformClick()
                                               f.Button5.PerformClick()
                                               f.Close()
                                           End Sub)
@@ -28,8 +37,10 @@ Public Class SmsGonderimTests
             f21.Button7.PerformClick()
             Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", d.SonMesaj)
         End Using
-        Assert.Equal({"5321112233|ORNEKOKUL|Sayın Ali Şahin, öğrenciniz Zeynep Şahin yarın gezide.",
-                      "5321112234|ORNEKOKUL|Sayın Ayşe Çelik, öğrenciniz Mert Çelik yarın gezide."}, Gelenler(SonMesajId()))
+        Dim beklenen = {"5321112233|Sayın Ali Şahin, öğrenciniz Zeynep Şahin yarın gezide & dönüş 17:00'de.",
+                        "5321112234|Sayın Ayşe Çelik, öğrenciniz Mert Çelik yarın gezide & dönüş 17:00'de."}
+        Assert.Equal(beklenen, onizleme)
+        Assert.Equal(beklenen, Gelenler(SonMesajId()).Select(Function(m) m.Replace("|ORNEKOKUL|", "|")))
         Assert.Equal("Velinin Cebine|" & SonMesajId() & "|2", SonGecmis())
     End Sub
 
