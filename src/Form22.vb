@@ -290,6 +290,7 @@ Public Class Form22
         ' credentials from the first account grid row and validates the sender-name combo count.
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
 
         ' Label13 is the running selected-recipient count. The row handlers adjust it, and preview
         ' and send compare it to "0". It starts here at the grid's current row count.

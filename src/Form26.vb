@@ -320,6 +320,7 @@ Public Class Form26
 
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
 
         ' Label13 is the running count of selected teachers. It is seeded with the grid's current
         ' row count, and the row handlers below then keep it in step.

@@ -301,6 +301,7 @@ Public Class Form28
     Private Sub Form28_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Kullanici_bilgileriTableAdapter.Fill(SmsdataDataSet.kullanici_bilgileri)
         Gonderen_adlariTableAdapter.Fill(SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
 
         ' Sorts the recipient grid by column 1, the name column.
         Me.DataGridView1.Sort(Me.DataGridView1.Columns(1), System.ComponentModel.ListSortDirection.Ascending)

@@ -190,6 +190,7 @@ Partial Public Class Form29
     Private Sub Form29_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Kullanici_bilgileriTableAdapter.Fill(SmsdataDataSet.kullanici_bilgileri)
         Gonderen_adlariTableAdapter.Fill(SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         OgrencilerTableAdapter.Fill(SmsdataDataSet.Ogrenciler)
         OgretmenlerTableAdapter.Fill(SmsdataDataSet.ogretmenler)
         Diger_kisilerTableAdapter.Fill(SmsdataDataSet.diger_kisiler)

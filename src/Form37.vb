@@ -174,6 +174,7 @@ Public Class Form37
         ' which Button5 later reads for the credentials and the sender name.
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         ' Index 0 is NORMAL SMS, so by default Turkish letters are replaced before sending.
         SMSTuru.SelectedIndex = 0
 

@@ -144,6 +144,7 @@ Public Class Form42
         ' credentials from its first row.
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         SMSTuru.SelectedIndex = 0
         ExcelBekle.Visible = False
     End Sub

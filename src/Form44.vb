@@ -202,6 +202,7 @@ Public Class Form44
         ' the form's client width, is where Button5_Click later reads the credentials from row 0.
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         ' The selected counter starts at the grid's row count, and the click handlers then add or
         ' subtract one from this label text.
         Label13.Text = DataGridView1.Rows.Count

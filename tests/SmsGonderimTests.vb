@@ -68,15 +68,16 @@ Public Class SmsGonderimTests
         Assert.Equal("Ogretmen Cebine|" & SonMesajId() & "|1", SonGecmis())
     End Sub
 
-    ' Form27 (groups) -> Form28: contacts of the ticked group, TURKCE SMS, second sender name.
+    ' Form27 (groups) -> Form28: contacts of the ticked group, TURKCE SMS, the second sender name chosen.
     <Fact>
     Public Sub DigerKisilereGrupSms()
-        SmsHesabi(gonderen:="OKULIDARE")
+        SmsHesabi()
         Dim dk As New diger_kisilerTableAdapter
         dk.Insert("k1", "Hüseyin Usta", Today, "5301112233", "Servis")
         dk.Insert("k2", "Şule Hanım", Today, "5301112234", "Kantin")
         Using d As New Diyalog
             d.Acilinca(Of BeldaZa.Form28)(Sub(f)
+                                              f.Gonderen_adlariComboBox.SelectedIndex = 1
                                               f.SMSTuru.SelectedIndex = 1
                                               f.TextBox1.Text = "Sayın [AdSoyad], yarınki servis saati 07:30'dur."
                                               f.Button5.PerformClick()

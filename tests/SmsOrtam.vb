@@ -4,14 +4,16 @@ Imports System.Xml.Linq
 Imports BeldaZa.smsdataDataSetTableAdapters
 
 Public Module SmsOrtam
-    ' The seed account of stubs/Server/seed.xml.
-    Public Sub SmsHesabi(Optional ByVal kullanici As String = "okulsms", Optional ByVal sifre As String = "sms2468", Optional ByVal gonderen As String = "ORNEKOKUL", Optional ByVal musteriNo As String = "50001")
+    ' The seed account of stubs/Server/seed.xml; gonderen lists the sender names saved, separated by commas.
+    Public Sub SmsHesabi(Optional ByVal kullanici As String = "okulsms", Optional ByVal sifre As String = "sms2468", Optional ByVal gonderen As String = "ORNEKOKUL,OKULIDARE", Optional ByVal musteriNo As String = "50001")
         Dim k As New kullanici_bilgileriTableAdapter
         k.TumunuSil()
         k.Insert(kullanici, sifre, musteriNo, "", "ilk_giris", "ilk_giris")
         Dim g As New gonderen_adlariTableAdapter
         g.TumunuSil()
-        g.Insert(gonderen)
+        For Each ad In gonderen.Split(","c)
+            g.Insert(ad)
+        Next
     End Sub
 
     Private Function Durum() As XElement
