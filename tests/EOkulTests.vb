@@ -11,12 +11,8 @@ Public Class EOkulTests
         Dim k As New kullanici_bilgileriTableAdapter
         k.TumunuSil()
         k.Insert("ilk_giris", "ilk_giris", "ilk_giris", "ilk_giris", kadi, sifre)
-        Dim d = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until IO.File.Exists(IO.Path.Combine(d.FullName, "src", "Tampon", "bos.html"))
-            d = d.Parent
-        Loop
         IO.Directory.CreateDirectory("Tampon")
-        IO.File.Copy(IO.Path.Combine(d.FullName, "src", "Tampon", "bos.html"), IO.Path.Combine("Tampon", "bos.html"))
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tampon", "bos.html"), IO.Path.Combine("Tampon", "bos.html"))
     End Sub
 
     ' Runs the steps once the dialog's Load has ended (its waiting label hidden): Load waits for the sign-in page
