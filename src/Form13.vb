@@ -42,6 +42,7 @@ Public Class Form13
 
         ' Subject names come from column 1 (brans_adi) of the hidden subject grid and are trimmed,
         ' so they compare equal to the trimmed subject read in Button1_Click.
+        ComboBox1.Items.Clear()
         If BranslarDataGridView.Rows.Count > 0 Then
 
             For i = 0 To BranslarDataGridView.Rows.Count - 1
@@ -80,7 +81,7 @@ Public Class Form13
         ' date, 4 mobile number, and 5 the tc_kimlik_no column, which fills the user name box.
         ogrno = Trim(OgretmenlerDataGridView.CurrentRow.Cells(0).Value)
         TextBox1.Text = Trim(OgretmenlerDataGridView.CurrentRow.Cells(1).Value)
-        DateTimePicker1.Text = CDate(OgretmenlerDataGridView.CurrentRow.Cells(3).Value)
+        DateTimePicker1.Value = CDate(OgretmenlerDataGridView.CurrentRow.Cells(3).Value)
         TextBox3.Text = Trim(OgretmenlerDataGridView.CurrentRow.Cells(4).Value)
         brans = Trim(OgretmenlerDataGridView.CurrentRow.Cells(2).Value)
         TextBox2.Text = Trim(OgretmenlerDataGridView.CurrentRow.Cells(5).Value)

@@ -167,7 +167,7 @@ Partial Class Form3
         Me.Button15.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Button15.Image = My.Resources.Resources.eokullogo3
         Me.Button15.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button15.Location = New System.Drawing.Point(968, 264)
+        Me.Button15.Location = New System.Drawing.Point(79, 431)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(224, 42)
         Me.Button15.TabIndex = 2

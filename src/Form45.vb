@@ -374,9 +374,9 @@ Public Class Form45
         ExcelBekle.Visible = False
 
         MsgBox("          Eski Veritabaninizdaki Veriler, Basariyla Alindi.!", , "Islem Basarili")
-        ' Dispose closes the form and frees its components, so each migration needs a new instance
-        ' of the form.
-        Dispose()
+        ' Close ends the dialog (Mono's ShowDialog never returns for a form disposed inside it, which
+        ' left the main window disabled).
+        Close()
 
     End Sub
 
