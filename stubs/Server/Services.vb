@@ -22,7 +22,11 @@ Module Services
         New Route("e-okul.meb.gov.tr", "/IlkOgretim/OGR/IOG01001.aspx", AddressOf EOkul.OgrenciAraIlk),
         New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01001.aspx", AddressOf EOkul.OgrenciAraOrta),
         New Route("e-okul.meb.gov.tr", "/IlkOgretim/OGR/IOG01002.aspx", AddressOf EOkul.Veli),
-        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01002.aspx", AddressOf EOkul.Veli)
+        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01002.aspx", AddressOf EOkul.Veli),
+        New Route("yoklama.example", "/sorgu_ogretmen_senk.php", AddressOf YoklamaDers.OgretmenSenk),
+        New Route("yoklama.example", "/sorgu_sinif_atama.php", AddressOf YoklamaDers.SinifAtama),
+        New Route("yoklama.example", "/sorgu_ders_saatleri.php", AddressOf YoklamaDers.DersSaatleri),
+        New Route("yoklama.example", "/sorgu_dp.php", AddressOf YoklamaDers.DersProgrami)
     }
 
     Public Class Route
