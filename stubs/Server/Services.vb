@@ -9,7 +9,8 @@ Module Services
     Private ReadOnly Routes As New List(Of Route) From {
         New Route("lisans.example", "/lisans_kontrol.php", AddressOf Lisans.Kontrol),
         New Route("yoklama.example", "/sorgu_otomatik.php", AddressOf Yoklama.Otomatik),
-        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak)
+        New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak),
+        New Route("yoklama.example", "/sorgu_yoklama.php", AddressOf YoklamaKayit.Sayfa)
     }
 
     Public Class Route

@@ -1,0 +1,171 @@
+' The attendance dashboard (Form50) and manual attendance (Form57) on the web6 page (sorgu_yoklama.php): from the main
+' window both stop at the subscription check (BITTI); behind it, attendance taken in Form57 is what Form50 lists and
+' charts, and the list's delete, excuse-status cycle, parent SMS and e-Okul transfer act on it.
+Imports BeldaZa.smsdataDataSetTableAdapters
+
+Public Class YoklamaPanoTests
+    Inherits ProgramTesti
+
+    Private Const Bitti As String = "Online Yoklama Kullanimi Lisans Sureniz Dolmustur. Detayli Bilgi ve Lisans Suresi Uzatma Islemleri Icin Lutfen Musteri Hizmetlerimizi Arayiniz."
+    Private Shared ReadOnly Yesil As Integer = Drawing.Color.FromArgb(40, 167, 69).ToArgb()
+    Private Shared ReadOnly Pembe As Integer = Drawing.Color.FromArgb(255, 165, 164).ToArgb()
+
+    Private Shared Sub HesapKaydet(ByVal sifre As String)
+        Dim y As New yoklama_bilgiTableAdapter
+        y.TumunuSil()
+        y.Insert("1001", "Ornek Ortaokulu", "ornekokul", sifre)
+    End Sub
+
+    ' The form after its Load, with handles made, but without its Shown (which asks for the subscription).
+    Private Shared Sub Yuklu(ByVal f As Form, ByVal tarayici As WebBrowser, ByVal tarih As DateTimePicker)
+        Dim h As IntPtr = f.Handle
+        h = tarayici.Handle
+        h = tarih.Handle
+        Calistir(f, f.GetType().Name & "_Load", f, EventArgs.Empty)
+    End Sub
+
+    ' The web6 page loaded and signed in as the forms do before their subscription question.
+    Private Shared Sub SayfaAc(ByVal tarayici As WebBrowser, ByVal bekle As Action)
+        tarayici.Navigate(BeldaZa.My.MyProject.Forms.Form1.web6)
+        bekle()
+        tarayici.Document.GetElementById("kurum_id").InnerText = "1001"
+        tarayici.Document.GetElementById("kullanici_adi").InnerText = "ornekokul"
+        tarayici.Document.GetElementById("sifresi").InnerText = "yoklama1001"
+    End Sub
+
+    ' Form50 behind its check: what Form50_Shown and eoy_getir do around the subscription answer, with the service's
+    ' years (the last selected), then the chart and the day's records for the date.
+    Private Function PanoAc(ByVal tarih As Date) As BeldaZa.Form50
+        HesapKaydet("yoklama1001")
+        Dim f = BeldaZa.My.MyProject.Forms.Form50
+        Yuklu(f, f.WebBrowser1, f.DateTimePicker1)
+        f.kurumid = "1001" : f.kullaniciadi = "ornekokul" : f.sifre = "yoklama1001"
+        SayfaAc(f.WebBrowser1, Sub() f.BEKLE())
+        f.ComboBox1.Items.AddRange(New Object() {"2025-2026", "2026-2027"})
+        f.ComboBox1.SelectedIndex = 1
+        f.DateTimePicker1.Value = tarih
+        f.puantaj_hazirla()
+        Return f
+    End Function
+
+    ' Form57 behind its check, opened over the dashboard: the page signed in, the classes and lessons the chart shows.
+    Private Function ElleYoklama(ByVal pano As BeldaZa.Form50, ByVal sinif As String, ByVal ders As Integer) As BeldaZa.Form57
+        Dim f = BeldaZa.My.MyProject.Forms.Form57
+        Yuklu(f, f.WebBrowser1, f.DateTimePicker1)
+        SayfaAc(f.WebBrowser1, Sub() f.BEKLE())
+        For Each satir As DataGridViewRow In pano.DataGridView2.Rows
+            f.ComboBox3.Items.Add(satir.Cells(0).Value)
+        Next
+        For i = 1 To pano.DataGridView2.Columns.Count - 2
+            f.ComboBox2.Items.Add(i)
+        Next
+        f.ComboBox3.Text = sinif
+        f.ComboBox2.SelectedItem = ders
+        Tikla(f.Button7)
+        Return f
+    End Function
+
+    ' Double-clicks a student's status cell n times (GELDİ -> OZURSUZ -> OZURLU -> GEC -> NOBETCI).
+    Private Shared Sub Degistir(ByVal f As BeldaZa.Form57, ByVal satir As Integer, ByVal kez As Integer)
+        For i = 1 To kez
+            Calistir(f, "DataGridView1_CellDoubleClick", f.DataGridView1, New DataGridViewCellEventArgs(3, satir))
+        Next
+    End Sub
+
+    Private Shared Function Sutun(ByVal grid As DataGridView, ByVal no As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(no).Value)).ToArray()
+    End Function
+
+    ' From the main window: the dashboard asks for the subscription (BITTI) and closes; a wrong password gets YOK.
+    <Fact>
+    Public Sub AnaPenceredenAbonelikDenetimindeDurur()
+        SaveSetting("MyCol", "Datas", "Sis2", "H")
+        Dim ana = BeldaZa.My.MyProject.Forms.Form1
+        ana.Show()
+        For Each hesap In {New String() {"yoklama1001", Bitti}, New String() {"yanlis", "Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz."}}
+            HesapKaydet(hesap(0))
+            Using d As New Diyalog
+                d.Acilinca(Of BeldaZa.Form50)(Sub(f) f.Tag = Nothing)
+                Tikla(ana.Label8)
+                Assert.Equal({hesap(1)}, d.Mesajlar)
+                Assert.Equal({GetType(BeldaZa.Form50)}, d.Acilanlar)
+            End Using
+        Next
+    End Sub
+
+    ' Attendance taken in Form57 is listed and charted by Form50: the lesson turns green, the past day's other
+    ' lessons pink; taking it again replaces it, and an all-present lesson is listed as "-- SINIF TAM --".
+    <Fact>
+    Public Sub ElleAlinanYoklamaPanodaGorunur()
+        Dim pano = PanoAc(New Date(2026, 11, 2))
+        Assert.Equal({"5-A", "9-A"}, Sutun(pano.DataGridView2, 0))
+        Assert.Equal(8, pano.DataGridView2.Columns.Count)
+        Assert.Equal(0, pano.DataGridView1.Rows.Count)
+        Assert.Equal("6", pano.Label12.Text)
+
+        Dim f = ElleYoklama(pano, "5-A", 2)
+        Assert.Equal({"Ayse Yilmaz", "Mehmet Demir", "Elif Kaya"}, Sutun(f.DataGridView1, 2))
+        Assert.Equal({"GELDİ", "GELDİ", "GELDİ"}, Sutun(f.DataGridView1, 3))
+        Degistir(f, 0, 1)
+        Degistir(f, 2, 3)
+        Assert.Equal({"OZURSUZ", "GELDİ", "GEC"}, Sutun(f.DataGridView1, 3))
+        Using d As New Diyalog
+            Tikla(f.Button1)
+            Assert.StartsWith("Yoklama Bilgileriniz Sisteme Basariyla Islendi.", d.SonMesaj)
+        End Using
+        f.Dispose()
+
+        Tikla(pano.Button7)
+        Assert.Equal({"5-A", "5-A"}, Sutun(pano.DataGridView1, 3))
+        Assert.Equal({"2", "2"}, Sutun(pano.DataGridView1, 4))
+        Assert.Equal({"101", "103"}, Sutun(pano.DataGridView1, 5))
+        Assert.Equal({"OZURSUZ", "GEC"}, Sutun(pano.DataGridView1, 10))
+        Assert.Equal({"YONETICI", "YONETICI"}, Sutun(pano.DataGridView1, 8))
+        Dim renkler = Function(satir As Integer) Enumerable.Range(1, 6).Select(Function(c) pano.DataGridView2.Rows(satir).Cells(c).Style.BackColor.ToArgb()).ToArray()
+        Assert.Equal({Pembe, Yesil, Pembe, Pembe, Pembe, Pembe}, renkler(0))
+        Assert.Equal(Enumerable.Repeat(Pembe, 6), renkler(1))
+
+        ' The same lesson again: the list the form brings back is what was saved; now only Elif is late.
+        f = ElleYoklama(pano, "5-A", 2)
+        Assert.Equal({"OZURSUZ", "GELDİ", "GEC"}, Sutun(f.DataGridView1, 3))
+        Degistir(f, 0, 4)
+        Using d As New Diyalog
+            Tikla(f.Button1)
+        End Using
+        f.Dispose()
+        f = ElleYoklama(pano, "9-A", 1)
+        Using d As New Diyalog
+            Tikla(f.Button1)
+        End Using
+        Tikla(pano.Button7)
+        Assert.Equal({"103", "-"}, Sutun(pano.DataGridView1, 5))
+        Assert.Equal({"GEC", "-"}, Sutun(pano.DataGridView1, 10))
+        Assert.Equal({"Elif Kaya", "-- SINIF TAM --"}, Sutun(pano.DataGridView1, 6))
+        Assert.Equal(Yesil, pano.DataGridView2.Rows(1).Cells(1).Style.BackColor.ToArgb())
+    End Sub
+
+    ' With "fall back" ticked, a lesson not yet taken starts from the day's latest earlier lesson of the class.
+    <Fact>
+    Public Sub GeriyeDonukYoklamaBulunur()
+        Dim pano = PanoAc(New Date(2026, 11, 3))
+        Dim f = ElleYoklama(pano, "5-A", 2)
+        Degistir(f, 1, 2)
+        Using d As New Diyalog
+            Tikla(f.Button1)
+        End Using
+        f.CheckBox1.Checked = True
+        Using d As New Diyalog
+            f.ComboBox2.SelectedItem = 4
+            Tikla(f.Button7)
+            Assert.StartsWith("Bu Sinif Icin 2. Ders Alinmis Bir Yoklama Bulundu", d.SonMesaj)
+        End Using
+        Assert.Equal({"GELDİ", "OZURLU", "GELDİ"}, Sutun(f.DataGridView1, 3))
+        Using d As New Diyalog
+            f.ComboBox2.SelectedItem = 1
+            f.ComboBox3.Text = "9-A"
+            f.ComboBox2.SelectedItem = 3
+            Tikla(f.Button7)
+            Assert.Equal("Bu Sinif Icin Gun Icinde Alinmis Geriye Donuk Herhangi Bir Yoklama Bulunamadi", d.SonMesaj)
+        End Using
+    End Sub
+End Class
