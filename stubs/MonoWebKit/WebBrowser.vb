@@ -204,8 +204,14 @@ Namespace Mono.WebKit
             End Get
         End Property
 
+        ''' <summary>
+        ''' Only Mono's own controls call this (WebBrowser.Refresh from OnEnabledChanged, to repaint, whenever a modal
+        ''' dialog disables the form); the program never reloads, and a fetch would lose what it wrote into the page.
+        ''' So the page stays and only its load events come again (SWF waits for them), cancelling no load in flight.
+        ''' </summary>
         Public Sub Reload(opt As Object)
-            If Current IsNot Nothing Then Start(DocumentRequest.Get(New Url(Current.Url)), False)
+            Dim d = Current, id = Seq
+            If d IsNot Nothing Then Post(Sub() Show(d, id, False))
         End Sub
 
         Public Sub [Stop]()
