@@ -16,12 +16,18 @@ Public Class YoklamaPanoTests
         y.Insert("1001", "Ornek Ortaokulu", "ornekokul", sifre)
     End Sub
 
-    ' The form after its Load, with handles made, but without its Shown (which asks for the subscription).
-    Private Shared Sub Yuklu(ByVal f As Form, ByVal tarayici As WebBrowser, ByVal tarih As DateTimePicker)
-        Dim h As IntPtr = f.Handle
-        h = tarayici.Handle
-        h = tarih.Handle
+    ' The form after its Load, with the windows of all its controls made as showing makes them, but without its Shown
+    ' (which asks for the subscription).
+    Private Shared Sub Yuklu(ByVal f As Form)
+        Pencereler(f)
         Calistir(f, f.GetType().Name & "_Load", f, EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Pencereler(ByVal c As Control)
+        Dim h As IntPtr = c.Handle
+        For Each x As Control In c.Controls
+            Pencereler(x)
+        Next
     End Sub
 
     ' The web6 page loaded and signed in as the forms do before their subscription question.
@@ -38,7 +44,7 @@ Public Class YoklamaPanoTests
     Private Function PanoAc(ByVal tarih As Date) As BeldaZa.Form50
         HesapKaydet("yoklama1001")
         Dim f = BeldaZa.My.MyProject.Forms.Form50
-        Yuklu(f, f.WebBrowser1, f.DateTimePicker1)
+        Yuklu(f)
         f.kurumid = "1001" : f.kullaniciadi = "ornekokul" : f.sifre = "yoklama1001"
         SayfaAc(f.WebBrowser1, Sub() f.BEKLE())
         f.ComboBox1.Items.AddRange(New Object() {"2025-2026", "2026-2027"})
@@ -51,7 +57,7 @@ Public Class YoklamaPanoTests
     ' Form57 behind its check, opened over the dashboard: the page signed in, the classes and lessons the chart shows.
     Private Function ElleYoklama(ByVal pano As BeldaZa.Form50, ByVal sinif As String, ByVal ders As Integer) As BeldaZa.Form57
         Dim f = BeldaZa.My.MyProject.Forms.Form57
-        Yuklu(f, f.WebBrowser1, f.DateTimePicker1)
+        Yuklu(f)
         SayfaAc(f.WebBrowser1, Sub() f.BEKLE())
         For Each satir As DataGridViewRow In pano.DataGridView2.Rows
             f.ComboBox3.Items.Add(satir.Cells(0).Value)
@@ -85,12 +91,25 @@ Public Class YoklamaPanoTests
         For Each hesap In {New String() {"yoklama1001", Bitti}, New String() {"yanlis", "Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz."}}
             HesapKaydet(hesap(0))
             Using d As New Diyalog
-                d.Acilinca(Of BeldaZa.Form50)(Sub(f) f.Tag = Nothing)
+                d.Acilinca(Of BeldaZa.Form50)(Sub(f) f.Text = f.Text)
                 Tikla(ana.Label8)
                 Assert.Equal({hesap(1)}, d.Mesajlar)
                 Assert.Equal({GetType(BeldaZa.Form50)}, d.Acilanlar)
             End Using
         Next
+    End Sub
+
+    ' Behind the dashboard's check, manual attendance asks the service for the subscription itself: BITTI, it closes.
+    <Fact>
+    Public Sub ElleYoklamaAbonelikDenetimindeDurur()
+        Dim pano = PanoAc(New Date(2026, 11, 5))
+        Using d As New Diyalog
+            d.Acilinca(Of BeldaZa.Form57)(Sub(f) f.Text = f.Text)
+            Tikla(pano.Button8)
+            Assert.Equal({Bitti}, d.Mesajlar)
+            Assert.Equal({GetType(BeldaZa.Form57)}, d.Acilanlar)
+        End Using
+        Assert.True(BeldaZa.My.MyProject.Forms.Form57.Visible = False)
     End Sub
 
     ' Attendance taken in Form57 is listed and charted by Form50: the lesson turns green, the past day's other
@@ -142,6 +161,74 @@ Public Class YoklamaPanoTests
         Assert.Equal({"GEC", "-"}, Sutun(pano.DataGridView1, 10))
         Assert.Equal({"Elif Kaya", "-- SINIF TAM --"}, Sutun(pano.DataGridView1, 6))
         Assert.Equal(Yesil, pano.DataGridView2.Rows(1).Cells(1).Style.BackColor.ToArgb())
+    End Sub
+
+    ' The list's actions on the day's records: the excuse status moves one step for the ticked rows (OZURSUZ -> GEC,
+    ' GEC -> NOBETCI); the parent SMS list takes the ticked absences (late ones too when asked) with the parents'
+    ' phones from the local students; deleting removes the ticked records; the e-Okul transfer stops at the licence.
+    <Fact>
+    Public Sub PanoKayitlariIsler()
+        Dim ogr As New OgrencilerTableAdapter
+        ogr.Insert("101", "Ayse Yilmaz", "5-A", Today, "", "Ali Yilmaz", "Babasi", Today, "5321000101")
+        ogr.Insert("102", "Mehmet Demir", "5-A", Today, "", "Can Demir", "Babasi", Today, "")
+        Dim pano = PanoAc(New Date(2026, 11, 4))
+        Dim f = ElleYoklama(pano, "5-A", 3)
+        Degistir(f, 0, 1)
+        Degistir(f, 1, 2)
+        Degistir(f, 2, 3)
+        Using d As New Diyalog
+            Tikla(f.Button1)
+        End Using
+        f.Dispose()
+        Tikla(pano.Button7)
+        Assert.Equal({"OZURSUZ", "OZURLU", "GEC"}, Sutun(pano.DataGridView1, 10))
+        Dim sec = Sub(satir As Integer)
+                      pano.DataGridView1.CurrentCell = pano.DataGridView1.Rows(satir).Cells(3)
+                      Calistir(pano, "DataGridView1_CellClick", pano.DataGridView1, New DataGridViewCellEventArgs(3, satir))
+                  End Sub
+        sec(0)
+        sec(2)
+        Using d As New Diyalog
+            Tikla(pano.Button3)
+            Assert.Equal("Secilen Yoklamalar Online Sistemde Basariyla Guncellendi.", d.SonMesaj)
+        End Using
+        Assert.Equal({"GEC", "OZURLU", "NOBETCI"}, Sutun(pano.DataGridView1, 10))
+
+        Tikla(pano.Button5)
+        pano.CheckBox1.Checked = True
+        Dim hazir As String()() = Nothing, olmayan As String()() = Nothing
+        Using d As New Diyalog
+            d.Acilinca(Of BeldaZa.Form51)(Sub(s)
+                                              hazir = s.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(r) {CStr(r.Cells(0).Value), CStr(r.Cells(1).Value), CStr(r.Cells(2).Value)}).ToArray()
+                                              olmayan = s.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) {CStr(r.Cells(0).Value), CStr(r.Cells(2).Value)}).ToArray()
+                                              s.Close()
+                                          End Sub)
+            Tikla(pano.Button1)
+        End Using
+        Dim tarih = Trim(New Date(2026, 11, 4).ToShortDateString)
+        Assert.Equal(1, hazir.Length)
+        Assert.Equal({"Ayse Yilmaz", "5321000101"}, hazir(0).Take(2))
+        Assert.Matches("^Degerli Velimiz, Ogrencimiz Ayse Yilmaz " & Text.RegularExpressions.Regex.Escape(tarih) & " Tarihinde 3\.Ders\(.*\) Gec Kalmistir\.$", hazir(0)(2))
+        Assert.Equal({New String() {"Mehmet Demir", "Ogrenci Velisine Ait Cep Telefonu Numarasi Sisteme Kayitli Degildir."}}, olmayan)
+
+        Tikla(pano.Button4)
+        sec(2)
+        Using d As New Diyalog
+            Tikla(pano.Button2)
+            Assert.Equal("Secilen Yoklamalar Online Sistemden Basariyla Silindi.", d.SonMesaj)
+        End Using
+        Tikla(pano.Button7)
+        Assert.Equal({"101", "102"}, Sutun(pano.DataGridView1, 5))
+
+        Dim k As New kullanici_bilgileriTableAdapter
+        k.TumunuSil()
+        k.Insert("smsokul", "sms1234", "5001", "", "mudur", "eokul1")
+        pano.Kullanici_bilgileriTableAdapter.Fill(pano.SmsdataDataSet.kullanici_bilgileri)
+        Using d As New Diyalog
+            Tikla(pano.Button6)
+            Assert.Equal("E Okula Yoklama Gonderme Lisansiniz Yoktur. Detayli Bilgi ve Lisans Islemleri Icin Lutfen Musteri Hizmetlerimizi Arayiniz.", d.SonMesaj)
+            Assert.Empty(d.Acilanlar)
+        End Using
     End Sub
 
     ' With "fall back" ticked, a lesson not yet taken starts from the day's latest earlier lesson of the class.
