@@ -204,14 +204,10 @@ Namespace Mono.WebKit
             End Get
         End Property
 
-        ''' <summary>
-        ''' Only Mono's own controls call this (WebBrowser.Refresh from OnEnabledChanged, to repaint, whenever a modal
-        ''' dialog disables the form); the program never reloads, and a fetch would lose what it wrote into the page.
-        ''' So the page stays and only its load events come again (SWF waits for them), cancelling no load in flight.
-        ''' </summary>
+        ''' <summary>Mono's Control.OnEnabledChanged calls WebBrowser.Refresh, so every modal message box reloads: the
+        ''' page is shown again as it stands (filled fields kept), not fetched again.</summary>
         Public Sub Reload(opt As Object)
-            Dim d = Current, id = Seq
-            If d IsNot Nothing Then Post(Sub() Show(d, id, False))
+            If Current IsNot Nothing Then Move(0)
         End Sub
 
         Public Sub [Stop]()
