@@ -10,78 +10,6 @@ Public Class YoklamaPanoTests
     Private Shared ReadOnly Yesil As Integer = Drawing.Color.FromArgb(40, 167, 69).ToArgb()
     Private Shared ReadOnly Pembe As Integer = Drawing.Color.FromArgb(255, 165, 164).ToArgb()
 
-    Private Shared Sub HesapKaydet(ByVal sifre As String)
-        Dim y As New yoklama_bilgiTableAdapter
-        y.TumunuSil()
-        y.Insert("1001", "Ornek Ortaokulu", "ornekokul", sifre)
-    End Sub
-
-    ' The form after its Load, with the windows of all its controls made as showing makes them, but without its Shown
-    ' (which asks for the subscription).
-    Private Shared Sub Yuklu(ByVal f As Form)
-        Pencereler(f)
-        Calistir(f, f.GetType().Name & "_Load", f, EventArgs.Empty)
-    End Sub
-
-    Private Shared Sub Pencereler(ByVal c As Control)
-        Dim h As IntPtr = c.Handle
-        For Each x As Control In c.Controls
-            Pencereler(x)
-        Next
-    End Sub
-
-    ' The web6 page loaded and signed in as the forms do before their subscription question.
-    Private Shared Sub SayfaAc(ByVal tarayici As WebBrowser, ByVal bekle As Action)
-        tarayici.Navigate(BeldaZa.My.MyProject.Forms.Form1.web6)
-        bekle()
-        tarayici.Document.GetElementById("kurum_id").InnerText = "1001"
-        tarayici.Document.GetElementById("kullanici_adi").InnerText = "ornekokul"
-        tarayici.Document.GetElementById("sifresi").InnerText = "yoklama1001"
-    End Sub
-
-    ' Form50 behind its check: what Form50_Shown and eoy_getir do around the subscription answer, with the service's
-    ' years (the last selected), then the chart and the day's records for the date.
-    Private Function PanoAc(ByVal tarih As Date) As BeldaZa.Form50
-        HesapKaydet("yoklama1001")
-        Dim f = BeldaZa.My.MyProject.Forms.Form50
-        Yuklu(f)
-        f.kurumid = "1001" : f.kullaniciadi = "ornekokul" : f.sifre = "yoklama1001"
-        SayfaAc(f.WebBrowser1, Sub() f.BEKLE())
-        f.ComboBox1.Items.AddRange(New Object() {"2025-2026", "2026-2027"})
-        f.ComboBox1.SelectedIndex = 1
-        f.DateTimePicker1.Value = tarih
-        f.puantaj_hazirla()
-        Return f
-    End Function
-
-    ' Form57 behind its check, opened over the dashboard: the page signed in, the classes and lessons the chart shows.
-    Private Function ElleYoklama(ByVal pano As BeldaZa.Form50, ByVal sinif As String, ByVal ders As Integer) As BeldaZa.Form57
-        Dim f = BeldaZa.My.MyProject.Forms.Form57
-        Yuklu(f)
-        SayfaAc(f.WebBrowser1, Sub() f.BEKLE())
-        For Each satir As DataGridViewRow In pano.DataGridView2.Rows
-            f.ComboBox3.Items.Add(satir.Cells(0).Value)
-        Next
-        For i = 1 To pano.DataGridView2.Columns.Count - 2
-            f.ComboBox2.Items.Add(i)
-        Next
-        f.ComboBox3.Text = sinif
-        f.ComboBox2.SelectedItem = ders
-        Tikla(f.Button7)
-        Return f
-    End Function
-
-    ' Double-clicks a student's status cell n times (GELDİ -> OZURSUZ -> OZURLU -> GEC -> NOBETCI).
-    Private Shared Sub Degistir(ByVal f As BeldaZa.Form57, ByVal satir As Integer, ByVal kez As Integer)
-        For i = 1 To kez
-            Calistir(f, "DataGridView1_CellDoubleClick", f.DataGridView1, New DataGridViewCellEventArgs(3, satir))
-        Next
-    End Sub
-
-    Private Shared Function Sutun(ByVal grid As DataGridView, ByVal no As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(no).Value)).ToArray()
-    End Function
-
     ' From the main window: the dashboard asks for the subscription (BITTI) and closes; a wrong password gets YOK.
     <Fact>
     Public Sub AnaPenceredenAbonelikDenetimindeDurur()
@@ -164,13 +92,14 @@ Public Class YoklamaPanoTests
     End Sub
 
     ' The list's actions on the day's records: the excuse status moves one step for the ticked rows (OZURSUZ -> GEC,
-    ' GEC -> NOBETCI); the parent SMS list takes the ticked absences (late ones too when asked) with the parents'
-    ' phones from the local students; deleting removes the ticked records; the e-Okul transfer stops at the licence.
+    ' GEC -> NOBETCI); the parent SMS (Form51) goes for the ticked absences (late ones too when asked) to the parents'
+    ' phones of the local students; deleting removes the ticked records; the e-Okul transfer stops at the licence.
     <Fact>
     Public Sub PanoKayitlariIsler()
         Dim ogr As New OgrencilerTableAdapter
         ogr.Insert("101", "Ayse Yilmaz", "5-A", Today, "", "Ali Yilmaz", "Babasi", Today, "5321000101")
         ogr.Insert("102", "Mehmet Demir", "5-A", Today, "", "Can Demir", "Babasi", Today, "")
+        SmsHesabi()
         Dim pano = PanoAc(New Date(2026, 11, 4))
         Dim f = ElleYoklama(pano, "5-A", 3)
         Degistir(f, 0, 1)
@@ -201,15 +130,19 @@ Public Class YoklamaPanoTests
             d.Acilinca(Of BeldaZa.Form51)(Sub(s)
                                               hazir = s.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(r) {CStr(r.Cells(0).Value), CStr(r.Cells(1).Value), CStr(r.Cells(2).Value)}).ToArray()
                                               olmayan = s.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) {CStr(r.Cells(0).Value), CStr(r.Cells(2).Value)}).ToArray()
+                                              Tikla(s.Button5)
                                               s.Close()
                                           End Sub)
             Tikla(pano.Button1)
+            Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", d.SonMesaj)
         End Using
         Dim tarih = Trim(New Date(2026, 11, 4).ToShortDateString)
         Assert.Equal(1, hazir.Length)
         Assert.Equal({"Ayse Yilmaz", "5321000101"}, hazir(0).Take(2))
         Assert.Matches("^Degerli Velimiz, Ogrencimiz Ayse Yilmaz " & Text.RegularExpressions.Regex.Escape(tarih) & " Tarihinde 3\.Ders\(.*\) Gec Kalmistir\.$", hazir(0)(2))
         Assert.Equal({New String() {"Mehmet Demir", "Ogrenci Velisine Ait Cep Telefonu Numarasi Sisteme Kayitli Degildir."}}, olmayan)
+        Assert.Equal({"5321000101|ORNEKOKUL|" & hazir(0)(2)}, Gelenler(SonMesajId()))
+        Assert.Equal("Velinin Cebine|" & SonMesajId() & "|1", SonGecmis())
 
         Tikla(pano.Button4)
         sec(2)
@@ -222,7 +155,7 @@ Public Class YoklamaPanoTests
 
         Dim k As New kullanici_bilgileriTableAdapter
         k.TumunuSil()
-        k.Insert("smsokul", "sms1234", "5001", "", "mudur", "eokul1")
+        k.Insert("okulsms", "sms2468", "50001", "", "mudur", "eokul1")
         pano.Kullanici_bilgileriTableAdapter.Fill(pano.SmsdataDataSet.kullanici_bilgileri)
         Using d As New Diyalog
             Tikla(pano.Button6)
