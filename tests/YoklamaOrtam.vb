@@ -72,7 +72,7 @@ Public Module YoklamaOrtam
         Next
     End Sub
 
-    Public Function Sutun(ByVal grid As DataGridView, ByVal no As Integer) As String()
+    Public Function Hucreler(ByVal grid As DataGridView, ByVal no As Integer) As String()
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(no).Value)).ToArray()
     End Function
 

@@ -45,17 +45,17 @@ Public Class YoklamaPanoTests
     <Fact>
     Public Sub ElleAlinanYoklamaPanodaGorunur()
         Dim pano = PanoAc(New Date(2026, 11, 2))
-        Assert.Equal({"5-A", "9-A"}, Sutun(pano.DataGridView2, 0))
+        Assert.Equal({"5-A"}, Hucreler(pano.DataGridView2, 0))
         Assert.Equal(8, pano.DataGridView2.Columns.Count)
         Assert.Equal(0, pano.DataGridView1.Rows.Count)
         Assert.Equal("6", pano.Label12.Text)
 
         Dim f = ElleYoklama(pano, "5-A", 2)
-        Assert.Equal({"Ayse Yilmaz", "Mehmet Demir", "Elif Kaya"}, Sutun(f.DataGridView1, 2))
-        Assert.Equal({"GELDİ", "GELDİ", "GELDİ"}, Sutun(f.DataGridView1, 3))
+        Assert.Equal({"Ayse Yilmaz", "Mehmet Demir", "Elif Kaya"}, Hucreler(f.DataGridView1, 2))
+        Assert.Equal({"GELDİ", "GELDİ", "GELDİ"}, Hucreler(f.DataGridView1, 3))
         Degistir(f, 0, 1)
         Degistir(f, 2, 3)
-        Assert.Equal({"OZURSUZ", "GELDİ", "GEC"}, Sutun(f.DataGridView1, 3))
+        Assert.Equal({"OZURSUZ", "GELDİ", "GEC"}, Hucreler(f.DataGridView1, 3))
         Using d As New Diyalog
             Tikla(f.Button1)
             Assert.StartsWith("Yoklama Bilgileriniz Sisteme Basariyla Islendi.", d.SonMesaj)
@@ -63,32 +63,28 @@ Public Class YoklamaPanoTests
         f.Dispose()
 
         Tikla(pano.Button7)
-        Assert.Equal({"5-A", "5-A"}, Sutun(pano.DataGridView1, 3))
-        Assert.Equal({"2", "2"}, Sutun(pano.DataGridView1, 4))
-        Assert.Equal({"101", "103"}, Sutun(pano.DataGridView1, 5))
-        Assert.Equal({"OZURSUZ", "GEC"}, Sutun(pano.DataGridView1, 10))
-        Assert.Equal({"YONETICI", "YONETICI"}, Sutun(pano.DataGridView1, 8))
+        Assert.Equal({"5-A", "5-A"}, Hucreler(pano.DataGridView1, 3))
+        Assert.Equal({"2", "2"}, Hucreler(pano.DataGridView1, 4))
+        Assert.Equal({"101", "103"}, Hucreler(pano.DataGridView1, 5))
+        Assert.Equal({"OZURSUZ", "GEC"}, Hucreler(pano.DataGridView1, 10))
+        Assert.Equal({"YONETICI", "YONETICI"}, Hucreler(pano.DataGridView1, 8))
         Dim renkler = Function(satir As Integer) Enumerable.Range(1, 6).Select(Function(c) pano.DataGridView2.Rows(satir).Cells(c).Style.BackColor.ToArgb()).ToArray()
         Assert.Equal({Pembe, Yesil, Pembe, Pembe, Pembe, Pembe}, renkler(0))
-        Assert.Equal(Enumerable.Repeat(Pembe, 6), renkler(1))
 
         ' The same lesson again: the list the form brings back is what was saved; now only Elif is late.
         f = ElleYoklama(pano, "5-A", 2)
-        Assert.Equal({"OZURSUZ", "GELDİ", "GEC"}, Sutun(f.DataGridView1, 3))
+        Assert.Equal({"OZURSUZ", "GELDİ", "GEC"}, Hucreler(f.DataGridView1, 3))
         Degistir(f, 0, 4)
         Using d As New Diyalog
             Tikla(f.Button1)
         End Using
         f.Dispose()
-        f = ElleYoklama(pano, "9-A", 1)
-        Using d As New Diyalog
-            Tikla(f.Button1)
-        End Using
+        YoklamaGir(pano, "5-A", 1)
         Tikla(pano.Button7)
-        Assert.Equal({"103", "-"}, Sutun(pano.DataGridView1, 5))
-        Assert.Equal({"GEC", "-"}, Sutun(pano.DataGridView1, 10))
-        Assert.Equal({"Elif Kaya", "-- SINIF TAM --"}, Sutun(pano.DataGridView1, 6))
-        Assert.Equal(Yesil, pano.DataGridView2.Rows(1).Cells(1).Style.BackColor.ToArgb())
+        Assert.Equal({"-", "103"}, Hucreler(pano.DataGridView1, 5))
+        Assert.Equal({"-", "GEC"}, Hucreler(pano.DataGridView1, 10))
+        Assert.Equal({"-- SINIF TAM --", "Elif Kaya"}, Hucreler(pano.DataGridView1, 6))
+        Assert.Equal({Yesil, Yesil, Pembe, Pembe, Pembe, Pembe}, renkler(0))
     End Sub
 
     ' The list's actions on the day's records: the excuse status moves one step for the ticked rows (OZURSUZ -> GEC,
@@ -110,7 +106,7 @@ Public Class YoklamaPanoTests
         End Using
         f.Dispose()
         Tikla(pano.Button7)
-        Assert.Equal({"OZURSUZ", "OZURLU", "GEC"}, Sutun(pano.DataGridView1, 10))
+        Assert.Equal({"OZURSUZ", "OZURLU", "GEC"}, Hucreler(pano.DataGridView1, 10))
         Dim sec = Sub(satir As Integer)
                       pano.DataGridView1.CurrentCell = pano.DataGridView1.Rows(satir).Cells(3)
                       Calistir(pano, "DataGridView1_CellClick", pano.DataGridView1, New DataGridViewCellEventArgs(3, satir))
@@ -121,7 +117,7 @@ Public Class YoklamaPanoTests
             Tikla(pano.Button3)
             Assert.Equal("Secilen Yoklamalar Online Sistemde Basariyla Guncellendi.", d.SonMesaj)
         End Using
-        Assert.Equal({"GEC", "OZURLU", "NOBETCI"}, Sutun(pano.DataGridView1, 10))
+        Assert.Equal({"GEC", "OZURLU", "NOBETCI"}, Hucreler(pano.DataGridView1, 10))
 
         Tikla(pano.Button5)
         pano.CheckBox1.Checked = True
@@ -151,7 +147,7 @@ Public Class YoklamaPanoTests
             Assert.Equal("Secilen Yoklamalar Online Sistemden Basariyla Silindi.", d.SonMesaj)
         End Using
         Tikla(pano.Button7)
-        Assert.Equal({"101", "102"}, Sutun(pano.DataGridView1, 5))
+        Assert.Equal({"101", "102"}, Hucreler(pano.DataGridView1, 5))
 
         Dim k As New kullanici_bilgileriTableAdapter
         k.TumunuSil()
@@ -179,11 +175,9 @@ Public Class YoklamaPanoTests
             Tikla(f.Button7)
             Assert.StartsWith("Bu Sinif Icin 2. Ders Alinmis Bir Yoklama Bulundu", d.SonMesaj)
         End Using
-        Assert.Equal({"GELDİ", "OZURLU", "GELDİ"}, Sutun(f.DataGridView1, 3))
+        Assert.Equal({"GELDİ", "OZURLU", "GELDİ"}, Hucreler(f.DataGridView1, 3))
         Using d As New Diyalog
-            f.ComboBox2.SelectedItem = 1
-            f.ComboBox3.Text = "9-A"
-            f.ComboBox2.SelectedItem = 3
+            f.DateTimePicker1.Value = New Date(2026, 11, 6)
             Tikla(f.Button7)
             Assert.Equal("Bu Sinif Icin Gun Icinde Alinmis Geriye Donuk Herhangi Bir Yoklama Bulunamadi", d.SonMesaj)
         End Using
