@@ -27,7 +27,10 @@ Module Services
         New Route("yoklama.example", "/sorgu_ogretmen_senk.php", AddressOf YoklamaDers.OgretmenSenk),
         New Route("yoklama.example", "/sorgu_sinif_atama.php", AddressOf YoklamaDers.SinifAtama),
         New Route("yoklama.example", "/sorgu_ders_saatleri.php", AddressOf YoklamaDers.DersSaatleri),
-        New Route("yoklama.example", "/sorgu_dp.php", AddressOf YoklamaDers.DersProgrami)
+        New Route("yoklama.example", "/sorgu_dp.php", AddressOf YoklamaDers.DersProgrami),
+        New Route("yoklama.example", "/sorgu_kurum_adlari.php", AddressOf YoklamaOgrenci.KurumAdlari),
+        New Route("yoklama.example", "/sorgu_ogrenci_senk.php", AddressOf YoklamaOgrenci.OgrenciSenk),
+        New Route("yoklama.example", "/sorgu_sms.php", AddressOf YoklamaOgrenci.SmsSorgu)
     }
 
     Public Class Route
