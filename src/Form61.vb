@@ -177,6 +177,7 @@ Public Class Form61
     Private Sub Form61_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Gonderen_adlariTableAdapter.Fill(SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         Kullanici_bilgileriTableAdapter.Fill(SmsdataDataSet.kullanici_bilgileri)
 
     End Sub

@@ -236,6 +236,7 @@ Partial Public Class Form62
         Me.Yoklama_bilgiTableAdapter.Fill(Me.SmsdataDataSet.yoklama_bilgi)
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         SMSTuru.SelectedIndex = 0
 
         kurumid = Yoklama_bilgiDataGridView.Rows(0).Cells(0).Value

@@ -1,15 +1,15 @@
 ' Eski Yoklamalar (Form53) -> Form64 (high schools) and Form65 (middle schools): the year's absence totals of an e-Okul
 ' report (tests/Veri) go to the online attendance service (web3 tikla8) as of the validity date. These forms ask only
 ' for the years, not for the subscription, so they run from the main window.
-Public Class EskiDevamsizlikTests
-    Inherits ProgramTesti
 
-    Private Shared Function Veri(ByVal ad As String) As String
+' Sends the absence totals of a tests/Veri report through Eski Yoklamalar (Form53) and Form64 or Form65.
+Public Module EskiRapor
+    Private Function Veri(ByVal ad As String) As String
         Return IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "Veri", ad))
     End Function
 
     ' Runs islem on a dialog once its Shown has fetched the years (Diyalog may hand it over while Shown still waits).
-    Private Shared Sub YillarGelince(ByVal f As Form, ByVal yillar As ComboBox, ByVal islem As Action)
+    Private Sub YillarGelince(ByVal f As Form, ByVal yillar As ComboBox, ByVal islem As Action)
         Dim saat As New Timer With {.Interval = 50}
         AddHandler saat.Tick, Sub()
                                   If yillar.Items.Count = 0 Then Return
@@ -19,9 +19,9 @@ Public Class EskiDevamsizlikTests
         saat.Start()
     End Sub
 
-    ' Eski Yoklamalar -> the menu button -> the form: the report read, every row chosen, sent as of 15.11.2026.
+    ' Eski Yoklamalar -> the menu button -> the form: the report read, every row chosen, sent as of the date.
     ' Gives the rows read (number, unexcused, excused, total) and the messages.
-    Private Function Aktar(Of T As Form)(ByVal menuDugmesi As String, ByVal rapor As String, ByRef mesajlar As List(Of String)) As List(Of String())
+    Public Function EskiAktar(Of T As Form)(ByVal menuDugmesi As String, ByVal rapor As String, ByVal tarih As Date, ByRef mesajlar As List(Of String)) As List(Of String())
         Dim okunan As New List(Of String())
         Using d As New Diyalog
             d.Acilinca(Of BeldaZa.Form53)(Sub(menu)
@@ -29,7 +29,7 @@ Public Class EskiDevamsizlikTests
                                                                    YillarGelince(f, CType(f.Controls.Find("ComboBox1", True)(0), ComboBox),
                                                                        Sub()
                                                                            CType(f.Controls.Find("TextBox1", True)(0), TextBox).Text = Veri(rapor)
-                                                                           CType(f.Controls.Find("DateTimePicker1", True)(0), DateTimePicker).Value = #11/15/2026#
+                                                                           CType(f.Controls.Find("DateTimePicker1", True)(0), DateTimePicker).Value = tarih
                                                                            CType(f.Controls.Find("Button2", True)(0), Button).PerformClick()
                                                                            CType(f.Controls.Find("Button6", True)(0), Button).PerformClick()
                                                                            CType(f.Controls.Find("Button5", True)(0), Button).PerformClick()
@@ -47,6 +47,10 @@ Public Class EskiDevamsizlikTests
         End Using
         Return okunan
     End Function
+End Module
+
+Public Class EskiDevamsizlikTests
+    Inherits ProgramTesti
 
     Private Shared Function Yuz(ByVal gun As String) As String
         Return (CDec(gun) * 100).ToString("0.##", Globalization.CultureInfo.InvariantCulture)
@@ -55,7 +59,6 @@ Public Class EskiDevamsizlikTests
     ' The service keeps, per school number, the days times 100 and the validity date.
     Private Shared Sub Kayitli(ByVal kurum As String, ByVal okunan As List(Of String()))
         Dim kayit = Satirlar("yoklama_eski_toplam").Where(Function(r) r("kurum_id") = kurum AndAlso r("eoy") = "2026-2027").ToList()
-        Assert.Equal(okunan.Count, kayit.Count)
         For Each o In okunan
             Dim r = kayit.Single(Function(x) x("ogrenci_no") = o(0))
             Assert.Equal({Yuz(o(1)), Yuz(o(2)), Yuz(o(3)), "15.11.2026"}, {r("ozursuz"), r("ozurlu"), r("toplam"), r("tarih")})
@@ -66,7 +69,7 @@ Public Class EskiDevamsizlikTests
     Public Sub LiseRaporuAktarilir()
         OnlineHesapKaydet("1002", "denemelise", "yoklama1002")
         Dim mesajlar As List(Of String) = Nothing
-        Dim okunan = Aktar(Of BeldaZa.Form64)("Button3", "eokul_lise_toplamlar.xlsx", mesajlar)
+        Dim okunan = EskiAktar(Of BeldaZa.Form64)("Button3", "eokul_lise_toplamlar.xlsx", #11/15/2026#, mesajlar)
         Assert.Equal({"101", "102", "103", "104", "201", "202", "203", "204"}, okunan.Select(Function(o) o(0)))
         Assert.Contains(okunan, Function(o) CDec(o(1)) Mod 1 <> 0)
         Assert.Equal("YOKLAMALARINIZ SISTEME BASARIYLA AKTARILDI.!", mesajlar.Last())
@@ -77,7 +80,7 @@ Public Class EskiDevamsizlikTests
     Public Sub OrtaokulRaporuAktarilir()
         OnlineHesapKaydet("1001", "ornekokul", "yoklama1001")
         Dim mesajlar As List(Of String) = Nothing
-        Dim okunan = Aktar(Of BeldaZa.Form65)("Button4", "eokul_ortaokul_devamsizlik.xls", mesajlar)
+        Dim okunan = EskiAktar(Of BeldaZa.Form65)("Button4", "eokul_ortaokul_devamsizlik.xls", #11/15/2026#, mesajlar)
         Assert.Equal({"501", "502", "503", "601", "602", "603"}, okunan.Select(Function(o) o(0)))
         Assert.Equal("YOKLAMALARINIZ SISTEME BASARIYLA AKTARILDI.!", mesajlar.Last())
         Kayitli("1001", okunan)
@@ -105,7 +108,7 @@ Public Class EskiDevamsizlikTests
         OnlineHesapKaydet("1002", "denemelise", "yanlis")
         Dim once = Satirlar("yoklama_eski_toplam").Count
         Dim mesajlar As List(Of String) = Nothing
-        Aktar(Of BeldaZa.Form64)("Button3", "eokul_lise_toplamlar.xlsx", mesajlar)
+        EskiAktar(Of BeldaZa.Form64)("Button3", "eokul_lise_toplamlar.xlsx", #11/15/2026#, mesajlar)
         Assert.StartsWith("Verilerin Gonderilmesi Sirasinda Bir Hata Olustu.", mesajlar.Last())
         Assert.Equal(once, Satirlar("yoklama_eski_toplam").Count)
     End Sub

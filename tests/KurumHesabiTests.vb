@@ -19,7 +19,7 @@ Public Class KurumHesabiTests
             f.Button3.PerformClick()
             Assert.StartsWith("Kullanici Adiniz ve Sifreniz Kontrol Edilip Onaylandi", d.SonMesaj)
         End Using
-        Assert.Equal({"1001", "1002"}, f.kurumlardgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+        Assert.Equal({"1001", "1002", "1003"}, f.kurumlardgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
         Assert.Equal(1L, Sorgula("SELECT COUNT(*) FROM yoklama_bilgi"))
         Assert.Equal("1002|Deneme Anadolu Lisesi|denemelise|yoklama1002", Sorgula("SELECT kurum_id || '|' || kurum_adi || '|' || kullanici_adi || '|' || sifresi FROM yoklama_bilgi"))
     End Sub

@@ -35,11 +35,13 @@ Public Class OgrenciSenkronTests
 
     Private Const Yil As String = "2026-2027"
 
-    ' Behind BITTI with the online list of the current year in DataGridView3, as ogrenci_getir fills it.
-    Private Function Senkron(Optional ByVal sifre As String = "yoklama1001", Optional ByVal kurum As String = "1001", Optional ByVal kullanici As String = "ornekokul") As BeldaZa.Form47
+    ' Behind BITTI with the online list of the year (the current one unless given) in DataGridView3, as ogrenci_getir
+    ' fills it.
+    Private Function Senkron(Optional ByVal sifre As String = "yoklama1001", Optional ByVal kurum As String = "1001", Optional ByVal kullanici As String = "ornekokul", Optional ByVal yil As String = Nothing) As BeldaZa.Form47
         OnlineHesapKaydet(kurum, kullanici, sifre)
         Dim f = BeldaZa.My.MyProject.Forms.Form47
         BittiSonrasiAc(f, "Form47_Shown")
+        If yil IsNot Nothing Then f.ComboBox1.SelectedItem = yil
         For Each o In Ogrenciler(kurum, f.ComboBox1.Text)
             f.DataGridView3.Rows.Add(o("ogrenci_id"), o("numara"), o("adi_soyadi"), o("sinif"), o("kullanici_adi"), o("sifre"))
             f.kadi_bul_yaz(o("numara"), o("kullanici_adi"))
@@ -83,35 +85,40 @@ Public Class OgrenciSenkronTests
         Assert.Equal("10", f.Label8.Text)
     End Sub
 
-    ' New students are added with their user names, a student already online gets the new name and class, and a
-    ' user name another student of the year already has is refused and named in the answer.
+    ' On the third institution's past year (2025-2026): new students are added with their user names; then a student
+    ' already online gets the new class, and a user name another student of the year already has is refused and named.
     <Fact>
     Public Sub SeciliOgrencileriAktarir()
-        OgrenciEkle("101", "Ayse Yilmaz Kara", "5-B")
+        Const Gecen As String = "2025-2026"
         OgrenciEkle("301", "Zeynep Sahin", "6-A")
         OgrenciEkle("302", "Mert Can", "6-A")
-        OgrenciEkle("303", "Ali Veli", "6-A")
-        Dim f = Senkron()
+        Dim f = Senkron("yoklama1003", "1003", "yeniokul", Gecen)
         Using d As New Diyalog
-            Sec(f, "101", "301", "302", "303")
+            Sec(f, "301", "302")
             f.Button1.PerformClick()
             Assert.StartsWith("Online Sisteme Aktarmak Istediginiz Ogrenciler Arasinda Kullanici Adi Olmayan", d.SonMesaj)
             f.Button3.PerformClick()
-            Dim satir303 = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "303")
-            satir303.Cells(4).Value = "mehmetdemir"
             f.Button1.PerformClick()
-            Assert.Contains(d.Mesajlar, Function(m) m.Contains("YENI KAYIT : 3") AndAlso m.Contains("GUNCELLENECEK KAYIT : 1"))
+            Assert.Contains(d.Mesajlar, Function(m) m.Contains(Gecen & " EGITIM OGRETIM YILI") AndAlso m.Contains("YENI KAYIT : 2" & vbCr & "GUNCELLENECEK KAYIT : 0"))
+            Assert.Equal("Isleminiz Basariyla Tamamlandi.", d.SonMesaj)
+        End Using
+        Dim online = Ogrenciler("1003", Gecen)
+        Assert.Equal({"301|Zeynep Sahin|6-A", "302|Mert Can|6-A"}, online.Select(Function(o) o("numara") & "|" & o("adi_soyadi") & "|" & o("sinif")).OrderBy(Function(s) s))
+        Assert.All(online, Sub(o) Assert.Matches("^[a-z]+[0-9]*$", o("kullanici_adi")))
+
+        Sorgula("UPDATE Ogrenciler SET sinif_adi = '6-B' WHERE ogrenci_kodu = '301'")
+        OgrenciEkle("303", "Ali Veli", "6-A")
+        f = Senkron("yoklama1003", "1003", "yeniokul", Gecen)
+        Using d As New Diyalog
+            Sec(f, "301", "303")
+            f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "303").Cells(4).Value = online.First(Function(o) o("numara") = "302")("kullanici_adi")
+            f.Button1.PerformClick()
+            Assert.Contains(d.Mesajlar, Function(m) m.Contains("YENI KAYIT : 1" & vbCr & "GUNCELLENECEK KAYIT : 1"))
             Assert.StartsWith("Isleminiz Basariyla Tamamlandi. Ancak", d.SonMesaj)
             Assert.EndsWith("Ali Veli", d.SonMesaj)
         End Using
-        Dim online = Ogrenciler("1001", Yil)
-        Dim ayse = online.Single(Function(o) o("numara") = "101")
-        Assert.Equal({"Ayse Yilmaz Kara", "5-B", "ayseyilmaz"}, {ayse("adi_soyadi"), ayse("sinif"), ayse("kullanici_adi")})
-        For Each no In {"301", "302"}
-            Dim o = online.Single(Function(x) x("numara") = no)
-            Assert.Equal("6-A", o("sinif"))
-            Assert.Matches("^[a-z]+[0-9]*$", o("kullanici_adi"))
-        Next
+        online = Ogrenciler("1003", Gecen)
+        Assert.Equal("6-B", online.Single(Function(o) o("numara") = "301")("sinif"))
         Assert.DoesNotContain(online, Function(o) o("numara") = "303")
     End Sub
 

@@ -149,21 +149,25 @@ Module YoklamaOgrenci
         Return satirlar
     End Function
 
-    ''' <summary>tikla3: deletes one student of the institution.</summary>
+    ''' <summary>tikla3: deletes one student of the institution and the student's attendance records.</summary>
     Private Function Sil(kurumId As String, id As String) As String
         Dim r = Ogrenci(kurumId, id)
         If r Is Nothing Then Return "HATA"
         Store.Rows("yoklama_ogrenci").Remove(r)
         Store.Save()
+        YoklamaKayit.OgrenciKayitlariniSil(kurumId, Store.Value(r, "ogrenci_id"))
         Return "TAMAM"
     End Function
 
-    ''' <summary>tikla4: deletes every student of the institution in one year, when the confirmation code is right.</summary>
+    ''' <summary>tikla4: deletes every student of the institution in one year (and their records), when the confirmation code is right.</summary>
     Private Function TumunuSil(kurumId As String, kod As String, eoy As String) As String
         If kod.Trim() <> TumunuSilKodu OrElse eoy.Trim() = "" Then Return "HATA"
         Dim silinecek = Ogrenciler(kurumId, eoy)
         Store.Rows("yoklama_ogrenci").RemoveAll(Function(r) silinecek.Contains(r))
         Store.Save()
+        For Each r In silinecek
+            YoklamaKayit.OgrenciKayitlariniSil(kurumId, Store.Value(r, "ogrenci_id"))
+        Next
         Return "TAMAM"
     End Function
 
