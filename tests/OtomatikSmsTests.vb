@@ -23,10 +23,6 @@ Public Class OtomatikSmsTests
     ' phone in the local students, records the send, and tells the page, so the next tick sends nothing again.
     <Fact>
     Public Sub DevamsizlikMesajlariVelilereGider()
-        Dim ogr As New OgrencilerTableAdapter
-        ogr.Insert("101", "Ayse Yilmaz", "5-A", Today, "", "Ali Yilmaz", "Babasi", Today, "5321000101")
-        ogr.Insert("102", "Mehmet Demir", "5-A", Today, "", "Can Demir", "Babasi", Today, "")
-        ogr.Insert("103", "Elif Kaya", "5-A", Today, "", "Ece Kaya", "Annesi", Today, "5321000103")
         SmsHesabi()
         YoklamaGir(PanoAc(New Date(2026, 11, 9)), "5-A", 2, 1, 2, 3)
         Dim ana = AnaPencere()

@@ -16,7 +16,7 @@ Public Class YoklamaPanoTests
         SaveSetting("MyCol", "Datas", "Sis2", "H")
         Dim ana = BeldaZa.My.MyProject.Forms.Form1
         ana.Show()
-        For Each hesap In {New String() {"yoklama1001", Bitti}, New String() {"yanlis", "Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz."}}
+        For Each hesap In {New String() {"yoklama1002", Bitti}, New String() {"yanlis", "Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz."}}
             HesapKaydet(hesap(0))
             Using d As New Diyalog
                 d.Acilinca(Of BeldaZa.Form50)(Sub(f) f.Text = f.Text)
@@ -92,9 +92,6 @@ Public Class YoklamaPanoTests
     ' phones of the local students; deleting removes the ticked records; the e-Okul transfer stops at the licence.
     <Fact>
     Public Sub PanoKayitlariIsler()
-        Dim ogr As New OgrencilerTableAdapter
-        ogr.Insert("101", "Ayse Yilmaz", "5-A", Today, "", "Ali Yilmaz", "Babasi", Today, "5321000101")
-        ogr.Insert("102", "Mehmet Demir", "5-A", Today, "", "Can Demir", "Babasi", Today, "")
         SmsHesabi()
         Dim pano = PanoAc(New Date(2026, 11, 4))
         Dim f = ElleYoklama(pano, "5-A", 3)
