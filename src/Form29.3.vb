@@ -33,8 +33,8 @@ Partial Public Class Form29
     ''' Colours a ticked row: column 0 gets SecAnaRenk, the other coloured cells get SecAltRenk.
     ''' Unticking resets every cell to Color.Empty.
     ''' </summary>
-    Dim SecAnaRenk As Color
-    Dim SecAltRenk As Color
+    Dim SecAnaRenk As Color = Color.FromArgb(28, 113, 170)
+    Dim SecAltRenk As Color = Color.FromArgb(140, 198, 236)
     ''' <summary>
     ''' Number of SMS parts, 1 to 6, for TextBox4's text. The two DIGER counters set it on each
     ''' recount, and it only changes when the total falls into one of their six bands.
@@ -190,6 +190,7 @@ Partial Public Class Form29
     Private Sub Form29_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Kullanici_bilgileriTableAdapter.Fill(SmsdataDataSet.kullanici_bilgileri)
         Gonderen_adlariTableAdapter.Fill(SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         OgrencilerTableAdapter.Fill(SmsdataDataSet.Ogrenciler)
         OgretmenlerTableAdapter.Fill(SmsdataDataSet.ogretmenler)
         Diger_kisilerTableAdapter.Fill(SmsdataDataSet.diger_kisiler)

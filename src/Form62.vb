@@ -27,10 +27,10 @@ Partial Public Class Form62
     Friend WithEvents Gonderim_gecmisiBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Gonderim_gecmisiTableAdapter As BeldaZa.smsdataDataSetTableAdapters.gonderim_gecmisiTableAdapter
 
-    Dim SecAnaRenk, SecAltRenk As Color
+    Dim SecAnaRenk As Color = Color.FromArgb(28, 113, 170), SecAltRenk As Color = Color.FromArgb(140, 198, 236)
     Dim kurumid, kullaniciadi, sifre As String
     Dim islemyap As Boolean
-    Public Numaralar(), Mesajlar() As String
+    Public Numaralar(9999), Mesajlar(9999) As String
     Public Mesaj_Adeti As Integer
     Public Kullanici_Adi, Sifresi, Gonderen_Adi As String
     Public Mesaj_ID As String
@@ -236,6 +236,7 @@ Partial Public Class Form62
         Me.Yoklama_bilgiTableAdapter.Fill(Me.SmsdataDataSet.yoklama_bilgi)
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
         SMSTuru.SelectedIndex = 0
 
         kurumid = Yoklama_bilgiDataGridView.Rows(0).Cells(0).Value
@@ -249,6 +250,7 @@ Partial Public Class Form62
 
     End Sub
     Private Sub Form62_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        If kurumid = "-" Then Dispose() : Exit Sub
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()

@@ -10,13 +10,27 @@ Module Services
         New Route("lisans.example", "/lisans_kontrol.php", AddressOf Lisans.Kontrol),
         New Route("yoklama.example", "/sorgu_otomatik.php", AddressOf Yoklama.Otomatik),
         New Route("yoklama.example", "/sms_atilacak.php", AddressOf Yoklama.SmsAtilacak),
+        New Route("yoklama.example", "/sorgu_yoklama.php", AddressOf YoklamaKayit.Sayfa),
         New Route("api2.ekomesaj.com", "/json/syncreply/GetCredit", AddressOf Sms.GetCredit),
         New Route("api2.ekomesaj.com", "/json/syncreply/GetSenders", AddressOf Sms.GetSenders),
         New Route("api2.ekomesaj.com", "/json/syncreply/SendInstantSms", AddressOf Sms.SendInstantSms),
+        New Route("panel.vatansms.com", "/webservis/service.asmx", AddressOf Sms.Panel),
+        New Route("mebbis.meb.gov.tr", "/", AddressOf EOkul.Mebbis),
+        New Route("e-okul.meb.gov.tr", "/logineokul.aspx", AddressOf EOkul.Giris),
+        New Route("e-okul.meb.gov.tr", "/main.aspx", AddressOf EOkul.Ana),
+        New Route("e-okul.meb.gov.tr", "/IlkOgretim/DEV/IOD01001.aspx", AddressOf EOkul.DevamsizlikIlk),
+        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/DEV/OOD01001.aspx", AddressOf EOkul.DevamsizlikOrta),
+        New Route("e-okul.meb.gov.tr", "/IlkOgretim/OGR/IOG01001.aspx", AddressOf EOkul.OgrenciAraIlk),
+        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01001.aspx", AddressOf EOkul.OgrenciAraOrta),
+        New Route("e-okul.meb.gov.tr", "/IlkOgretim/OGR/IOG01002.aspx", AddressOf EOkul.Veli),
+        New Route("e-okul.meb.gov.tr", "/OrtaOgretim/OGR/OOG01002.aspx", AddressOf EOkul.Veli),
         New Route("yoklama.example", "/sorgu_ogretmen_senk.php", AddressOf YoklamaDers.OgretmenSenk),
         New Route("yoklama.example", "/sorgu_sinif_atama.php", AddressOf YoklamaDers.SinifAtama),
         New Route("yoklama.example", "/sorgu_ders_saatleri.php", AddressOf YoklamaDers.DersSaatleri),
-        New Route("yoklama.example", "/sorgu_dp.php", AddressOf YoklamaDers.DersProgrami)
+        New Route("yoklama.example", "/sorgu_dp.php", AddressOf YoklamaDers.DersProgrami),
+        New Route("yoklama.example", "/sorgu_kurum_adlari.php", AddressOf YoklamaOgrenci.KurumAdlari),
+        New Route("yoklama.example", "/sorgu_ogrenci_senk.php", AddressOf YoklamaOgrenci.OgrenciSenk),
+        New Route("yoklama.example", "/sorgu_sms.php", AddressOf YoklamaOgrenci.SmsSorgu)
     }
 
     Public Class Route
