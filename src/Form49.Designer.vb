@@ -6,13 +6,11 @@ Partial Class Form49
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Mono raises Shown before its modal loop, and a dialog disposed there breaks ShowDialog (the program ends): a
-        ' dialog disposing itself (a refused sign-in) is given Cancel, which ends the loop, and hidden; it is disposed
-        ' when ShowDialog lets its window go.
+        ' Mono ends a modal loop only on Close (a dialog disposed inside it hangs it or breaks ShowDialog): a dialog
+        ' disposing itself (a refused sign-in) is closed, and disposed when ShowDialog lets its window go.
         If disposing AndAlso Modal AndAlso IsHandleCreated AndAlso Not birak Then
             AddHandler HandleDestroyed, Sub() If Not birak Then birak = True : Dispose()
-            DialogResult = DialogResult.Cancel
-            Hide()
+            Close()
             Return
         End If
         Try

@@ -29,6 +29,16 @@ Public Module YoklamaDersOrtam
         Return f
     End Function
 
+    ' Opens a section from the main window's menu as a user's click does. Mono raises Shown before its modal loop, so
+    ' a dialog disposing itself in Shown makes ShowDialog throw ObjectDisposedException (and the program end); the
+    ' attendance forms close instead (their Dispose). That one exception is let through here for any that do not.
+    Public Sub MenudenAc(ByVal etiket As Control)
+        Try
+            Tikla(etiket)
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is ObjectDisposedException
+        End Try
+    End Sub
+
     ' Runs islem once the dialog's Shown has finished: Mono raises Shown before the modal loop, so Diyalog may hand the
     ' dialog over while Shown still waits for its pages. The wait notice Shown hides at its end (bekle) tells.
     Public Sub Hazirken(ByVal bekle As Control, ByVal islem As Action)
