@@ -895,9 +895,9 @@ Public Class Form2
 
         End Try
 
-        ' Sends the copy with an empty user name and password and shows the upload dialog (True).
-        ' The connection timeout is 1000 milliseconds.
-        My.Computer.Network.UploadFile(KopyalanacakLogo, Hedef_Yolu, "", "", True, 1000)
+        ' Sends the copy with an empty user name and password, without the upload dialog: Mono's progress dialog
+        ' fails in its constructor (it never builds its controls). The connection timeout is 1000 milliseconds.
+        My.Computer.Network.UploadFile(KopyalanacakLogo, Hedef_Yolu, "", "", False, 1000)
 
         ExcelBekle.Visible = False
         MsgBox("          Logonuz Sisteme Basariyla Yuklenmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")

@@ -30,7 +30,8 @@ Module Services
         New Route("yoklama.example", "/sorgu_dp.php", AddressOf YoklamaDers.DersProgrami),
         New Route("yoklama.example", "/sorgu_kurum_adlari.php", AddressOf YoklamaOgrenci.KurumAdlari),
         New Route("yoklama.example", "/sorgu_ogrenci_senk.php", AddressOf YoklamaOgrenci.OgrenciSenk),
-        New Route("yoklama.example", "/sorgu_sms.php", AddressOf YoklamaOgrenci.SmsSorgu)
+        New Route("yoklama.example", "/sorgu_sms.php", AddressOf YoklamaOgrenci.SmsSorgu),
+        New Route("online-yoklama.evrivex.example", "/yukle_logo.php", AddressOf Logo.Yukle)
     }
 
     Public Class Route
