@@ -1,6 +1,5 @@
 ' e-Okul against the stand-in e-Okul / MEBBIS pages: student import for middle schools (Form3 Button15 -> Form36) and
 ' high schools (Form3 Button14 -> Form35), and a day's absences sent to e-Okul (Form56, as Form50 opens it).
-Imports System.Xml.Linq
 Imports BeldaZa.smsdataDataSetTableAdapters
 
 Public Class EOkulTests
@@ -137,12 +136,8 @@ Public Class EOkulTests
 
     ' The absences the stand-in e-Okul keeps for a school on 05/03/2025, as "number:box".
     Private Shared Function EOkuldakiDevamsizliklar(ByVal kurum As String) As String()
-        Dim d = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until IO.File.Exists(IO.Path.Combine(d.FullName, "stubs", "Server", "state", "data.xml"))
-            d = d.Parent
-        Loop
-        Return XDocument.Load(IO.Path.Combine(d.FullName, "stubs", "Server", "state", "data.xml")).Root.Elements("eokul_devamsizlik").
-            Where(Function(x) x.@kurum_kodu = kurum AndAlso x.@tarih = "05/03/2025").Select(Function(x) x.@no & ":" & x.@tur).OrderBy(Function(x) x).ToArray()
+        Return Satirlar("eokul_devamsizlik").Where(Function(x) x("kurum_kodu") = kurum AndAlso x("tarih") = "05/03/2025").
+            Select(Function(x) x("no") & ":" & x("tur")).OrderBy(Function(x) x).ToArray()
     End Function
 
     <Fact>

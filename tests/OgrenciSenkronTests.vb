@@ -2,16 +2,10 @@
 ' subscription (tikla1) and stops at BITTI; the other tests start behind it: the form is shown without its Shown
 ' step, eoy_getir fetches the years and the student limit, and the online list the login step would have put in
 ' DataGridView3 is taken from the stand-in's state (OgrenciServisi.Satirlar), then the form's own buttons run.
-Imports System.Xml.Linq
 Imports BeldaZa.smsdataDataSetTableAdapters
 
-' The stand-in server's state (stubs/Server/state/data.xml, written after every change), to check what the pages stored.
+' The students the stand-in service keeps, and the account and login steps the tests share.
 Public Module OgrenciServisi
-    Public Function Satirlar(ByVal tablo As String) As List(Of Dictionary(Of String, String))
-        Dim yol = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "Server", "state", "data.xml")
-        Return XDocument.Load(yol).Root.Elements(tablo).Select(Function(e) e.Attributes().ToDictionary(Function(a) a.Name.LocalName, Function(a) a.Value)).ToList()
-    End Function
-
     Public Function Ogrenciler(ByVal kurum As String, ByVal eoy As String) As List(Of Dictionary(Of String, String))
         Return Satirlar("yoklama_ogrenci").Where(Function(r) r("kurum_id") = kurum AndAlso r("eoy") = eoy).ToList()
     End Function

@@ -49,6 +49,13 @@ Public Module Ortam
         nesne.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(nesne, argumanlar)
     End Sub
 
+    ' The rows of one table of the stand-in server's state (stubs/Server/state/data.xml, written after every
+    ' change), to check what its pages and services stored.
+    Public Function Satirlar(ByVal tablo As String) As List(Of Dictionary(Of String, String))
+        Dim yol = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "Server", "state", "data.xml")
+        Return Xml.Linq.XDocument.Load(yol).Root.Elements(tablo).Select(Function(e) e.Attributes().ToDictionary(Function(a) a.Name.LocalName, Function(a) a.Value)).ToList()
+    End Function
+
     ' One value read straight from the database file, to check what a form or adapter wrote.
     Public Function Sorgula(ByVal sql As String) As Object
         Using baglanti As New SqliteConnection("Data Source=smsdata.MDB")

@@ -1,6 +1,5 @@
 ' What the SMS tests share: the stand-in gateway's account saved as Form2 saves it, and what the gateway recorded
 ' (the stand-in server's state file, stubs/Server/state/data.xml, written after every change).
-Imports System.Xml.Linq
 Imports BeldaZa.smsdataDataSetTableAdapters
 
 Public Module SmsOrtam
@@ -16,14 +15,10 @@ Public Module SmsOrtam
         Next
     End Sub
 
-    Private Function Durum() As XElement
-        Return XDocument.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "Server", "state", "data.xml")).Root
-    End Function
-
     ' The messages that reached the gateway under one message id, as "number|sender|text".
     Public Function Gelenler(ByVal mesajId As Object) As String()
-        Return Durum().Elements("sms_mesaj").Where(Function(m) m.@mesaj_id = CStr(mesajId)).
-            Select(Function(m) m.@numara & "|" & m.@gonderen_adi & "|" & m.@metin).ToArray()
+        Return Satirlar("sms_mesaj").Where(Function(m) m("mesaj_id") = CStr(mesajId)).
+            Select(Function(m) m("numara") & "|" & m("gonderen_adi") & "|" & m("metin")).ToArray()
     End Function
 
     ' A message sent straight to the stand-in gateway (for tests that start from a sent message); its message id.
@@ -37,7 +32,7 @@ Public Module SmsOrtam
     End Function
 
     Public Function Kredi(ByVal kullanici As String) As Integer
-        Return CInt(Durum().Elements("sms_hesap").First(Function(h) h.@kullanici_adi = kullanici).@kredi)
+        Return CInt(Satirlar("sms_hesap").First(Function(h) h("kullanici_adi") = kullanici)("kredi"))
     End Function
 
     ' The newest send-history row: group, message id, count.
