@@ -2,17 +2,10 @@
 Partial Class Form49
     Inherits System.Windows.Forms.Form
 
-    Private birak As Boolean
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Mono ends a modal loop only on Close (a dialog disposed inside it hangs it or breaks ShowDialog): a dialog
-        ' disposing itself (a refused sign-in) is closed, and disposed when ShowDialog lets its window go.
-        If disposing AndAlso Modal AndAlso IsHandleCreated AndAlso Not birak Then
-            AddHandler HandleDestroyed, Sub() If Not birak Then birak = True : Dispose()
-            Close()
-            Return
-        End If
+        If Kapatildi(Me, disposing) Then Return
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
