@@ -44,11 +44,11 @@ Partial Public Class Form1
     Friend WithEvents SiniflarTableAdapter As BeldaZa.smsdataDataSetTableAdapters.SiniflarTableAdapter
 
     ''' <summary>
-    ''' String fields start as Nothing, not as empty strings, and Otomatik_Sms starts as False,
-    ''' until other code assigns them.
+    ''' Sayfa_Adresi is the licence check page that LisansKontrol fills. HardDiskNo starts as Nothing
+    ''' and Otomatik_Sms as False, until other code assigns them.
     ''' </summary>
     Public HardDiskNo As String
-    Public Sayfa_Adresi As String
+    Public Sayfa_Adresi As String = "https://lisans.example/lisans_kontrol.php"
     Public Program_Adi As String = "BeldaZa"
     Public Otomatik_Sms As Boolean
 

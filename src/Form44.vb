@@ -482,8 +482,9 @@ Public Class Form44
             ExcelBekle.Visible = False
             Exit Sub
         End If
-        ' After the checks the send ends as Form22's does: each ticked row's parent phone gets its
-        ' Ana Mesaj and Ek Metin, one request carries them all, and a sent batch is kept in the history.
+        ' After the checks the send ends as Form22's does: each ticked row's parent phone (or, with RadioButton2, the
+        ' student's own phone) gets its Ana Mesaj and Ek Metin, one request carries them all, and a sent batch is kept
+        ' in the history.
         If MsgBox("- HER BIR MESAJIN BOYUTU : " & KacMesaj & " SMS" & Chr(13) & "- GONDERILECEK KISI SAYISI : " & Label13.Text & Chr(13) & "- GONDEREN ADINIZ : " & gonderenadi & Chr(13) & Chr(13) & "          Devam Edip Mesajlarin Gonderilmesi Islemini Onayliyor Musunuz?", MsgBoxStyle.YesNo, "GONDERIM ONAYI ALMA!") = MsgBoxResult.No Then
             ExcelBekle.Visible = False
             Exit Sub
@@ -492,11 +493,16 @@ Public Class Form44
         Sifresi = uyelikadi
         Gonderen_Adi = gonderenadi
         Mesaj_Adeti = 0
+        Dim Ogrenci As New smsdataDataSet
         For i = 0 To DataGridView1.Rows.Count - 1
             If DataGridView1.Rows(i).Cells(0).Value = True Then
                 Dim Metin As String = Trim(DataGridView1.Rows(i).Cells(6).Value & " " & DataGridView1.Rows(i).Cells(7).Value)
                 If SMSTuru.SelectedIndex = 0 Then Metin = TRKarakterTemizle(Metin)
                 Numaralar(Mesaj_Adeti) = Trim(DataGridView1.Rows(i).Cells(5).Value)
+                If RadioButton2.Checked Then
+                    Form21.OgrencilerTableAdapter.NumarayaGoreBul(Ogrenci.Ogrenciler, Trim(DataGridView1.Rows(i).Cells(2).Value))
+                    Numaralar(Mesaj_Adeti) = Trim(Ogrenci.Ogrenciler.Rows(0)("ogrenci_cep").ToString)
+                End If
                 Mesajlar(Mesaj_Adeti) = OzelKarakterTemizle(Metin)
                 Mesaj_Adeti += 1
             End If
@@ -510,7 +516,7 @@ Public Class Form44
         ElseIf Cevap_Kodu <> "200" Then
             MsgBox("          Mesajlariniz Gonderilmeye Calisilirken Bir Hata Olustu. Lutfen Mesajlarinizi Kontrol Ediniz. Mesajlarinizin Icinde Yazi Karakterleri Disinda Farkli Karakterler Varsa Siliniz. Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "Mesaj Gonderilemedi")
         Else
-            Me.Gonderim_gecmisiTableAdapter.Insert(Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond, Today.Date, Now.ToString("HH:mm"), "Velinin Cebine", Mesaj_ID, Mesaj_Adeti)
+            Me.Gonderim_gecmisiTableAdapter.Insert(Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond, Today.Date, Now.ToString("HH:mm"), If(RadioButton2.Checked, "Ogrencinin Cebine", "Velinin Cebine"), Mesaj_ID, Mesaj_Adeti)
             MsgBox("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!" & Chr(13) & Chr(13) & "          SMS SORGULAMA NO : " & Mesaj_ID & Chr(13) & Chr(13) & "(Mesaj gonderim detaylariniz, gonderim gecmisinize kaydedildi. Ana Sayfadaki (Gonderim Gecmisi ve Sorgulama) bolumunden mesajlarinizin gonderilim detaylarini inceleyebilirsiniz.)", MsgBoxStyle.OkOnly, "GONDERIM BASARILI")
         End If
     End Sub

@@ -126,6 +126,7 @@ Public Class Form51
     Private Sub Form51_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Kullanici_bilgileriTableAdapter.Fill(SmsdataDataSet.kullanici_bilgileri)
         Gonderen_adlariTableAdapter.Fill(SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
 
         ExcelBekle.Visible = False
     End Sub

@@ -5,6 +5,7 @@ Partial Class Form56
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If Kapatildi(Me, disposing) Then Return
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -157,6 +157,7 @@ Public Class Form60
     Private Sub Form60_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.Gonderen_adlariTableAdapter.Fill(Me.SmsdataDataSet.gonderen_adlari)
+        If Gonderen_adlariComboBox.Items.Count > 0 Then Gonderen_adlariComboBox.SelectedIndex = 0
 
         Me.Kullanici_bilgileriTableAdapter.Fill(Me.SmsdataDataSet.kullanici_bilgileri)
 

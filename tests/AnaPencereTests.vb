@@ -52,12 +52,14 @@ Public Class AnaPencereTests
     End Sub
 
     ' Switching on goes through otomatik_sms_uygunmu, which the expired subscription refuses; switching off always works.
+    ' The switch (AutoSize) is as large as the designer draws it, so it can be hit.
     <Fact>
     Public Sub OtomatikSmsDugmesi()
         SmsHesabiKaydet()
         YoklamaHesabiKaydet("1001", "yoklama1001")
         SaveSetting("MyCol", "Datas", "Sis2", "H")
         Dim f = AnaPencere()
+        Assert.Equal(New Drawing.Size(260, 50), f.PictureBox1.Size)
         Using d As New Diyalog
             Tikla(f.PictureBox1)
             Assert.StartsWith("Online Yoklama Sistemi Kullanim Sureniz Dolmustur", d.SonMesaj)

@@ -35,10 +35,7 @@ Public Class OgretmenSifreTests
     ' fills Form60, which is then opened as Label21 opens it. Two teachers have a phone in the local teachers' table.
     <Fact>
     Public Sub OgretmenListesiForm60aDolarVeSmsGider()
-        Dim k As New kullanici_bilgileriTableAdapter
-        k.TumunuSil()
-        k.Insert("okulsms", "sms2468", "50001", "", "ilk_giris", "ilk_giris")
-        Call New gonderen_adlariTableAdapter().Insert("ORNEKOKUL")
+        SmsHesabi()
         Dim ogr As New ogretmenlerTableAdapter
         ogr.Insert("t1", "Hasan KARA", "MATEMATİK", Today, "5331000001", "")
         ogr.Insert("t2", "Fatma ŞEN", "TÜRKÇE", Today, "5331000002", "")

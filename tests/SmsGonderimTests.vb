@@ -129,18 +129,23 @@ Public Class SmsGonderimTests
     End Sub
 
     ' Behind LisansKontrol: Form21 mode "2" -> Form44, absence letters to the ticked students' parents (NORMAL SMS),
-    ' the account and sender name checked on the SOAP service first.
+    ' the account and sender name checked on the SOAP service first; then the same letters to the students' own phones.
     <Fact>
     Public Sub DevamsizlikMektubuSms()
         SmsHesabi()
         Dim ogr As New OgrencilerTableAdapter
         ogr.Insert("1203", "Zeynep Şahin", "9-A", Today, "5301112233", "Ali Şahin", "Babasi", Today, "5321112233")
         ogr.Insert("1204", "Mert Çelik", "9-A", Today, "5301112234", "Ayşe Çelik", "Annesi", Today, "5321112234")
+        Dim veliyeId As String = Nothing, veliyeGecmis As String = Nothing
         Using d As New Diyalog
             d.Acilinca(Of BeldaZa.Form44)(Sub(f)
                                               f.DataGridView1.Rows(0).Cells(7).Value = "Devamsız günler: 11.03, 12.03"
                                               f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells(1)
                                               Calistir(f, "DataGridView1_CellContentClick", f.DataGridView1, New DataGridViewCellEventArgs(1, 1))
+                                              f.Button5.PerformClick()
+                                              veliyeId = SonMesajId()
+                                              veliyeGecmis = SonGecmis()
+                                              f.RadioButton2.Checked = True
                                               f.Button5.PerformClick()
                                               f.Close()
                                           End Sub)
@@ -149,13 +154,15 @@ Public Class SmsGonderimTests
             f21.Show()
             f21.Button2.PerformClick()
             f21.Button7.PerformClick()
-            Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", d.SonMesaj)
+            Assert.Equal(2, d.Mesajlar.Where(Function(m) m.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!")).Count())
         End Using
-        Dim gelen = Gelenler(SonMesajId())
+        Dim gelen = Gelenler(veliyeId)
         Assert.Equal(1, gelen.Length)
         Assert.StartsWith("5321112233|ORNEKOKUL|Sayin Ali Sahin Velisi oldugunuz okulumuzun 9-A ögrencilerinden 1203 numarali Zeynep Sahin asagida", gelen(0))
         Assert.EndsWith("rica ederim. Devamsiz gunler: 11.03, 12.03", gelen(0))
-        Assert.Equal("Velinin Cebine|" & SonMesajId() & "|1", SonGecmis())
+        Assert.Equal("Velinin Cebine|" & veliyeId & "|1", veliyeGecmis)
+        Assert.Equal({"5301112233" & gelen(0).Substring(10)}, Gelenler(SonMesajId()))
+        Assert.Equal("Ogrencinin Cebine|" & SonMesajId() & "|1", SonGecmis())
     End Sub
 
     ' An e-Okul absence report (tests/Veri) read into the form, the rows with a parent phone ticked (Button7), the
