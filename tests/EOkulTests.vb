@@ -110,8 +110,8 @@ Public Class EOkulTests
         Assert.Equal({"5. Sınıf / A Şubesi", "6. Sınıf / B Şubesi"}, f.DataGridView3.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
     End Sub
 
-    ' Form56 as Form50 opens it: its two grids, the date and the e-Okul account filled; the user signs in on the MEBBIS
-    ' page (its module box: Button1 with box 1, T.C. 1) and goes on with Button11.
+    ' Form56 as Form50 fills it: its two grids, the date and the e-Okul account; the user signs in on the MEBBIS page
+    ' (its module box: Button1 with box 1, T.C. 1) and goes on with Button11.
     Private Shared Function Form56Ac(ByVal kadi As String, ByVal sifre As String, ByVal ParamArray devamsizliklar()() As String) As BeldaZa.Form56
         Dim f = BeldaZa.My.MyProject.Forms.Form56
         For Each satir In devamsizliklar
@@ -121,7 +121,6 @@ Public Class EOkulTests
         f.tarih = "05/03/2025"
         f.Kadi = kadi
         f.Sifre = sifre
-        f.Show()
         Return f
     End Function
 
@@ -147,20 +146,30 @@ Public Class EOkulTests
         Using d As New Diyalog
             Dim f = Form56Ac("denememudur", "eokul1002", {"901", "Burak Öztürk", "9. Sınıf / A Şubesi", "TAM GUN"},
                              {"1002", "Can Yıldız", "10. Sınıf / C Şubesi", "SABAHTAN YARIM"}, {"1001", "Deniz Koç", "10. Sınıf / C Şubesi", "NOBETCI"})
+            f.Show()
             ModuleGir(f)
             Assert.Equal("Tum Yoklamalariniz Basariyla E-Okula Islendi.!", d.SonMesaj)
         End Using
         Assert.Equal({"1001:Nobet", "1002:YarimGunSabah", "901:TamGun"}, EOkuldakiDevamsizliklar("700102"))
     End Sub
 
-    ' The middle-school branch (ddlSinifiSube, dgListe, the Kaydet image); a class e-Okul does not have is named.
+    ' The middle-school branch (ddlSinifiSube, dgListe, the Kaydet image); a class e-Okul does not have is named. Form56
+    ' is shown modally over the main window, as Form50 shows it, and gives the window back when its result closes it.
     <Fact>
     Public Sub OrtaokulDevamsizliklariIslenirBilinmeyenSinifBildirilir()
+        SaveSetting("MyCol", "Datas", "Sis2", "H")
+        Dim ana = BeldaZa.My.MyProject.Forms.Form1
+        ana.Show()
         Using d As New Diyalog
             Dim f = Form56Ac("ornekmudur", "eokul1001", {"102", "Mehmet Kaya", "5. Sınıf / A Şubesi", "GEC"},
                              {"101", "Ayşe Yılmaz", "5. Sınıf / A Şubesi", "OGLEDEN SONRA YARIM"}, {"301", "Veli Can", "7/C", "TAM GUN"})
-            f.RadioButton2.Checked = True
-            ModuleGir(f)
+            d.Acilinca(Of BeldaZa.Form56)(Sub(x) Yuklenince(x, x.ExcelBekle, Sub()
+                                                                          x.RadioButton2.Checked = True
+                                                                          ModuleGir(x)
+                                                                      End Sub))
+            f.ShowDialog()
+            Assert.True(f.IsDisposed)
+            Assert.True(ana.Enabled)
             Assert.StartsWith("Yoklamasi Islenecek Olan 2 Adet Siniftan 1 Adetinin Yoklamasi Basariyla Islendi.", d.SonMesaj)
             Assert.EndsWith(vbCr & "7/C", d.SonMesaj)
         End Using
@@ -172,6 +181,7 @@ Public Class EOkulTests
     Public Sub MebbisSifresiYanlissaGirisYapilmamis()
         Using d As New Diyalog
             Dim f = Form56Ac("denememudur", "yanlis", {"901", "Burak Öztürk", "9. Sınıf / A Şubesi", "TAM GUN"})
+            f.Show()
             f.Button1.PerformClick()
             Dim bitis = Now.AddSeconds(3)
             Do Until Now > bitis
