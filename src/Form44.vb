@@ -498,10 +498,11 @@ Public Class Form44
             If DataGridView1.Rows(i).Cells(0).Value = True Then
                 Dim Metin As String = Trim(DataGridView1.Rows(i).Cells(6).Value & " " & DataGridView1.Rows(i).Cells(7).Value)
                 If SMSTuru.SelectedIndex = 0 Then Metin = TRKarakterTemizle(Metin)
-                Numaralar(Mesaj_Adeti) = Trim(DataGridView1.Rows(i).Cells(5).Value)
                 If RadioButton2.Checked Then
                     Form21.OgrencilerTableAdapter.NumarayaGoreBul(Ogrenci.Ogrenciler, Trim(DataGridView1.Rows(i).Cells(2).Value))
                     Numaralar(Mesaj_Adeti) = Trim(Ogrenci.Ogrenciler.Rows(0)("ogrenci_cep").ToString)
+                Else
+                    Numaralar(Mesaj_Adeti) = Trim(DataGridView1.Rows(i).Cells(5).Value)
                 End If
                 Mesajlar(Mesaj_Adeti) = OzelKarakterTemizle(Metin)
                 Mesaj_Adeti += 1
