@@ -191,8 +191,20 @@ Public Class Form13
 
         ' Reusing ogrno for the insert keeps the teacher's code unchanged. The name and subject
         ' are trimmed, but the mobile number and user name are saved as typed.
+        Dim eskiSatir As System.Data.DataRow = Nothing
+        For Each satir As System.Data.DataRow In SmsdataDataSet.ogretmenler.Rows
+            If Trim(satir(0).ToString()) = ogrno Then eskiSatir = satir
+        Next
         OgretmenlerTableAdapter.Sil(ogrno) ' Once Eski kayit siliniyor
-        OgretmenlerTableAdapter.Insert(ogrno, Trim(TextBox1.Text), Trim(ComboBox1.Text), CDate(DateTimePicker1.Text), TextBox3.Text, TextBox2.Text) 'Sonra da, yeni kaydi ile yerine konuyor
+        Try
+            OgretmenlerTableAdapter.Insert(ogrno, Trim(TextBox1.Text), Trim(ComboBox1.Text), CDate(DateTimePicker1.Text), TextBox3.Text, TextBox2.Text) 'Sonra da, yeni kaydi ile yerine konuyor
+        Catch
+            ' The new row could not be written, so the old row is put back before the error is passed on.
+            If eskiSatir IsNot Nothing Then
+                OgretmenlerTableAdapter.Insert(ogrno, eskiSatir(1), eskiSatir(2), eskiSatir(3), IIf(IsDBNull(eskiSatir(4)), Nothing, eskiSatir(4)), IIf(IsDBNull(eskiSatir(5)), Nothing, eskiSatir(5)))
+            End If
+            Throw
+        End Try
 
         ' Reloads and re-sorts the grid so it shows the saved row. temizle then clears ogrno, so a
         ' second save is refused until a teacher is loaded again.
