@@ -52,6 +52,7 @@ Public Class Form19
     ''' handler flips the tick in code and recolours cells 0, 2 and 3 to match.
     ''' </summary>
     Private Sub OgrencilerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgrencilerDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' A row never ticked holds no value, which does not compare equal to True, so its first
         ' click takes the Else branch and ticks it.
         If OgrencilerDataGridView.CurrentRow.Cells(0).Value = True Then
@@ -80,6 +81,7 @@ Public Class Form19
     ''' Same toggle as the student grid, applied to the teacher grid.
     ''' </summary>
     Private Sub OgretmenlerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OgretmenlerDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If OgretmenlerDataGridView.CurrentRow.Cells(0).Value = True Then
             OgretmenlerDataGridView.CurrentRow.Cells(0).Value = False
             OgretmenlerDataGridView.CurrentRow.Cells(0).Style.BackColor = Color.Empty
@@ -102,6 +104,7 @@ Public Class Form19
     ''' Same toggle, applied to the other-contacts grid.
     ''' </summary>
     Private Sub Diger_kisilerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Diger_kisilerDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If Diger_kisilerDataGridView.CurrentRow.Cells(0).Value = True Then
             Diger_kisilerDataGridView.CurrentRow.Cells(0).Value = False
             Diger_kisilerDataGridView.CurrentRow.Cells(0).Style.BackColor = Color.Empty
