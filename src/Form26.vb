@@ -68,7 +68,7 @@ Public Class Form26
         ' Msisdn is written without quotes, so the number goes in as a JSON number. For two
         ' teachers the loop yields two objects, each followed by a comma.
         For i = 0 To Mesaj_Adeti - 1
-            Numara_Listesi = Numara_Listesi & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(i) & """},"
+            Numara_Listesi = Numara_Listesi & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetin(Mesajlar(i)) & """},"
         Next i
         ' Drops the final comma left by the loop. This needs Mesaj_Adeti of at least 1, because on
         ' an empty string Remove(-1) throws ArgumentOutOfRangeException.
@@ -108,6 +108,15 @@ Public Class Form26
 
         '================================================================================================================================
         Return Mesaj_kabul_Kodu ' Mesaj Kabul Kodu Fonksiyona gondariliyor.
+    End Function
+
+    Private Function JsonMetin(ByVal Metin As String) As String
+        Dim Yeni As String
+        Yeni = Replace(Metin, "\", "\\")
+        Yeni = Replace(Yeni, vbCr, "\r")
+        Yeni = Replace(Yeni, vbLf, "\n")
+        Yeni = Replace(Yeni, vbTab, "\t")
+        Return Yeni
     End Function
 
     ''' <summary>
@@ -595,9 +604,15 @@ Public Class Form26
 
         ' A GetCredit request with the same credential block checks the stored login before
         ' anything is sent. Only its code is used here.
-        objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        objHTTP.setRequestHeader("Content-Type", "application/json")
-        objHTTP.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}") ' Kullanicinin Girdigi Bilgilerle Deðiþtirildi
+        Try
+            objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            objHTTP.setRequestHeader("Content-Type", "application/json")
+            objHTTP.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}") ' Kullanicinin Girdigi Bilgilerle Deðiþtirildi
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
         ' Kod_Bul takes the three characters after "Code":. "200" lets the send continue, "401" is
         ' reported as wrong credentials, and any other code is a general failure.
         Kredi_Sorgu_Kodu = Kod_Bul(objHTTP.ResponseText)
