@@ -18,7 +18,7 @@ Public Class Form28
     Dim SecAnaRenk As System.Drawing.Color = Color.FromArgb(28, 113, 170)
     Dim SecAltRenk As System.Drawing.Color = Color.FromArgb(140, 198, 236)
     ''' <summary>
-    ''' The number of SMS parts the current text needs, from 1 to 6. HesaplaGenel or hesaplaTR sets
+    ''' The number of SMS parts the current text needs, usually from 1 to 6. HesaplaGenel or hesaplaTR sets
     ''' it, and Button5 multiplies it by the recipient count in the confirmation.
     ''' </summary>
     Dim KacMesaj As Integer
@@ -45,9 +45,9 @@ Public Class Form28
         Dim XML, strPageSource, kod As String
         Dim text As String
         ' The body is built by string concatenation in three pieces: Credential, the ToMsisdns
-        ' list, and the remaining Sms settings. Any quote in these values becomes part of the JSON
-        ' text.
-        XML = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
+        ' list, and the remaining Sms settings. These values pass through JsonMetin before they
+        ' become part of the JSON text.
+        XML = "{""Credential"":{""Username"":""" & JsonMetin(Kullanici_Adi) & """,""Password"":""" & JsonMetin(Sifresi) & """,""ResellerID"":2},"
         text = ""
         Dim j1 As Integer
 
@@ -56,7 +56,7 @@ Public Class Form28
             ' Each recipient becomes one object. The number is inserted without quotes, so it goes
             ' out as a JSON number. The personalised text is carried in CustomField1 behind the
             ' "[Mesaj1]:" prefix, while SmsContent below is just "[Mesaj1]".
-            text = text & "{""Msisdn"":" & Numaralar(j1) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(j1) & """},"
+            text = text & "{""Msisdn"":" & Numaralar(j1) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetin(Mesajlar(j1)) & """},"
         Next
         ' Drops the comma left after the last object. With Mesaj_Adeti = 0 the text is empty,
         ' Length - 1 is -1, and Remove throws.
@@ -64,7 +64,7 @@ Public Class Form28
 
         text = """Sms"":{""ToMsisdns"":[" & text & "],"
         Dim mesajStr As String
-        mesajStr = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+        mesajStr = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & JsonMetin(Gonderen_Adi) & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & JsonMetin(Gonderen_Adi) & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
 
         Dim pos1 As Integer
         Dim objHTTP2  ' MSXML.XMLHTTP
@@ -89,6 +89,23 @@ Public Class Form28
         kod = strPageSource.Substring(pos1, 3)
         Return kod
 
+    End Function
+
+    ''' <summary>
+    ''' Escapes quotes, backslashes and control characters so the value can sit inside a JSON string.
+    ''' </summary>
+    Private Function JsonMetin(ByVal Deger As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In Deger
+            If c = """"c Or c = "\"c Then
+                sb.Append("\"c).Append(c)
+            ElseIf AscW(c) < 32 Then
+                sb.Append("\u").Append(AscW(c).ToString("x4"))
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
     End Function
 
     ''' <summary>
@@ -207,12 +224,18 @@ Public Class Form28
 
 
         ' This branch has no Exit Function but falls through to the same return. Above 918, which
-        ' two-unit characters can reach within the 918-character MaxLength, no range matches, and
-        ' Label4, Label5 and KacMesaj keep their previous values.
+        ' two-unit characters can reach within the 918-character MaxLength, the next branch
+        ' continues the 153-unit part steps.
         If sonuc > 765 And sonuc < 919 Then
             Label4.Text = sonuc & "/918"
             Label5.Text = "6 Mesaj icin " & 918 - sonuc & " karakter daha yazabilirsiniz."
             KacMesaj = 6
+        End If
+
+        If sonuc > 918 Then
+            KacMesaj = CInt(Math.Ceiling(sonuc / 153))
+            Label4.Text = sonuc & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - sonuc & " karakter daha yazabilirsiniz."
         End If
 
 
@@ -570,7 +593,7 @@ Public Class Form28
 
         ''''' KREDI KONTROL KISMI BASLIYOR---------------------------------------------------------------------------
 
-        objHTTP.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+        objHTTP.send("{""Credential"":{""Username"":""" & JsonMetin(Kullanici_Adi) & """,""Password"":""" & JsonMetin(Sifresi) & """,""ResellerID"":2}}")
         prob = objHTTP.ResponseText
         cevap = Kod_Bul(prob)
 
