@@ -102,13 +102,18 @@ Partial Public Class Form29
             Return 1
         End If
 
-        ' The sixth band has no Return of its own and falls through to the final Return 1. A total
-        ' above 918 matches no band, so the labels and KacMesaj_DIGER keep whatever they showed
-        ' before.
+        ' The sixth band has no Return of its own and falls through to the final Return 1. Above
+        ' 918 the next branch continues the 153-unit part steps.
         If Sayac > 765 And Sayac < 919 Then
             Label37.Text = Sayac & "/918"
             Label36.Text = "6 Mesaj icin " & 918 - Sayac & " karakter daha yazabilirsiniz."
             KacMesaj_DIGER = 6
+        End If
+
+        If Sayac > 918 Then
+            KacMesaj_DIGER = CInt(Math.Ceiling(Sayac / 153))
+            Label37.Text = Sayac & "/" & KacMesaj_DIGER * 153
+            Label36.Text = KacMesaj_DIGER & " Mesaj icin " & KacMesaj_DIGER * 153 - Sayac & " karakter daha yazabilirsiniz."
         End If
 
         ' Every path returns 1, so callers learn nothing from the result. The part count reaches
@@ -180,6 +185,12 @@ Partial Public Class Form29
             KacMesaj_DIGER = 6
         End If
 
+        If Sayac > 918 Then
+            KacMesaj_DIGER = CInt(Math.Ceiling(Sayac / 153))
+            Label37.Text = Sayac & "/" & KacMesaj_DIGER * 153
+            Label36.Text = KacMesaj_DIGER & " Mesaj icin " & KacMesaj_DIGER * 153 - Sayac & " karakter daha yazabilirsiniz."
+        End If
+
         Return 1
     End Function
 
@@ -227,6 +238,9 @@ Partial Public Class Form29
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Dim SecilenKisiSayisi As Integer
+        If e.RowIndex < 0 Then
+            Exit Sub
+        End If
         ' An unset cell value (Nothing) compares as not True, so the first click on a fresh row
         ' takes the Else branch and ticks it.
         If DataGridView1.CurrentRow.Cells(0).Value = True Then
