@@ -135,11 +135,17 @@ Partial Public Class Form29
 
         Dim request_BakiyeSorgulama As Object
         Dim baglanti As String
-        request_BakiyeSorgulama = CreateObject("MSXML2.ServerXMLHTTP")
-        request_BakiyeSorgulama.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        request_BakiyeSorgulama.setRequestHeader("Content-Type", "application/json")
-        request_BakiyeSorgulama.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""" & "Password" & """:""" & Sifresi & """,""ResellerID"":2}}")
-        baglanti = Kod_Bul(request_BakiyeSorgulama.ResponseText)
+        Try
+            request_BakiyeSorgulama = CreateObject("MSXML2.ServerXMLHTTP")
+            request_BakiyeSorgulama.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            request_BakiyeSorgulama.setRequestHeader("Content-Type", "application/json")
+            request_BakiyeSorgulama.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""" & "Password" & """:""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
+            baglanti = Kod_Bul(request_BakiyeSorgulama.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         If baglanti <> "200" Then
 
