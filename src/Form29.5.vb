@@ -76,9 +76,9 @@ Partial Public Class Form29
         Dim shell As Object = CreateObject("MSXML2.ServerXMLHTTP")
         shell.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
         shell.setRequestHeader("Content-Type", "application/json")
-        ' The JSON body is assembled by concatenation, with the user name and password inserted as
-        ' they stand.
-        shell.send("{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}}")
+        ' The JSON body is assembled by concatenation, with backslashes and double quotes in the
+        ' user name and password escaped.
+        shell.send("{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}}")
         Kod = Kod_Bul(shell.ResponseText)
 
         'Kodlara Göre Mesaj Veriliyor
@@ -255,7 +255,7 @@ Partial Public Class Form29
         Dim shell As Object = CreateObject("MSXML2.ServerXMLHTTP")
         shell.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
         shell.setRequestHeader("Content-Type", "application/json")
-        shell.send("{""Credential"":{""Username"":""" + Kullanici_Adi + """,""Password"":""" + Sifresi + """,""ResellerID"":2}}")
+        shell.send("{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}}")
         Kod = Kod_Bul(shell.ResponseText)
 
         'Kodlara Göre Mesaj Veriliyor
