@@ -54,7 +54,7 @@ Partial Public Class Form29
         Dim Xmlhttp = CreateObject("MSXML2.ServerXMLHTTP")
         Xmlhttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
         Xmlhttp.setRequestHeader("Content-Type", "application/json")
-        Xmlhttp.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+        Xmlhttp.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
         Oturum = Kod_Bul(Xmlhttp.ResponseText)
         If Oturum <> "200" Then
             If Oturum = "401" Then
