@@ -45,6 +45,13 @@ Public Class Form30
 
         Dim Kod As String
 
+        If Not My.Computer.Network.IsAvailable Then
+            MsgBox("          Bilgisayarinizda Internet Baglantisi Yok. Bu Sebeple Gonderim Gecmisiniz Alinamiyor.", , "Internet Baglantisi Yok")
+            ExcelBekle.Visible = False
+            Me.Close()
+            Exit Sub
+        End If
+
         Dim objWinHttp = CreateObject("MSXML2.ServerXMLHTTP")
         objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
         objWinHttp.setRequestHeader("Content-Type", "application/json")
@@ -61,12 +68,6 @@ Public Class Form30
                 ExcelBekle.Visible = False
                 Me.Close()
             End If
-        End If
-
-        If Not My.Computer.Network.IsAvailable Then
-            MsgBox("          Bilgisayarinizda Internet Baglantisi Yok. Bu Sebeple Gonderim Gecmisiniz Alinamiyor.", , "Internet Baglantisi Yok")
-            ExcelBekle.Visible = False
-            Me.Close()
         End If
 
         Me.Gonderim_gecmisiTableAdapter.Fill(Me.SmsdataDataSet.gonderim_gecmisi)
