@@ -119,7 +119,8 @@ Public Class Form37
         Dim TRKarakterTemiz As String
 
         TRKarakterTemiz = Replace(GelenStr, "İ", "I")
-        TRKarakterTemiz = Replace(TRKarakterTemiz, "İ", "I")
+        TRKarakterTemiz = Replace(TRKarakterTemiz, "Ö", "O")
+        TRKarakterTemiz = Replace(TRKarakterTemiz, "ö", "o")
         TRKarakterTemiz = Replace(TRKarakterTemiz, "ı", "i")
         TRKarakterTemiz = Replace(TRKarakterTemiz, "Ğ", "G")
         TRKarakterTemiz = Replace(TRKarakterTemiz, "ğ", "g")
@@ -250,7 +251,7 @@ Public Class Form37
             ' A first-term row followed by a second-term row means the counts sit two rows below
             ' the student row; a first-term row followed by a blank term cell means they sit on
             ' the next row. If no pattern matches, Ilk_Donem keeps the value from the previous
-            ' student.
+            ' student; before the first match it is empty and the row is skipped.
             If Trim(Excel.Cells(Satir, 8).Value) = "I.Dönem" And Trim(Excel.Cells(Satir + 1, 8).Value) = "II.Dönem" Then Ilk_Donem = "II"
             If Trim(Excel.Cells(Satir, 8).Value) = "I.Dönem" And Len(Trim(Excel.Cells(Satir + 1, 8).Value)) = 0 Then Ilk_Donem = "I"
 
@@ -273,7 +274,7 @@ Public Class Form37
                 ToplamDev = Excel.Cells(Satir + 2, 11).Value
             End If
 
-            If Ilk_Donem <> "BITTI" Then
+            If Ilk_Donem <> "BITTI" And Ilk_Donem <> "" Then
                 ' Refills the Ogrenciler table with matches for this number. The hidden
                 ' OgrencilerDataGridView is bound to it, so its rows show the lookup result.
                 OgrencilerTableAdapter.NumarayaGoreBul(SmsdataDataSet.Ogrenciler, Numara)
@@ -296,6 +297,7 @@ Public Class Form37
             If Ilk_Donem = "I" Then Satir = Satir + 2
             If Ilk_Donem = "II" Then Satir = Satir + 3
             If Ilk_Donem = "BITTI" Then Devam = False
+            If Ilk_Donem = "" Then Satir = Satir + 1
 
         Loop
 
@@ -395,6 +397,8 @@ Public Class Form37
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
         Dim Mevcut As Integer
+
+        If e.RowIndex < 0 Then Exit Sub
 
         ' The cell Value is compared with True directly, so new rows must start with a Boolean
         ' False, as Button2 adds them.
