@@ -129,10 +129,14 @@ Public Class Form40
         WebBrowser1.Document.GetElementById("hdno").SetAttribute("value", HardDiskNo)
         yeni_yedek_kodu = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
         WebBrowser1.Document.All("liste_getir_buton").InvokeMember("click")
-        Do Until Len(yeni_yedek_kodu) >= 2
+        Dim liste_bekleme As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        Do Until Len(yeni_yedek_kodu) >= 2 Or liste_bekleme.Elapsed.TotalSeconds > 30
             yeni_yedek_kodu = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
             Application.DoEvents()
         Loop
+        If Len(yeni_yedek_kodu) < 2 Then
+            yeni_yedek_kodu = "HATA"
+        End If
         If yeni_yedek_kodu = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Daha Once Alinmis Bulut Yedekleriniz Incelenirken Bir Hata Olustu. Bulut Sunucusundan Kaynakli Gecici Bir Sorun Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "HATA OLUSTU")
@@ -156,6 +160,7 @@ Public Class Form40
                             If bolunmus(i).Length > 0 Then
                                 biitesi = Split(bolunmus(i), ".")
                                 guncel_yedek_isim = biitesi(0)
+                                yapici3 = ""
                                 If guncel_yedek_isim.Contains("Ä") Then
 
                                     guncel_yedek_isim = Replace(guncel_yedek_isim, "Ä", "/")
@@ -253,7 +258,8 @@ Public Class Form40
         WebBrowser1.Document.GetElementById("sonuc_silme").SetAttribute("value", "")
         silinme_sonucu = ""
         WebBrowser1.Document.All("sil_buton").InvokeMember("click")
-        Do Until Len(silinme_sonucu) >= 2
+        Dim silme_bekleme As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        Do Until Len(silinme_sonucu) >= 2 Or silme_bekleme.Elapsed.TotalSeconds > 30
             silinme_sonucu = WebBrowser1.Document.GetElementById("sonuc_silme").GetAttribute("value")
             Application.DoEvents()
         Loop
