@@ -95,7 +95,8 @@ Public Class Form42
     Public Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim DonenStr As String
         DonenStr = Replace(GelenStr, "İ", "I")
-        DonenStr = Replace(DonenStr, "İ", "I")
+        DonenStr = Replace(DonenStr, "Ö", "O")
+        DonenStr = Replace(DonenStr, "ö", "o")
         DonenStr = Replace(DonenStr, "ı", "i")
         DonenStr = Replace(DonenStr, "Ğ", "G")
         DonenStr = Replace(DonenStr, "ğ", "g")
@@ -166,8 +167,8 @@ Public Class Form42
     End Sub
     ''' <summary>
     ''' Reads the workbook row by row from row 2 into DataGridView1 with columns check, number,
-    ''' name, parent phone, unexcused, excused and total. All rows start unselected. Label9 is not
-    ''' reset here.
+    ''' name, parent phone, unexcused, excused and total. All rows start unselected. Label9 and the
+    ''' built messages are reset here.
     ''' </summary>
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim Baslamis As String, Girdi As Boolean, Xuyg, Xact, Check_Sheet As Object, VeriSatiri As Integer, Taranan_Ogrenci_Adi_Soyadi As String
@@ -183,11 +184,15 @@ Public Class Form42
             ' A hidden Excel instance is started. The opened report becomes the active sheet,
             ' which is the sheet Xact.Cells reads.
             Xact = CreateObject("Excel.Application")
+            Try
             Xact.Visible = False
             Xuyg = Xact.Workbooks.Add
             Check_Sheet = Xuyg.Worksheets(1)
             Xact.Workbooks.Open(Trim(TextBox1.Text))
             DataGridView1.Rows.Clear()
+            Label9.Text = "0"
+            DataGridView2.Rows.Clear()
+            Label12.Text = "0"
             Do While Girdi = True
                 ' Report columns are fixed: 3 is the student number, 4 the name, 10 the unexcused
                 ' days and 13 the excused days. An empty absence cell becomes 0.
@@ -221,10 +226,12 @@ Public Class Form42
                     VeriSatiri = VeriSatiri + 1
                 End If
             Loop
+            Finally
             ' Closes every workbook this instance opened, including the blank one from
             ' Workbooks.Add, then ends Excel.
             Xact.Workbooks.Close()
             Xact.Quit()
+            End Try
             ExcelBekle.Visible = False
         End If
     End Sub

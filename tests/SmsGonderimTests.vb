@@ -207,8 +207,8 @@ Public Class SmsGonderimTests
             ogr.Insert(no, "Ogrenci " & no, "6-A", Today, "", "Veli " & no, "Annesi", Today, "5321000" & no)
         Next
         Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", DevamsizlikSms(BeldaZa.My.MyProject.Forms.Form42, "eokul_ortaokul_devamsizlik.xls", 0, 3, 10))
-        Assert.Equal({"5321000501|ORNEKOKUL|Degerli velimiz, Ögrencimiz Can KOC icin devamsizlik bilgisi, ÖZURSUZ:1 gun ÖZURLU:2 gun TOPLAM:3 gundur. Bilginize sunariz.",
-                      "5321000602|ORNEKOKUL|Degerli velimiz, Ögrencimiz Naz ERDOGAN icin devamsizlik bilgisi, ÖZURSUZ:7 gun ÖZURLU:3 gun TOPLAM:10 gundur. Bilginize sunariz."}, Gelenler(SonMesajId()))
+        Assert.Equal({"5321000501|ORNEKOKUL|Degerli velimiz, Ogrencimiz Can KOC icin devamsizlik bilgisi, OZURSUZ:1 gun OZURLU:2 gun TOPLAM:3 gundur. Bilginize sunariz.",
+                      "5321000602|ORNEKOKUL|Degerli velimiz, Ogrencimiz Naz ERDOGAN icin devamsizlik bilgisi, OZURSUZ:7 gun OZURLU:3 gun TOPLAM:10 gundur. Bilginize sunariz."}, Gelenler(SonMesajId()))
         Assert.Equal("Velinin Cebine|" & SonMesajId() & "|2", SonGecmis())
     End Sub
 End Class
