@@ -375,8 +375,8 @@ Public Class Form50
             ozur_dizi = WebBrowser1.Document.GetElementById("ozurler").InnerText
             vekil_dizi = WebBrowser1.Document.GetElementById("vekiller").InnerText
             ders_adi = WebBrowser1.Document.GetElementById("ders_adlari").InnerText
-            ' "-" in yok_idler means there are no records; then the grid stays empty and the chart
-            ' is not repainted.
+            ' "-" in yok_idler means there are no records; then the grid stays empty and only free
+            ' and missing lessons are painted.
             If yoklama_idler <> "-" Then
                 yoklama_id_dizi_dizi = yoklama_idler.Split("|")
                 ogrenci_id_dizi_dizi = ogrenci_idler.Split("|")
@@ -413,6 +413,8 @@ Public Class Form50
                     Next
                 End If
                 puantaj_doldur()
+            Else
+                bos_ders_isle()
             End If
         End If
         Return 1
@@ -426,7 +428,7 @@ Public Class Form50
     ''' which is why puantaj_doldur calls this last.
     ''' </summary>
     Public Function bos_ders_isle()
-        If (DataGridView2.Rows.Count = 0) Or (BOSDERSLER.Rows.Count = 0) Then
+        If DataGridView2.Rows.Count = 0 Then
             ExcelBekle.Visible = False
             Return 1
         End If
@@ -1171,7 +1173,9 @@ Public Class Form50
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' Ten-minute refresh of the record list and chart, started in Form50_Shown.
+        ' Ten-minute refresh of the record list and chart, started in Form50_Shown. Skipped while
+        ' the wait label shows, since another request may still be waiting on the page.
+        If ExcelBekle.Visible Then Exit Sub
         getir()
     End Sub
 End Class
