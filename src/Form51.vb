@@ -76,7 +76,11 @@ Public Class Form51
         ' comma is at index 20, the ID is the 7 characters at indices 13 to 19.
         Sonuc = http.ResponseText
         i = Sonuc.IndexOf(",")
-        Mesaj_ID = Sonuc.Substring(13, i - 13)
+        If i >= 13 Then
+            Mesaj_ID = Sonuc.Substring(13, i - 13)
+        Else
+            Mesaj_ID = ""
+        End If
         ' Reads the status code the same way Kod_Bul does.
         n = Sonuc.IndexOf("Code") + 6
         Mesaj = Sonuc.Substring(n, 3)
