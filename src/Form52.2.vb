@@ -162,7 +162,7 @@ Partial Class Form52
     ''' column 0, the two cell colours and the counter change together.
     ''' </summary>
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If DataGridView1.Rows.Count = 0 Then
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         Else
             If DataGridView1.CurrentRow.Cells(0).Value = False Then
@@ -193,7 +193,7 @@ Partial Class Form52
     ''' Same toggle as for DataGridView1, applied to DataGridView4 and secilen_sinif_sayisi.
     ''' </summary>
     Private Sub DataGridView4_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellClick
-        If DataGridView4.Rows.Count = 0 Then
+        If DataGridView4.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         Else
             If DataGridView4.CurrentRow.Cells(0).Value = False Then
