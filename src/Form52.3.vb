@@ -25,6 +25,7 @@ Partial Public Class Form52
             ' Late-bound COM, so exapp.Cells below addresses the active sheet of the workbook just
             ' opened.
             Dim exapp As Object = CreateObject("Excel.Application")
+            Try
             exapp.Visible = False
             exapp.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory & "\Guncel\guncel.xlsx")
 
@@ -86,35 +87,35 @@ Partial Public Class Form52
 
                 '5. Satırdaki ders tarihlerine karşılık olan kolonu belirliyor
                 If (Trim(gun) = "PAZARTESİ") Then
-                    ' Day names must match exactly, including the Turkish letters. The row-5 text
-                    ' must be at least two characters long, because Substring(0, 2) throws on
-                    ' shorter text; only those two characters, trimmed, are kept.
+                    ' Day names must match exactly, including the Turkish letters. Only the first
+                    ' two characters of the row-5 text, trimmed, are kept; shorter or empty text
+                    ' is kept as it is.
                     gun_aciklama = exapp.Cells(5, ex).Value
-                    PAZARTESI.Rows.Add(Trim(gun_aciklama.Substring(0, 2)))
+                    PAZARTESI.Rows.Add(Trim(Strings.Left(gun_aciklama, 2)))
                 End If
                 If (Trim(gun) = "SALI") Then
                     gun_aciklama = exapp.Cells(5, ex).Value
-                    SALI.Rows.Add(Trim(gun_aciklama.Substring(0, 2)))
+                    SALI.Rows.Add(Trim(Strings.Left(gun_aciklama, 2)))
                 End If
                 If (Trim(gun) = "ÇARŞAMBA") Then
                     gun_aciklama = exapp.Cells(5, ex).Value
-                    CARSAMBA.Rows.Add(Trim(gun_aciklama.Substring(0, 2)))
+                    CARSAMBA.Rows.Add(Trim(Strings.Left(gun_aciklama, 2)))
                 End If
                 If (Trim(gun) = "PERŞEMBE") Then
                     gun_aciklama = exapp.Cells(5, ex).Value
-                    PERSEMBE.Rows.Add(Trim(gun_aciklama.Substring(0, 2)))
+                    PERSEMBE.Rows.Add(Trim(Strings.Left(gun_aciklama, 2)))
                 End If
                 If (Trim(gun) = "CUMA") Then
                     gun_aciklama = exapp.Cells(5, ex).Value
-                    CUMA.Rows.Add(Trim(gun_aciklama.Substring(0, 2)))
+                    CUMA.Rows.Add(Trim(Strings.Left(gun_aciklama, 2)))
                 End If
                 If (Trim(gun) = "CUMARTESİ") Then
                     gun_aciklama = exapp.Cells(5, ex).Value
-                    CUMARTESI.Rows.Add(Trim(gun_aciklama.Substring(0, 2)))
+                    CUMARTESI.Rows.Add(Trim(Strings.Left(gun_aciklama, 2)))
                 End If
                 If (Trim(gun) = "PAZAR") Then
                     gun_aciklama = exapp.Cells(5, ex).Value
-                    PAZAR.Rows.Add(Trim(gun_aciklama.Substring(0, 2)))
+                    PAZAR.Rows.Add(Trim(Strings.Left(gun_aciklama, 2)))
                 End If
 
                 ex = ex + 1
@@ -166,6 +167,12 @@ Partial Public Class Form52
 
             exapp.Workbooks.Close()
             exapp.Quit()
+            Catch hata As Exception
+                ExcelBekle.Visible = False
+                exapp.Workbooks.Close()
+                exapp.Quit()
+                Throw
+            End Try
         End If
     End Sub
 
