@@ -65,6 +65,7 @@ Partial Public Class Form52
         ' Late-bound Excel instance, kept hidden. Cells below refers to the active sheet of the
         ' most recently opened workbook.
         Dim excel As Object = CreateObject("Excel.Application")
+        Try
         excel.Visible = False
         ' Slots 1 to 7 hold the Monday to Sunday lesson counts as text. Slots 0 and 8 are not
         ' used.
@@ -78,6 +79,8 @@ Partial Public Class Form52
                 MsgBox("          Ice Aktarmis Oldugunuz, ORTAOGRETIM Siniflarina Gore Carsaf Liste Excel Dosyasi Hatali veya Nordazo Programi Tarafindan Olusturulmus Bir Dosya Degil.", MsgBoxStyle.OkOnly, "Hata")
                 excel.Workbooks.Close()
                 excel.Quit()
+                excel = Nothing
+                Return
             Else
                 ' Class names run down column C from row 6. Each row gets an unticked checkbox and
                 ' a level tag, so classes from both files can share one grid.
@@ -151,6 +154,8 @@ Partial Public Class Form52
                     MsgBox("          ORTAOGRETIM Sinif Carsaf Excel Tablonuzda Haftanin Gunlerine Ait Ders Bulunamadi.", MsgBoxStyle.OkOnly, "Hata")
                     excel.Workbooks.Close()
                     excel.Quit()
+                    excel = Nothing
+                    Return
                 Else
                     ' The busiest day decides the grid width: counts 8, 8, 7, 8, 6, 0, 0 give
                     ' ders_sayisi 8. The counts are stored as text, and comparing them with the
@@ -205,8 +210,7 @@ Partial Public Class Form52
         End If
 
         ' The primary pass mirrors the secondary one, using the 3 day grids, DataGridView7 and
-        ' DataGridView8. Here each failure hides the indicator, quits Excel and returns at once,
-        ' skipping the shared cleanup at the end.
+        ' DataGridView8. Here each failure hides the indicator, quits Excel and returns at once.
         If control2 = True Then
             ' Opening this workbook makes it the active one, so the Cells reads below come from
             ' the primary file even when the secondary file was read first.
@@ -216,6 +220,7 @@ Partial Public Class Form52
                 MsgBox("          Ice Aktarmis Oldugunuz, ILKOGRETIM Siniflarina Gore Carsaf Liste Excel Dosyasi Hatali veya Nordazo Programi Tarafindan Olusturulmus Bir Dosya Degil.", MsgBoxStyle.OkOnly, "Hata")
                 excel.Workbooks.Close()
                 excel.Quit()
+                excel = Nothing
                 Return
             End If
             ' Primary classes are appended after any secondary classes in the same grid and tagged
@@ -280,6 +285,7 @@ Partial Public Class Form52
                 MsgBox("          ILKOGRETIM Sinif Carsaf Excel Tablonuzda Haftanin Gunlerine Ait Ders Bulunamadi.", MsgBoxStyle.OkOnly, "Hata")
                 excel.Workbooks.Close()
                 excel.Quit()
+                excel = Nothing
                 Return
             End If
 
@@ -330,11 +336,15 @@ Partial Public Class Form52
 
 
         End If
+        Finally
         ' Workbooks.Close closes every workbook the instance opened, so this one call releases
         ' both files before Excel is quit.
-        excel.Workbooks.Close()
-        excel.Quit()
+        If excel IsNot Nothing Then
+            excel.Workbooks.Close()
+            excel.Quit()
+        End If
         ExcelBekle.Visible = False
+        End Try
 
     End Sub
 
