@@ -53,6 +53,7 @@ Partial Public Class Form52
         ' Excel is driven through late-bound COM, so every call below is resolved at run time. A
         ' misspelt member would only fail when that line runs.
         Excel_Application = CreateObject("Excel.Application")
+        Try
         Excel_Application.Visible = False
         ' The progress counter starts at 1 and is shared by both passes. Primary classes therefore
         ' continue the count after the middle school ones, for example 4/6 after three middle
@@ -66,13 +67,13 @@ Partial Public Class Form52
             ' id. The middle school lesson count is written into it before any middle school class
             ' is sent.
             WebBrowser1.Document.GetElementById("ders_sayisi_s").InnerText = ders_sayisi_orta
-            ' sayac_ek picks the Excel row, and in this pass it advances for every row of
-            ' DataGridView4, whether ticked or not and of either level. The class at grid index 2
-            ' is therefore read from Excel row 8.
+            ' sayac_ek picks the Excel row, and in this pass it advances for every ORT row of
+            ' DataGridView4, whether ticked or not. The third ORT class in grid order is therefore
+            ' read from Excel row 8.
             sayac_ek = 0
             For i = 0 To DataGridView4.Rows.Count - 1
                 ' Column 0 is the tick box and column 2 the school level. Rows of the other level
-                ' or unticked rows are skipped here, but they still advance sayac_ek.
+                ' or unticked rows are skipped here. Unticked ORT rows still advance sayac_ek.
                 If DataGridView4.Rows(i).Cells(0).Value = True And DataGridView4.Rows(i).Cells(2).Value = "ORT" Then
                     sinif_adi = DataGridView4.Rows(i).Cells(1).Value
                     ' Reading starts at column 5 (E). The index keeps increasing across all seven
@@ -243,9 +244,11 @@ Partial Public Class Form52
                         sayac_excel = sayac_excel + 1
                     End If
                 End If
-                ' This sits outside the ticked-and-ORT check, so every grid row moves the middle
-                ' school row offset.
-                sayac_ek = sayac_ek + 1
+                ' This sits outside the ticked-and-ORT check, so every ORT grid row moves the
+                ' middle school row offset.
+                If DataGridView4.Rows(i).Cells(2).Value = "ORT" Then
+                    sayac_ek = sayac_ek + 1
+                End If
             Next
         End If
         ' If the middle school pass ran, its workbook is still open here. Opening the primary
@@ -411,7 +414,7 @@ Partial Public Class Form52
                         sayac_excel = sayac_excel + 1
                     End If
                 End If
-                ' Unlike the middle school pass, only ILK rows advance the offset. The Excel row
+                ' As in the middle school pass, only ILK rows advance the offset. The Excel row
                 ' therefore counts primary classes in grid order, whether ticked or not, and
                 ' middle school rows in between do not shift it.
                 If DataGridView4.Rows(i).Cells(2).Value = "ILK" Then
@@ -420,14 +423,21 @@ Partial Public Class Form52
             Next
         End If
         ' This point is reached whenever no send failed, including when neither workbook existed
-        ' and nothing was sent.
+        ' and nothing was sent. The success message is shown only when a workbook was read.
         ExcelBekle.Visible = False
-        MsgBox("          Secili Siniflara Ait Ders Programlari Basariyla Online Sisteme Gonderildi.", MsgBoxStyle.OkOnly, "Islem Basarili")
+        If orta_var = True Or ilk_var = True Then
+            MsgBox("          Secili Siniflara Ait Ders Programlari Basariyla Online Sisteme Gonderildi.", MsgBoxStyle.OkOnly, "Islem Basarili")
+        End If
         ExcelBekle.Text = "Lutfen Bekleyiniz..."
         ' Workbooks.Close closes every workbook opened above before Excel is quit, leaving no
         ' hidden Excel instance behind.
         Excel_Application.Workbooks.Close()
         Excel_Application.Quit()
+        Catch
+            Excel_Application.Workbooks.Close()
+            Excel_Application.Quit()
+            Throw
+        End Try
 
     End Sub
 End Class
