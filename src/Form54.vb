@@ -51,6 +51,7 @@ Public Class Form54
         Dim toplam As Decimal
 
         xlapp = CreateObject("Excel.Application")
+        Try
         xlapp.Visible = False
         ' The Cells calls below read from Excel's active sheet. After Open, that is the sheet
         ' active in the opened file, not the blank workbook added here.
@@ -91,7 +92,7 @@ Public Class Form54
                 toplam = xlapp.Cells(satir + 2, 11).Value
             End If
 
-            If yonetmelik_donemi <> "BITTI" Then
+            If yonetmelik_donemi <> "BITTI" And yonetmelik_donemi <> "" Then
                 DataGridView1.Rows.Add(kurum, isim, ozursuz, ozurlu, toplam)
             End If
 
@@ -106,13 +107,16 @@ Public Class Form54
             If yonetmelik_donemi = "BITTI" Then
                 devam = False
             End If
+            If yonetmelik_donemi = "" Then satir = satir + 1
 
         End While
 
+        Finally
         ' Workbooks.Close closes every open workbook, including the blank one added above. Quit
         ' then ends the hidden Excel instance.
         xlapp.Workbooks.Close()
         xlapp.Quit()
+        End Try
         ExcelBekle.Visible = False
 
     End Sub
@@ -171,6 +175,7 @@ Public Class Form54
 
         Dim dbEngine As New DAO.DBEngine()
         Dim myDb As DAO.Database = dbEngine.OpenDatabase(dPath)
+        Try
 
         Dim flds() As DAO.Field
         ReDim flds(10)
@@ -209,7 +214,9 @@ Public Class Form54
 
         Next
 
+        Finally
         myDb.Close()
+        End Try
 
 
         ExcelBekle.Visible = False
