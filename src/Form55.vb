@@ -20,6 +20,7 @@ Public Class Form55
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         OpenFD.InitialDirectory = 0
         OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.RestoreDirectory = True
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim DialogGO As New DialogResult
         DialogGO = OpenFD.ShowDialog()
@@ -50,6 +51,7 @@ Public Class Form55
         ' thread.
         ExcelBekle.Refresh()
         objexcel = CreateObject("Excel.Application") 'Yeni bir Excel uygulamasi olutur.
+        Try
         objexcel.Visible = False 'Excel nesnesi diyalog penceresini görünür yapma 
         objwb = objexcel.Workbooks.Add 'Yeni bir Workbook nesnesine atama yap 
         objws = objwb.Worksheets(1) 'WorkSheet nesnesine atama yap
@@ -81,9 +83,11 @@ Public Class Form55
             End If
         Loop
         'Öðrenci bilgilerinin düzenlenmesi bitiyor
+        Finally
         objexcel.Workbooks.Close
         objexcel.Quit
         ExcelBekle.Visible = False
+        End Try
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
