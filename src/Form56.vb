@@ -226,7 +226,7 @@ Public Class Form56
 
         End Select
 
-        CallJS("document.forms[0].target = _self;")
+        CallJS("document.forms[0].target = '_self';")
         ' No BEKLE follows this call. The user watches the page and presses Button11 once the
         ' portal's home page is showing.
         CallJS(sNumber1 + sNumber2)
