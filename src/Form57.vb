@@ -228,10 +228,10 @@ Public Class Form57
             Me.Dispose()
             Exit Sub
         End If
-        gelen_durum = WebBrowser1.Document.GetElementById("gelen_ogr").InnerText
+        gelen_durum = WebBrowser1.Document.GetElementById("gelen_ogr").InnerText & ""
 
-        idler = WebBrowser1.Document.GetElementById("gelen_num").InnerText
-        son_bulunan_dersno = WebBrowser1.Document.GetElementById("gelen_id").InnerText
+        idler = WebBrowser1.Document.GetElementById("gelen_num").InnerText & ""
+        son_bulunan_dersno = WebBrowser1.Document.GetElementById("gelen_id").InnerText & ""
 
 
         siniflar_dizi = gelen_durum.Split("|")
@@ -243,7 +243,7 @@ Public Class Form57
         ' Element i of the three lists belongs to the same student. The loop count comes from the
         ' id list, so the name and number lists need at least as many elements. For example, ids
         ' "11|12", numbers "5|7" and names "A|B" give two rows.
-        If iseni_dizi.Length > 0 Then
+        If Len(son_bulunan_dersno) > 0 Then
             For i = 0 To iseni_dizi.Length - 1
                 ' The cells go in grid column order: hidden id, number, name, status.
                 ' Button1_Click and the matching loop below read the cells by these indices.
