@@ -63,8 +63,9 @@ Partial Public Class Form62
         sonuc_yazi = Objhttp.ResponseText
         'sistemden cevap geldi, geri gelen cevap içinden gereken bilgiler kelimeler alınıp değerlendiriliyor
         id_son = sonuc_yazi.IndexOf(",")
-        Mesaj_ID = sonuc_yazi.Substring(13, id_son - 13)
         id_bas = sonuc_yazi.IndexOf("Code") + 6
+        If id_son < 13 OrElse id_bas < 6 OrElse id_bas + 3 > sonuc_yazi.Length Then Return ""
+        Mesaj_ID = sonuc_yazi.Substring(13, id_son - 13)
         sunucunun_cevabı = sonuc_yazi.Substring(id_bas, 3)
         Return sunucunun_cevabı
 
@@ -98,7 +99,8 @@ Partial Public Class Form62
     Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim Str_ As String
         Str_ = Replace(GelenStr, "İ", "I")
-        Str_ = Replace(Str_, "İ", "I")
+        Str_ = Replace(Str_, "Ö", "O")
+        Str_ = Replace(Str_, "ö", "o")
         Str_ = Replace(Str_, "ı", "i")
         Str_ = Replace(Str_, "Ğ", "G")
         Str_ = Replace(Str_, "ğ", "g")
@@ -154,6 +156,7 @@ Partial Public Class Form62
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", 0, "HATA")
             Me.Dispose()
+            Return 1
         End If
         with_eoy = icerik_eoy.Split(("|"))
         If with_eoy.Length > 0 Then
@@ -254,6 +257,7 @@ Partial Public Class Form62
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()
+            If Me.IsDisposed Then Exit Sub
             ogrenci_getir()
             islemyap = True
             DataGridView1.Columns(0).Visible = False
