@@ -56,6 +56,7 @@ Public Class Form64
                    "Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse " + _
                    "Musteri Hizmetlerimizi Arayiniz.", MsgBoxStyle.OkOnly, "HATA")
             Dispose()
+            Return 0
         End If
         eoyliste = icerik.Split("|")
         If eoyliste.Length > 0 Then
@@ -101,6 +102,7 @@ Public Class Form64
         ExcelBekle.Refresh()
         'exceli actiriyoruz
         excel = CreateObject("Excel.Application")
+        Try
         excel.Visible = False
         'kitap aciyoruz
         sayfa = excel.Workbooks.Add()
@@ -136,8 +138,10 @@ Public Class Form64
             End If
 
         Loop
-        excel.Workbooks.Close()
-        excel.Quit()
+        Finally
+            excel.Workbooks.Close()
+            excel.Quit()
+        End Try
         ExcelBekle.Visible = False
     End Sub
 
