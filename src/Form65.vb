@@ -85,6 +85,7 @@ Public Class Form65
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "HATA")
             Me.Dispose()
+            Return 1
         End If
         eoy_dizi = eoy_yazi.Split("|")
         If eoy_dizi.Length > 0 Then
@@ -137,6 +138,7 @@ Public Class Form65
             ' Late-bound Excel instance, hidden while it works; it is closed and quit at the end
             ' of this handler.
             Dim ExcelApp As Object = CreateObject("Excel.Application", "")
+            Try
             ExcelApp.Visible = False
             Dim ExcelWs As Object
             ExcelWs = ExcelApp.Workbooks.Add
@@ -177,9 +179,11 @@ Public Class Form65
                 End If
 
             Loop
+            Finally
             ' Closes every open workbook, the blank one included, before quitting Excel.
             ExcelApp.Workbooks.Close()
             ExcelApp.Quit()
+            End Try
             ExcelBekle.Visible = False
         End If
     End Sub
