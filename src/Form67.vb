@@ -63,11 +63,11 @@ Public Class Form67
             sinifi = OgrencilerDataGridView.Rows(i).Cells(2).Value
             ogrenci = OgrencilerDataGridView.Rows(i).Cells(1).Value
 
-            veliadisoyadi = OgrencilerDataGridView.Rows(i).Cells(5).Value
-            yakinlik = OgrencilerDataGridView.Rows(i).Cells(6).Value
+            veliadisoyadi = If(IsDBNull(OgrencilerDataGridView.Rows(i).Cells(5).Value), Nothing, OgrencilerDataGridView.Rows(i).Cells(5).Value)
+            yakinlik = If(IsDBNull(OgrencilerDataGridView.Rows(i).Cells(6).Value), Nothing, OgrencilerDataGridView.Rows(i).Cells(6).Value)
 
-            veli_cep = OgrencilerDataGridView.Rows(i).Cells(8).Value
-            ogrid = OgrencilerDataGridView.Rows(i).Cells(4).Value
+            veli_cep = If(IsDBNull(OgrencilerDataGridView.Rows(i).Cells(8).Value), Nothing, OgrencilerDataGridView.Rows(i).Cells(8).Value)
+            ogrid = If(IsDBNull(OgrencilerDataGridView.Rows(i).Cells(4).Value), Nothing, OgrencilerDataGridView.Rows(i).Cells(4).Value)
             DataGridView1.Rows.Add(ogrenci, sinifi, veliadisoyadi, yakinlik, ogrid, veli_cep, ogrencikodu)
         Next
 
