@@ -374,6 +374,8 @@ buraya:
         YeniStr = Replace(YeniStr, "ç", "c")
         YeniStr = Replace(YeniStr, "Ü", "U")
         YeniStr = Replace(YeniStr, "ü", "u")
+        YeniStr = Replace(YeniStr, "Ö", "O")
+        YeniStr = Replace(YeniStr, "ö", "o")
 
         Return YeniStr
     End Function

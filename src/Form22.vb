@@ -30,7 +30,8 @@ Public Class Form22
         Dim geciciStr As String
 
         geciciStr = Replace(GelenStr, "İ", "I")
-        geciciStr = Replace(geciciStr, "İ", "I")
+        geciciStr = Replace(geciciStr, "Ö", "O")
+        geciciStr = Replace(geciciStr, "ö", "o")
         geciciStr = Replace(geciciStr, "ı", "i")
         geciciStr = Replace(geciciStr, "Ğ", "G")
         geciciStr = Replace(geciciStr, "ğ", "g")

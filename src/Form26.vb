@@ -147,7 +147,8 @@ Public Class Form26
         Dim YeniStr As String
 
         YeniStr = Replace(GelenStr, "İ", "I")
-        YeniStr = Replace(YeniStr, "İ", "I")
+        YeniStr = Replace(YeniStr, "Ö", "O")
+        YeniStr = Replace(YeniStr, "ö", "o")
         YeniStr = Replace(YeniStr, "ı", "i")
         YeniStr = Replace(YeniStr, "Ğ", "G")
         YeniStr = Replace(YeniStr, "ğ", "g")

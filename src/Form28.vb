@@ -128,7 +128,8 @@ Public Class Form28
         Dim Temp As String
 
         Temp = Replace(GelenStr, "İ", "I")
-        Temp = Replace(Temp, "İ", "I")
+        Temp = Replace(Temp, "Ö", "O")
+        Temp = Replace(Temp, "ö", "o")
         Temp = Replace(Temp, "ı", "i")
         Temp = Replace(Temp, "Ğ", "G")
         Temp = Replace(Temp, "ğ", "g")

@@ -14,7 +14,8 @@ Partial Public Class Form29
     Public Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim tmp As String
         tmp = Replace(GelenStr, "İ", "I")
-        tmp = Replace(tmp, "İ", "I")
+        tmp = Replace(tmp, "Ö", "O")
+        tmp = Replace(tmp, "ö", "o")
         tmp = Replace(tmp, "ı", "i")
         tmp = Replace(tmp, "Ğ", "G")
         tmp = Replace(tmp, "ğ", "g")

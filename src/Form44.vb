@@ -29,7 +29,8 @@ Public Class Form44
     Public Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim GuncelStr As String
         GuncelStr = Replace(GelenStr, "İ", "I")
-        GuncelStr = Replace(GuncelStr, "İ", "I")
+        GuncelStr = Replace(GuncelStr, "Ö", "O")
+        GuncelStr = Replace(GuncelStr, "ö", "o")
         GuncelStr = Replace(GuncelStr, "ı", "i")
         GuncelStr = Replace(GuncelStr, "Ğ", "G")
         GuncelStr = Replace(GuncelStr, "ğ", "g")

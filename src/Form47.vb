@@ -53,7 +53,8 @@ Public Class Form47
     Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim TRHarfsiz As String
         TRHarfsiz = Replace(GelenStr, "İ", "I")
-        TRHarfsiz = Replace(TRHarfsiz, "İ", "I")
+        TRHarfsiz = Replace(TRHarfsiz, "Ö", "O")
+        TRHarfsiz = Replace(TRHarfsiz, "ö", "o")
         TRHarfsiz = Replace(TRHarfsiz, "ı", "i")
         TRHarfsiz = Replace(TRHarfsiz, "Ğ", "G")
         TRHarfsiz = Replace(TRHarfsiz, "ğ", "g")

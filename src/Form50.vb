@@ -621,7 +621,8 @@ Public Class Form50
     ''' </summary>
     Function TRKarakterTemizle(ByVal GelenStr As String) As String
         Dim TRTemiz As String = Replace(GelenStr, "İ", "I")
-        TRTemiz = Replace(TRTemiz, "İ", "I")
+        TRTemiz = Replace(TRTemiz, "Ö", "O")
+        TRTemiz = Replace(TRTemiz, "ö", "o")
         TRTemiz = Replace(TRTemiz, "ı", "i")
         TRTemiz = Replace(TRTemiz, "Ğ", "G")
         TRTemiz = Replace(TRTemiz, "ğ", "g")

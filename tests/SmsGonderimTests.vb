@@ -64,7 +64,7 @@ Public Class SmsGonderimTests
             f25.Button7.PerformClick()
             Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", d.SonMesaj)
         End Using
-        Assert.Equal({"5051112233|ORNEKOKUL|Sayin Gul Isik, ögretmenler kurulu yarin saat 15:00'te & salonda."}, Gelenler(SonMesajId()))
+        Assert.Equal({"5051112233|ORNEKOKUL|Sayin Gul Isik, ogretmenler kurulu yarin saat 15:00'te & salonda."}, Gelenler(SonMesajId()))
         Assert.Equal("Ogretmen Cebine|" & SonMesajId() & "|1", SonGecmis())
     End Sub
 
@@ -158,7 +158,7 @@ Public Class SmsGonderimTests
         End Using
         Dim gelen = Gelenler(veliyeId)
         Assert.Equal(1, gelen.Length)
-        Assert.StartsWith("5321112233|ORNEKOKUL|Sayin Ali Sahin Velisi oldugunuz okulumuzun 9-A ögrencilerinden 1203 numarali Zeynep Sahin asagida", gelen(0))
+        Assert.StartsWith("5321112233|ORNEKOKUL|Sayin Ali Sahin Velisi oldugunuz okulumuzun 9-A ogrencilerinden 1203 numarali Zeynep Sahin asagida", gelen(0))
         Assert.EndsWith("rica ederim. Devamsiz gunler: 11.03, 12.03", gelen(0))
         Assert.Equal("Velinin Cebine|" & veliyeId & "|1", veliyeGecmis)
         Assert.Equal({"5301112233" & gelen(0).Substring(10)}, Gelenler(SonMesajId()))
