@@ -108,9 +108,8 @@ Public Class Form22
 
         ' The bands are 1-160, 161-306, 307-459, 460-612, 613-765 and 766-918, giving 1 to 6
         ' segments. For example, 154 plain characters gives 160, which is 1 segment with 0 left,
-        ' and 155 characters gives 161, which is 2 segments. A total above 918 matches no band, so
-        ' the labels and KacMesaj keep their previous values. The return value is always 1, and
-        ' callers ignore it.
+        ' and 155 characters gives 161, which is 2 segments. Above 918 the segments go on in steps
+        ' of 153. The return value is always 1, and callers ignore it.
         If Toplam > 0 And Toplam < 161 Then
             Label4.Text = Toplam & "/160"
             Label5.Text = "1 Mesaj icin " & 160 - Toplam & " karakter daha yazabilirsiniz."
@@ -145,6 +144,10 @@ Public Class Form22
             Label4.Text = Toplam & "/918"
             Label5.Text = "6 Mesaj icin " & 918 - Toplam & " karakter daha yazabilirsiniz."
             KacMesaj = 6
+        ElseIf Toplam > 918 Then
+            KacMesaj = CInt(Math.Ceiling(Toplam / 153))
+            Label4.Text = Toplam & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - Toplam & " karakter daha yazabilirsiniz."
         End If
 
         hesaplaTR = 1
@@ -206,6 +209,10 @@ Public Class Form22
             Label4.Text = Toplam & "/918"
             Label5.Text = "6 Mesaj icin " & 918 - Toplam & " karakter daha yazabilirsiniz."
             KacMesaj = 6
+        ElseIf Toplam > 918 Then
+            KacMesaj = CInt(Math.Ceiling(Toplam / 153))
+            Label4.Text = Toplam & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - Toplam & " karakter daha yazabilirsiniz."
         End If
 
         HesaplaGenel = 1

@@ -243,11 +243,17 @@ Public Class Form26
             Return 1
         End If
 
-        ' Above 918 no band matches, so both labels and KacMesaj keep their previous values.
+        ' Above 918 the next branch goes on in steps of 153.
         If ToSay > 765 And ToSay < 919 Then
             Label4.Text = ToSay & "/918"
             Label5.Text = "6 Mesaj icin " & (918 - ToSay) & " karakter daha yazabilirsiniz."
             KacMesaj = 6
+        End If
+
+        If ToSay > 918 Then
+            KacMesaj = CInt(Math.Ceiling(ToSay / 153))
+            Label4.Text = ToSay & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - ToSay & " karakter daha yazabilirsiniz."
         End If
         ' The last band has no Return of its own and reaches this shared one.
         Return 1
@@ -316,6 +322,12 @@ Public Class Form26
             Label4.Text = ToSay & "/918"
             Label5.Text = "6 Mesaj icin " & (918 - ToSay) & " karakter daha yazabilirsiniz."
             KacMesaj = 6
+        End If
+
+        If ToSay > 918 Then
+            KacMesaj = CInt(Math.Ceiling(ToSay / 153))
+            Label4.Text = ToSay & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - ToSay & " karakter daha yazabilirsiniz."
         End If
         Return 1
 

@@ -314,6 +314,12 @@ Public Class Form28
             KacMesaj = 6
         End If
 
+        If sonuc > 918 Then
+            KacMesaj = CInt(Math.Ceiling(sonuc / 153))
+            Label4.Text = sonuc & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - sonuc & " karakter daha yazabilirsiniz."
+        End If
+
 
         HesaplaGenel = 1
     End Function

@@ -3,8 +3,8 @@ Partial Public Class Form29
 
     ''' <summary>
     ''' These hold the number of SMS parts last worked out for the student, parent and teacher
-    ''' texts. Only the counting methods below set them, and they start at 0. If the count goes past
-    ''' 918, no branch assigns them, so they keep the value from the previous call.
+    ''' texts. Only the counting methods below set them, and they start at 0. Past 918 the parts go
+    ''' on in steps of 153.
     ''' </summary>
     Dim KacMesaj_OGR As Integer, KacMesaj_VELI As Integer, KacMesaj_OGRETMEN As Integer
     ''' <summary>
@@ -103,9 +103,14 @@ Partial Public Class Form29
             Label30.Text = "6 Mesaj icin " & 918 - c & " karakter daha yazabilirsiniz."
             KacMesaj_OGR = 6
             Return 1
+        ElseIf c > 918 Then
+            KacMesaj_OGR = CInt(Math.Ceiling(c / 153))
+            Label31.Text = c & "/" & KacMesaj_OGR * 153
+            Label30.Text = KacMesaj_OGR & " Mesaj icin " & KacMesaj_OGR * 153 - c & " karakter daha yazabilirsiniz."
+            Return 1
         End If
-        ' This is reached only when c is above 918. Nothing on screen changes, and the method
-        ' still returns 1.
+        ' This is reached only when c is 0. Nothing on screen changes, and the method still
+        ' returns 1.
         Return 1
     End Function
     ''' <summary>
@@ -160,6 +165,11 @@ Partial Public Class Form29
             Label31.Text = c & "/918"
             Label30.Text = "6 Mesaj icin " & 918 - c & " karakter daha yazabilirsiniz."
             KacMesaj_OGR = 6
+            Return 1
+        ElseIf c > 918 Then
+            KacMesaj_OGR = CInt(Math.Ceiling(c / 153))
+            Label31.Text = c & "/" & KacMesaj_OGR * 153
+            Label30.Text = KacMesaj_OGR & " Mesaj icin " & KacMesaj_OGR * 153 - c & " karakter daha yazabilirsiniz."
             Return 1
         End If
         Return 1
@@ -216,6 +226,11 @@ Partial Public Class Form29
             Label32.Text = "6 Mesaj icin " & 918 - c & " karakter daha yazabilirsiniz."
             KacMesaj_VELI = 6
             Return 1
+        ElseIf c > 918 Then
+            KacMesaj_VELI = CInt(Math.Ceiling(c / 153))
+            Label33.Text = c & "/" & KacMesaj_VELI * 153
+            Label32.Text = KacMesaj_VELI & " Mesaj icin " & KacMesaj_VELI * 153 - c & " karakter daha yazabilirsiniz."
+            Return 1
         End If
         Return 1
     End Function
@@ -239,8 +254,7 @@ Partial Public Class Form29
                 c = c + 1
             End If
         Next
-        ' The highest count shown is 918, with 0 remaining. At 919 or more, no branch matches, so
-        ' Label32, Label33 and KacMesaj_VELI keep what the previous call set.
+        ' From 919 on, the parts go on in steps of 153.
         If c > 0 And c < 161 Then
             Label33.Text = c & "/160"
             Label32.Text = "1 Mesaj icin " & 160 - c & " karakter daha yazabilirsiniz."
@@ -270,6 +284,11 @@ Partial Public Class Form29
             Label33.Text = c & "/918"
             Label32.Text = "6 Mesaj icin " & 918 - c & " karakter daha yazabilirsiniz."
             KacMesaj_VELI = 6
+            Return 1
+        ElseIf c > 918 Then
+            KacMesaj_VELI = CInt(Math.Ceiling(c / 153))
+            Label33.Text = c & "/" & KacMesaj_VELI * 153
+            Label32.Text = KacMesaj_VELI & " Mesaj icin " & KacMesaj_VELI * 153 - c & " karakter daha yazabilirsiniz."
             Return 1
         End If
         Return 1
@@ -327,6 +346,11 @@ Partial Public Class Form29
             Label34.Text = "6 Mesaj icin " & 918 - c & " karakter daha yazabilirsiniz."
             KacMesaj_OGRETMEN = 6
             Return 1
+        ElseIf c > 918 Then
+            KacMesaj_OGRETMEN = CInt(Math.Ceiling(c / 153))
+            Label35.Text = c & "/" & KacMesaj_OGRETMEN * 153
+            Label34.Text = KacMesaj_OGRETMEN & " Mesaj icin " & KacMesaj_OGRETMEN * 153 - c & " karakter daha yazabilirsiniz."
+            Return 1
         End If
         Return 1
     End Function
@@ -383,6 +407,11 @@ Partial Public Class Form29
             Label35.Text = c & "/918"
             Label34.Text = "6 Mesaj icin " & 918 - c & " karakter daha yazabilirsiniz."
             KacMesaj_OGRETMEN = 6
+            Return 1
+        ElseIf c > 918 Then
+            KacMesaj_OGRETMEN = CInt(Math.Ceiling(c / 153))
+            Label35.Text = c & "/" & KacMesaj_OGRETMEN * 153
+            Label34.Text = KacMesaj_OGRETMEN & " Mesaj icin " & KacMesaj_OGRETMEN * 153 - c & " karakter daha yazabilirsiniz."
             Return 1
         End If
         Return 1

@@ -124,6 +124,11 @@ Public Class Form44
             Label5.Text = "6 Mesaj icin " & (918 - toplam) & " karakter daha yazabilirsiniz."
             KacMesaj = 6
             Return 1
+        ElseIf toplam > 918 Then
+            KacMesaj = CInt(Math.Ceiling(toplam / 153))
+            Label4.Text = toplam & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - toplam & " karakter daha yazabilirsiniz."
+            Return 1
         End If
 
         ' Every path returns 1, so callers get no information from the result and rely on the
@@ -193,6 +198,11 @@ Public Class Form44
             Label4.Text = toplam & "/918"
             Label5.Text = "6 Mesaj icin " & (918 - toplam) & " karakter daha yazabilirsiniz."
             KacMesaj = 6
+            Return 1
+        ElseIf toplam > 918 Then
+            KacMesaj = CInt(Math.Ceiling(toplam / 153))
+            Label4.Text = toplam & "/" & KacMesaj * 153
+            Label5.Text = KacMesaj & " Mesaj icin " & KacMesaj * 153 - toplam & " karakter daha yazabilirsiniz."
             Return 1
         End If
 
