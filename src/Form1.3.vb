@@ -52,6 +52,7 @@ Partial Public Class Form1
         If Gun_No = 6 Then Okul_Gunu = "CUMARTESİ"
 
         Dim Excelisi2 = CreateObject("Excel.Application")
+        Try
         Excelisi2.Visible = False
         Excelisi2.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory & "\Guncel\guncel.xlsx")
         ExcelogretmenleriDgv.Rows.Clear()
@@ -61,6 +62,7 @@ Partial Public Class Form1
             MsgBox("          Ice Aktarmis Oldugunuz, Ogretmene Gore Carsaf Liste Excel Dosyasi Hatali veya Nordazo Programi Tarafindan Olusturulmus Bir Dosya Degil. Bu Sebeple Yoklamasini Henuz Gondermemis Olan Ogretmenlere Uyari Mesaji Gonderilemiyor.", vbOKOnly, "UYARI")
             Excelisi2.Workbooks.Close()
             Excelisi2.Quit()
+            Excelisi2 = Nothing
             Exit Sub
 
         End If
@@ -97,6 +99,7 @@ buraya:
         If z1 = -1 Then
             Excelisi2.Workbooks.Close()
             Excelisi2.Quit()
+            Excelisi2 = Nothing
             Exit Sub
         End If
 
@@ -124,8 +127,12 @@ buraya:
             j1 = j1 + 1
         Loop While j1 <= 2000
 
+        Finally
+        If Excelisi2 IsNot Nothing Then
         Excelisi2.Workbooks.Close()
         Excelisi2.Quit()
+        End If
+        End Try
 
 
         If My.Computer.Network.IsAvailable Then

@@ -36,6 +36,7 @@ Public Class Form11
         ExcelBekle.Refresh()
 
         Dim Excel As Object = CreateObject("Excel.Application")
+        Try
         Excel.Visible = False
         Excel.Workbooks.Open(Trim(TextBox1.Text))
 
@@ -47,8 +48,10 @@ Public Class Form11
             Satir = Satir + 1
         Loop
 
+        Finally
         Excel.Workbooks.Close()
         Excel.Quit()
+        End Try
         ExcelBekle.Visible = False
         Label4.Text = DataGridView1.Rows.Count
     End Sub

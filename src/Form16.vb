@@ -36,6 +36,7 @@ Public Class Form16
         ExcelBekle.Refresh()
 
         Dim Excel As Object = CreateObject("Excel.Application")
+        Try
         Excel.Visible = False
         Excel.Workbooks.Open(Trim(TextBox1.Text))
 
@@ -46,8 +47,10 @@ Public Class Form16
             Satir = Satir + 1
         Loop
 
+        Finally
         Excel.Workbooks.Close()
         Excel.Quit()
+        End Try
         ExcelBekle.Visible = False
         Label4.Text = DataGridView1.Rows.Count
     End Sub

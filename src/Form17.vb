@@ -35,6 +35,7 @@ Public Class Form17
         ExcelBekle.Refresh()
 
         Dim Excel As Object = CreateObject("Excel.Application")
+        Try
         Excel.Visible = False
         Excel.Workbooks.Open(Trim(TextBox1.Text))
 
@@ -46,8 +47,10 @@ Public Class Form17
             Satir = Satir + 1
         Loop
 
+        Finally
         Excel.Workbooks.Close()
         Excel.Quit()
+        End Try
         ExcelBekle.Visible = False
         Label4.Text = DataGridView1.Rows.Count
     End Sub

@@ -622,6 +622,7 @@ Public Class Form2
         ' exact trimmed title marks a teacher timetable export, and anything else is rejected.
         ' Excel is closed before the copy so this instance no longer holds the workbook.
         XL = CreateObject("Excel.Application")
+        Try
         XL.Visible = False
         XL.Workbooks.Open(Trim(TextBox8.Text))
 
@@ -630,11 +631,16 @@ Public Class Form2
             ExcelBekle.Visible = False
             XL.Workbooks.Close()
             XL.Quit()
+            XL = Nothing
             Exit Sub
         End If
 
+        Finally
+        If XL IsNot Nothing Then
         XL.Workbooks.Close()
         XL.Quit()
+        End If
+        End Try
 
         KAYNAK = Trim(TextBox8.Text)
 
@@ -759,6 +765,7 @@ Public Class Form2
         Dim HEDEF, KAYNAK As String
         Dim XL
         XL = CreateObject("Excel.Application")
+        Try
         XL.Visible = False
         XL.Workbooks.Open(Trim(TextBox10.Text))
 
@@ -769,11 +776,16 @@ Public Class Form2
             ExcelBekle.Visible = False
             XL.Workbooks.Close()
             XL.Quit()
+            XL = Nothing
             Exit Sub
         End If
 
+        Finally
+        If XL IsNot Nothing Then
         XL.Workbooks.Close()
         XL.Quit()
+        End If
+        End Try
 
         KAYNAK = Trim(TextBox10.Text)
 
@@ -813,6 +825,7 @@ Public Class Form2
         Dim HEDEF, KAYNAK As String
         Dim XL
         XL = CreateObject("Excel.Application")
+        Try
         XL.Visible = False
         XL.Workbooks.Open(Trim(TextBox11.Text))
 
@@ -823,11 +836,16 @@ Public Class Form2
             ExcelBekle.Visible = False
             XL.Workbooks.Close()
             XL.Quit()
+            XL = Nothing
             Exit Sub
         End If
 
+        Finally
+        If XL IsNot Nothing Then
         XL.Workbooks.Close()
         XL.Quit()
+        End If
+        End Try
 
         KAYNAK = Trim(TextBox11.Text)
 

@@ -233,6 +233,7 @@ Public Class Form37
         ExcelBekle.Refresh()
 
         Excel = CreateObject("Excel.Application")
+        Try
         Excel.Visible = False
         Workbook = Excel.Workbooks.Add
         Dim Bir = Workbook.Worksheets(1)
@@ -301,9 +302,11 @@ Public Class Form37
 
         Loop
 
+        Finally
         ' Closes all workbooks and quits the hidden Excel instance started above.
         Excel.Workbooks.Close()
         Excel.Quit()
+        End Try
         ExcelBekle.Visible = False
     End Sub
 

@@ -443,8 +443,9 @@ Public Class Form48
         End If
         Dim ws As Object
         ' Late-bound COM automation starts a hidden Excel instance; Quit is called after each
-        ' file, or directly when neither file exists.
+        ' file, directly when neither file exists, or on an error.
         ws = CreateObject("Excel.Application")
+        Try
         ws.Visible = False
         Dim satir As Integer
         Dim tmp As String
@@ -486,6 +487,11 @@ Public Class Form48
         If cevap = False And cevap2 = False Then
             ws.Quit()
         End If
+        Catch
+            ws.Workbooks.Close()
+            ws.Quit()
+            Throw
+        End Try
         DataGridView2.Columns.Add(cmb)
         ' Each Ogrenciler row carries a class name, so sinif_varmi keeps one row per name; names
         ' are trimmed when added.

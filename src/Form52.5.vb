@@ -68,6 +68,7 @@ Partial Public Class Form52
             ' Excel is driven late-bound through COM, and Cells below refers to the active sheet
             ' of the workbook opened next.
             ExcelObj = CreateObject("Excel.Application")
+            Try
             ExcelObj.Visible = False
             ' The workbook path is built from the process's current directory, so starting the
             ' tool from another folder changes which file is read.
@@ -184,10 +185,12 @@ Partial Public Class Form52
             If gonderildi Then MsgBox("          Ogretmenlerinize Ait Ders Programlari Basariyla Online Sisteme Gonderildi.", MsgBoxStyle.OkOnly, "Islem Basarili")
             ExcelBekle.Text = "Lutfen Bekleyiniz..."
             ExcelBekle.Visible = False
+            Finally
             ' Excel is closed only at this point; the earlier exits return before the workbook was
             ' opened.
             ExcelObj.Workbooks.Close()
             ExcelObj.Quit()
+            End Try
         End If
     End Sub
 End Class
