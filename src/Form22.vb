@@ -322,6 +322,7 @@ Public Class Form22
     ''' moves the Label13 counter by one.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim SecilenSayi As Integer
 

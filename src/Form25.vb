@@ -63,7 +63,7 @@ Public Class Form25
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
 
-        If DataGridView3.Rows.Count = 0 Then Exit Sub
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         If DataGridView3.CurrentRow.Cells(0).Value = False Then
             DataGridView3.CurrentRow.Cells(0).Value = True

@@ -361,6 +361,7 @@ Public Class Form26
     ''' code tests Label13 for "0" instead of recounting rows.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim kactane As Integer
 
         ' The row used is CurrentRow, not e.RowIndex. A checkbox holding Nothing compares as not

@@ -54,7 +54,7 @@ Public Class Form27
     ''' the current row's value and its colours instead.
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
-        If DataGridView3.Rows.Count = 0 Then Exit Sub
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         ' Every group row starts with False from GruplariDoldur, so the first click ticks it.
         If DataGridView3.CurrentRow.Cells(0).Value = False Then
             DataGridView3.CurrentRow.Cells(0).Value = True

@@ -353,6 +353,7 @@ Public Class Form28
     ''' on CurrentRow, not e.RowIndex.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
 
         Dim i As Integer

@@ -280,6 +280,7 @@ Partial Public Class Form29
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
         Dim SecilenKisiSayisi As Integer
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView2.CurrentRow.Cells(0).Value = True Then
             DataGridView2.CurrentRow.Cells(0).Value = False
             DataGridView2.CurrentRow.Cells(0).Style.BackColor = Color.Empty
@@ -308,6 +309,7 @@ Partial Public Class Form29
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
         Dim SecilenKisiSayisi As Integer
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView3.CurrentRow.Cells(0).Value = True Then
             DataGridView3.CurrentRow.Cells(0).Value = False
             DataGridView3.CurrentRow.Cells(0).Style.BackColor = Color.Empty
@@ -336,6 +338,7 @@ Partial Public Class Form29
     ''' </summary>
     Private Sub DataGridView4_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick
         Dim SecilenKisiSayisi As Integer
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView4.CurrentRow.Cells(0).Value = True Then
             DataGridView4.CurrentRow.Cells(0).Value = False
             DataGridView4.CurrentRow.Cells(0).Style.BackColor = Color.Empty

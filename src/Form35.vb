@@ -141,7 +141,7 @@ Public Class Form35
 
     ''' <summary>A click in a row toggles its check, shown by the row's colours.</summary>
     Private Sub DataGridView3_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
-        If DataGridView3.Rows.Count = 0 Then Exit Sub
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         Isaretle(DataGridView3.CurrentRow, Not DataGridView3.CurrentRow.Cells(0).Value)
         DataGridView3.CurrentCell.Selected = False
     End Sub

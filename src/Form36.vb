@@ -337,7 +337,7 @@ Public Class Form36
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
 
-        If DataGridView3.Rows.Count = 0 Then
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
 

@@ -315,6 +315,7 @@ Public Class Form42
     ''' using implicit conversion between the label text and an Integer.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim SecilenSayisi As Integer
         ' Rows are always added with False, so this cell never starts empty.
         If DataGridView1.CurrentRow.Cells(0).Value = True Then

@@ -230,6 +230,7 @@ Public Class Form44
     ''' cells, and moves Label13 up or down by one.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim Sayac As Integer
         ' An unset checkbox value does not compare as True, so a row never touched yet takes the
         ' Else branch and becomes selected.
@@ -420,7 +421,7 @@ Public Class Form44
     ''' same letter cleanup as the chosen SMS type plus the special-character rewrite.
     ''' </summary>
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-        If DataGridView1.Rows.Count = 0 Then Exit Sub
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim Gelen As String
         ' Column 6 holds only what Metin_Olustur last wrote; before SMS Guncelle has been pressed
         ' it is empty and the preview shows just the extra text.

@@ -240,7 +240,7 @@ Public Class Form47
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If DataGridView1.Rows.Count = 0 Then
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         If DataGridView1.CurrentRow.Cells(0).Value = False Then

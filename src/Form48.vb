@@ -530,7 +530,7 @@ Public Class Form48
     ''' row colors follow the check state.
     ''' </summary>
     Private Sub DataGridView3_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellClick
-        If DataGridView3.Rows.Count = 0 Then Exit Sub
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         If DataGridView3.CurrentRow.Cells(0).Value = False Then
             DataGridView3.CurrentRow.Cells(0).Value = True
             DataGridView3.CurrentRow.Cells(0).Style.BackColor = SecAnaRenk

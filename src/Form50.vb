@@ -531,7 +531,7 @@ Public Class Form50
     ''' survives, and cell 11 is hidden.
     ''' </summary>
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If DataGridView1.Rows.Count = 0 Then
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         If DataGridView1.CurrentRow.Cells(0).Value = False Then

@@ -177,7 +177,7 @@ Public Class Form60
 
     Private Sub DataGridView1_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
-        If DataGridView1.Rows.Count = 0 Then Exit Sub
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         Dim Kontrol As Integer
 

@@ -515,7 +515,7 @@ Partial Public Class Form62
 
         ' Fills Form63 for the selected row and then fetches that student's per-lesson details.
         ' The handler reads CurrentRow rather than the clicked cell's row index.
-        If DataGridView1.Rows.Count = 0 Then
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
 

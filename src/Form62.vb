@@ -278,7 +278,7 @@ Partial Public Class Form62
     End Sub
 
     Private Sub DataGridView3_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellClick
-        If DataGridView3.Rows.Count = 0 Then
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         If DataGridView3.CurrentRow.Cells(0).Value = False Then
@@ -332,7 +332,7 @@ Partial Public Class Form62
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If DataGridView1.Rows.Count = 0 Then
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         If DataGridView1.CurrentRow.Cells(1).Value = False Then

@@ -211,6 +211,7 @@ Public Class Form64
 
     Private Sub DataGridView1_CellContentClick(sender As System.Object, _
                                                e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView1.CurrentRow.Cells(0).Value = True Then
             DataGridView1.CurrentRow.Cells(0).Value = False
             DataGridView1.CurrentRow.Cells(0).Style.BackColor = Nothing

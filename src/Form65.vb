@@ -278,6 +278,7 @@ Public Class Form65
     ''' its text, adding or subtracting one, and writing it back.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim medya As Integer
         ' Cell 0 holds the chosen flag that Button5_Click tests; the colours only show that flag.
         If DataGridView1.CurrentRow.Cells(0).Value = True Then

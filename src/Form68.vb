@@ -96,7 +96,7 @@ Public Class Form68
 
 
     Private Sub ogr_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles ogr.CellContentClick
-        If ogr.Rows.Count = 0 Then
+        If ogr.Rows.Count = 0 OrElse e.RowIndex < 0 Then
             Exit Sub
         End If
         ' Reads CurrentRow, not e.ColumnIndex, so clicking the content of any cell in a row

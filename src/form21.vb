@@ -64,7 +64,7 @@ Public Class Form21
     End Sub
 
     Private Sub DataGridView3_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
-        If DataGridView3.Rows.Count = 0 Then Exit Sub
+        If DataGridView3.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         ' Toggles the row that holds the current cell rather than e.RowIndex. The column is
         ' read-only, so this code flips the value, not the grid.
