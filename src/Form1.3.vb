@@ -251,7 +251,7 @@ buraya:
             bsdat = CreateObject("MSXML2.ServerXMLHTTP")
             bsdat.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             bsdat.setRequestHeader("Content-Type", "application/json")
-            bsdat.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+            bsdat.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
             Dim Gelen_Durum As String = Kod_Bul(bsdat.ResponseText) ' 200 ise bir sorun yok
             If Gelen_Durum <> "200" Then
                 If Gelen_Durum = "401" Then
@@ -343,15 +343,15 @@ buraya:
         Dim i As Integer
 
         For i = 0 To Mesaj_Adeti - 1
-            Numara_Listesi = Numara_Listesi & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(i) & """},"
+            Numara_Listesi = Numara_Listesi & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(i), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next i
         Numara_Listesi = Numara_Listesi.Remove(Numara_Listesi.Length - 1)
         Numara_Listesi = """Sms"":{""ToMsisdns"":[" & Numara_Listesi & "],"
 
-        XML = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
-        XML = XML & Numara_Listesi & """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"","
+        XML = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2},"
+        XML = XML & Numara_Listesi & """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""SmsContent"":""[Mesaj1]"","
         XML = XML & """RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"","
-        XML = XML & """SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+        XML = XML & """SenderName"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
 
         Dim objHTTP = CreateObject("MSXML2.ServerXMLHTTP")
         objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)

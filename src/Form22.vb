@@ -536,12 +536,18 @@ Public Class Form22
         ' A synchronous GetCredit call made only to check the credentials. A 200 reply continues,
         ' 401 reports wrong account details, and any other code shows the raw reply and stops.
         Tekrar = CreateObject("MSXML2.ServerXMLHTTP")
-        With Tekrar
-            .Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-            .setRequestHeader("Content-Type", "application/json")
-            .send("{""Credential"":{""Username"":""" + JsonMetin(Kullanici_Adi) + """,""Password"":""" + JsonMetin(Sifresi) + """,""ResellerID"":2}}")
-        End With
-        Cevap_Kodu = Kod_Bul(Tekrar.ResponseText)
+        Try
+            With Tekrar
+                .Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+                .setRequestHeader("Content-Type", "application/json")
+                .send("{""Credential"":{""Username"":""" + JsonMetin(Kullanici_Adi) + """,""Password"":""" + JsonMetin(Sifresi) + """,""ResellerID"":2}}")
+            End With
+            Cevap_Kodu = Kod_Bul(Tekrar.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         If Cevap_Kodu <> "200" Then
             If Cevap_Kodu = "401" Then

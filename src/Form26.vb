@@ -621,7 +621,7 @@ Public Class Form26
         Try
             objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             objHTTP.setRequestHeader("Content-Type", "application/json")
-            objHTTP.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}") ' Kullanicinin Girdigi Bilgilerle Deðiþtirildi
+            objHTTP.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}") ' Kullanicinin Girdigi Bilgilerle Deðiþtirildi
         Catch ex As Exception
             MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
             ExcelBekle.Visible = False

@@ -596,13 +596,19 @@ Public Class Form28
         objHTTP = CreateObject("MSXML2.ServerXMLHTTP")
         ' The credit call only confirms that the credentials work. Only the returned Code is read,
         ' not the balance.
-        objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        objHTTP.setRequestHeader("Content-Type", "application/json")
+        Try
+            objHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            objHTTP.setRequestHeader("Content-Type", "application/json")
 
-        ''''' KREDI KONTROL KISMI BASLIYOR---------------------------------------------------------------------------
+            ''''' KREDI KONTROL KISMI BASLIYOR---------------------------------------------------------------------------
 
-        objHTTP.send("{""Credential"":{""Username"":""" & JsonMetin(Kullanici_Adi) & """,""Password"":""" & JsonMetin(Sifresi) & """,""ResellerID"":2}}")
-        prob = objHTTP.ResponseText
+            objHTTP.send("{""Credential"":{""Username"":""" & JsonMetin(Kullanici_Adi) & """,""Password"":""" & JsonMetin(Sifresi) & """,""ResellerID"":2}}")
+            prob = objHTTP.ResponseText
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
         cevap = Kod_Bul(prob)
 
         ' 401 means the stored credentials were rejected. Any other non-200 code gets a generic

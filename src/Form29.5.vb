@@ -74,12 +74,18 @@ Partial Public Class Form29
         ' endpoint; the reply serves here only as a credential test, its code taken out by
         ' Kod_Bul.
         Dim shell As Object = CreateObject("MSXML2.ServerXMLHTTP")
-        shell.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        shell.setRequestHeader("Content-Type", "application/json")
-        ' The JSON body is assembled by concatenation, with backslashes and double quotes in the
-        ' user name and password escaped.
-        shell.send("{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}}")
-        Kod = Kod_Bul(shell.ResponseText)
+        Try
+            shell.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            shell.setRequestHeader("Content-Type", "application/json")
+            ' The JSON body is assembled by concatenation, with backslashes and double quotes in the
+            ' user name and password escaped.
+            shell.send("{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}}")
+            Kod = Kod_Bul(shell.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         'Kodlara Göre Mesaj Veriliyor
         If Kod <> "200" Then
@@ -253,10 +259,16 @@ Partial Public Class Form29
         ' The same synchronous credit request as the parent path, repeated on each click, used
         ' only to test the account before confirmation.
         Dim shell As Object = CreateObject("MSXML2.ServerXMLHTTP")
-        shell.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        shell.setRequestHeader("Content-Type", "application/json")
-        shell.send("{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}}")
-        Kod = Kod_Bul(shell.ResponseText)
+        Try
+            shell.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            shell.setRequestHeader("Content-Type", "application/json")
+            shell.send("{""Credential"":{""Username"":""" + Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") + """,""Password"":""" + Replace(Replace(Sifresi, "\", "\\"), """", "\""") + """,""ResellerID"":2}}")
+            Kod = Kod_Bul(shell.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         'Kodlara Göre Mesaj Veriliyor
         If Kod <> "200" Then

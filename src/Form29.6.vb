@@ -52,10 +52,16 @@ Partial Public Class Form29
         'KAÇ MESAJ SMS SORGULAMA
 
         Dim Xmlhttp = CreateObject("MSXML2.ServerXMLHTTP")
-        Xmlhttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        Xmlhttp.setRequestHeader("Content-Type", "application/json")
-        Xmlhttp.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
-        Oturum = Kod_Bul(Xmlhttp.ResponseText)
+        Try
+            Xmlhttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            Xmlhttp.setRequestHeader("Content-Type", "application/json")
+            Xmlhttp.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
+            Oturum = Kod_Bul(Xmlhttp.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
         If Oturum <> "200" Then
             If Oturum = "401" Then
                 MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Programin Ana Sayfasindaki (Kullanici Servis Bilgileri) Bolumunden Sms Uyelik Bilgilerinizi Duzeltiniz.", MsgBoxStyle.OkOnly, "Hatali Uyelik Bilgisi")

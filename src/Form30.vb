@@ -14,7 +14,7 @@ Public Class Form30
     End Sub
     Public Function Rapor_Sorgula(ByVal Mesaj_Id_No)
         Dim Mesaj As String
-        Mesaj = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}," & Chr(34) & "SmsHistoryID" & Chr(34) & ":" & Mesaj_Id_No & "," & Chr(34) & "StartPage" & Chr(34) & ":0," & Chr(34) & "PageSize" & Chr(34) & ":20}"
+        Mesaj = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}," & Chr(34) & "SmsHistoryID" & Chr(34) & ":" & Mesaj_Id_No & "," & Chr(34) & "StartPage" & Chr(34) & ":0," & Chr(34) & "PageSize" & Chr(34) & ":20}"
         Dim objWinHttp = CreateObject("MSXML2.ServerXMLHTTP")
         objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetSmsHistoryDetails", False)
         objWinHttp.setRequestHeader("Content-Type", "application/json")
@@ -53,11 +53,18 @@ Public Class Form30
         End If
 
         Dim objWinHttp = CreateObject("MSXML2.ServerXMLHTTP")
-        objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        objWinHttp.setRequestHeader("Content-Type", "application/json")
-        objWinHttp.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
+        Try
+            objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            objWinHttp.setRequestHeader("Content-Type", "application/json")
+            objWinHttp.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
 
-        Kod = Kod_Bul(objWinHttp.ResponseText)
+            Kod = Kod_Bul(objWinHttp.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", , "Hata Olustu")
+            ExcelBekle.Visible = False
+            Me.Close()
+            Exit Sub
+        End Try
         If Not Kod = "200" Then
             If Kod = "401" Then
                 MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Programin Ana Sayfasindaki (Kullanici Servis Bilgileri) Bolumunden Sms Uyelik Bilgilerinizi Duzeltiniz.", , "Hatali Uyelik Bilgisi")
@@ -149,10 +156,15 @@ Public Class Form30
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim Kredi_Mesaji As String
         Dim objWinHttp = CreateObject("MSXML2.ServerXMLHTTP")
-        objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        objWinHttp.setRequestHeader("Content-Type", "application/json")
-        objWinHttp.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
-        Kredi_Mesaji = objWinHttp.ResponseText
+        Try
+            objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            objWinHttp.setRequestHeader("Content-Type", "application/json")
+            objWinHttp.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
+            Kredi_Mesaji = objWinHttp.ResponseText
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", , "Hata Olustu")
+            Exit Sub
+        End Try
         MsgBox("          Kalan Krediniz : " & Kredi_Bul(Kredi_Mesaji), MsgBoxStyle.OkOnly, "Kredi Sorgulama")
     End Sub
 

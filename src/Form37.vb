@@ -51,15 +51,15 @@ Public Class Form37
         Dim Alt As String
         Dim kacinci As Integer
 
-        ' Opening of the JSON body with the credentials. The values are inserted as they are, so
-        ' this text depends on them containing no double quotes.
-        Ust = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
+        ' Opening of the JSON body with the credentials, their backslashes and double quotes
+        ' escaped.
+        Ust = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2},"
 
         Ust_Ekle = ""
         ' One recipient object per message. The number is written without quotes as a JSON number,
         ' and the text goes into CustomField1 after the "[Mesaj1]:" tag.
         For kacinci = 0 To Mesaj_Adeti - 1
-            Ust_Ekle = Ust_Ekle & "{""Msisdn"":" & Numaralar(kacinci) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(kacinci) & """},"
+            Ust_Ekle = Ust_Ekle & "{""Msisdn"":" & Numaralar(kacinci) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(kacinci), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next
         ' Drops the comma that follows the last recipient object, so the array closes as valid
         ' JSON.
@@ -70,9 +70,9 @@ Public Class Form37
         ' SmsContent is only the "[Mesaj1]" placeholder, with IsCreateFromTeplate set to true, so
         ' each number receives the text from its own CustomField1. The same Gonderen_Adi is used
         ' as both the title and the sender name.
-        Alt = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""","
+        Alt = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""","
         Alt = Alt & """CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"","
-        Alt = Alt & """SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+        Alt = Alt & """SenderName"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
 
         Orta = Ust & Ust_Ekle & Alt
 
@@ -680,16 +680,22 @@ Public Class Form37
 
         ' A credentials-only request to the credit endpoint is used to test the account before
         ' anything is sent.
-        Paket1 = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}"
+        Paket1 = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}"
 
         Dim Baglanti As Object
 
         Baglanti = CreateObject("MSXML2.ServerXMLHTTP")
-        Baglanti.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        Baglanti.setRequestHeader("Content-Type", "application/json")
-        Baglanti.send(Paket1)
+        Try
+            Baglanti.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            Baglanti.setRequestHeader("Content-Type", "application/json")
+            Baglanti.send(Paket1)
 
-        durum = Kod_Bul(Baglanti.ResponseText)
+            durum = Kod_Bul(Baglanti.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", , "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         ' 200 means the account was accepted and 401 means the credentials were refused; any other
         ' code stops with a general error.

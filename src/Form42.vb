@@ -40,14 +40,14 @@ Public Class Form42
     ''' </summary>
     Public Function Mesaj_Gonder()
         Dim Sorgu_Metni As String, Sorgu_Metninin_Bir_Kismi As String, Alinan_Cevap As String, Gonderilen_Kod As String, Kod_Baslangic As Integer, Alinan_Kod As String, Virgul As Integer, Sayac As Integer
-        Sorgu_Metni = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
+        Sorgu_Metni = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2},"
         Sorgu_Metninin_Bir_Kismi = ""
         For Sayac = 0 To Mesaj_Adeti - 1
             ' Each recipient gets its own entry. The number goes in unquoted, so it must be digits
             ' only to form valid JSON. The text goes into CustomField1 after the prefix
             ' "[Mesaj1]:", and double quotes were already turned into single quotes by
-            ' OzelKarakterTemizle.
-            Sorgu_Metninin_Bir_Kismi = Sorgu_Metninin_Bir_Kismi & "{""Msisdn"":" & Numaralar(Sayac) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(Sayac) & """},"
+            ' OzelKarakterTemizle; backslashes and line breaks are escaped here.
+            Sorgu_Metninin_Bir_Kismi = Sorgu_Metninin_Bir_Kismi & "{""Msisdn"":" & Numaralar(Sayac) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(Sayac), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next
         ' Drops the comma left after the last recipient entry.
         Sorgu_Metninin_Bir_Kismi = Sorgu_Metninin_Bir_Kismi.Remove(Sorgu_Metninin_Bir_Kismi.Length - 1)
@@ -55,7 +55,7 @@ Public Class Form42
         ' The shared SmsContent is only the placeholder [Mesaj1], with template creation switched
         ' on, so each recipient's text comes from its own CustomField1. Gonderen_Adi is used as
         ' both SmsTitle and SenderName.
-        Sorgu_Metni = Sorgu_Metni & Sorgu_Metninin_Bir_Kismi & """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+        Sorgu_Metni = Sorgu_Metni & Sorgu_Metninin_Bir_Kismi & """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
         Dim istek
         istek = CreateObject("MSXML2.ServerXMLHTTP")
         ' The final False makes the call synchronous, so the UI thread waits here until the
@@ -553,10 +553,16 @@ Public Class Form42
         istek = CreateObject("MSXML2.ServerXMLHTTP")
         ' This credit request is used only for its status code. The credit amount is never read;
         ' 200 lets sending go on and 401 means wrong credentials.
-        istek.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        istek.setRequestHeader("Content-Type", "application/json")
-        istek.send(("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}"))
-        Alinan_Kod = Kod_Bul(istek.ResponseText)
+        Try
+            istek.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            istek.setRequestHeader("Content-Type", "application/json")
+            istek.send(("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}"))
+            Alinan_Kod = Kod_Bul(istek.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
         If Alinan_Kod <> "200" Then
             If Alinan_Kod = "401" Then
                 MsgBox("          Programa Tanitmis Oldugunuz Uyelik Bilgileriniz Hatalidir. Lutfen Programin Ana Sayfasindaki (Kullanici Servis Bilgileri) Bolumunden Sms Uyelik Bilgilerinizi Duzeltiniz.", MsgBoxStyle.OkOnly, "Hatali Uyelik Bilgisi")

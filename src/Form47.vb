@@ -17,16 +17,16 @@ Public Class Form47
 #Region "Genel Fonksiyonlar"
     Function Mesaj_Gonder()
         Dim JsonCredentials As String
-        JsonCredentials = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
+        JsonCredentials = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2},"
         Dim Telefonlar As String
         Telefonlar = ""
         For i As Integer = 0 To Mesaj_Adeti - 1
-            Telefonlar = Telefonlar & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(i) & """},"
+            Telefonlar = Telefonlar & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Replace(Mesajlar(i), "\", "\\"), """", "\"""), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next
         Telefonlar = Telefonlar.Remove(Telefonlar.Length - 1)
         Telefonlar = """Sms"":{""ToMsisdns"":[" & Telefonlar & "],"
         Dim Mesaj As String
-        Mesaj = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+        Mesaj = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Replace(Replace(Gonderen_Adi, "\", "\\"), """", "\""") & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
         Dim xmlhttp As Object
         xmlhttp = CreateObject("MSXML2.ServerXMLHTTP")
         xmlhttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
@@ -676,9 +676,15 @@ Public Class Form47
         Sifresi = Trim(Kullanici_bilgileriDataGridView.Rows(0).Cells(1).Value)
         Gonderen_Adi = Trim(Gonderen_adlariDataGridView.Rows(0).Cells(0).Value)
         xmlhttp = CreateObject("MSXML2.ServerXMLHTTP")
-        xmlhttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        xmlhttp.setRequestHeader("Content-Type", "application/json")
-        xmlhttp.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+        Try
+            xmlhttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            xmlhttp.setRequestHeader("Content-Type", "application/json")
+            xmlhttp.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", , "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
         Dim JSonKod As String
         JSonKod = Kod_Bul(xmlhttp.ResponseText)
         If JSonKod <> "200" Then

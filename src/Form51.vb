@@ -178,11 +178,17 @@ Public Class Form51
 
         'Kullanıcınızın kredisini bir öğrenelim bakalım
         http = CreateObject("MSXML2.ServerXMLHTTP")
-        http.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        http.setRequestHeader("Content-Type", "application/json")
-        ' Only the response code is used here; the credit amount itself is not read.
-        http.send("{""Credential"":{""Username"":""" + JsonMetin(Kullanici_Adi) + """,""Password"":""" + JsonMetin(Sifresi) + """,""ResellerID"":2}}")
-        Kod = Kod_Bul(http.ResponseText)
+        Try
+            http.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            http.setRequestHeader("Content-Type", "application/json")
+            ' Only the response code is used here; the credit amount itself is not read.
+            http.send("{""Credential"":{""Username"":""" + JsonMetin(Kullanici_Adi) + """,""Password"":""" + JsonMetin(Sifresi) + """,""ResellerID"":2}}")
+            Kod = Kod_Bul(http.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         ' 200 lets sending go on; 401 shows the membership-details message, and any other code
         ' shows the temporary-error message.

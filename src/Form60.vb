@@ -377,11 +377,17 @@ Public Class Form60
         Dim Yaz3 As Object
 
         Dim httprequest = CreateObject("MSXML2.ServerXMLHTTP")
-        httprequest.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        httprequest.setRequestHeader("Content-Type", "application/json")
-        httprequest.send("{""Credential"":{""Username"":""" & Json_Metin(Kullanici_Adi) & """,""Password"":""" & Json_Metin(Sifresi) & """,""ResellerID"":2}}")
+        Try
+            httprequest.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            httprequest.setRequestHeader("Content-Type", "application/json")
+            httprequest.send("{""Credential"":{""Username"":""" & Json_Metin(Kullanici_Adi) & """,""Password"":""" & Json_Metin(Sifresi) & """,""ResellerID"":2}}")
 
-        Yaz2 = Kod_Bul(httprequest.ResponseText)
+            Yaz2 = Kod_Bul(httprequest.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         If Yaz2 <> "200" Then
             If Yaz2 = "401" Then

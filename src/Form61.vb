@@ -81,7 +81,7 @@ Public Class Form61
         ' The Credential object opens the request body. The body is sent as thepost, then
         ' Mesajlar_Yazisi, then SMSS, and SMSS closes both the Sms object and the outer object, so
         ' the three parts form valid JSON only in that order.
-        thepost = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
+        thepost = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
 
         ' Holds the rest of the Sms object. Template mode is on and SmsContent is only the
         ' "[Mesaj1]" placeholder, so each number's text travels in its CustomField1. The selected
@@ -139,7 +139,7 @@ Public Class Form61
 
         Mesajlar_Yazisi = Chr(34) & "Sms" & Chr(34) & ":{" & Chr(34) & "ToMsisdns" & Chr(34) & ":[" & Mesajlar_Yazisi & "],"
 
-        thepost = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
+        thepost = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
 
         SMSS = Chr(34) & "ToGroups" & Chr(34) & ":[]," & Chr(34) & "IsCreateFromTeplate" & Chr(34) & ":true," & Chr(34) & "SmsTitle" & Chr(34) & ":" & Chr(34) & Gonderen_Adi & Chr(34) & "," & Chr(34) & "SmsContent" & Chr(34) & ":" & Chr(34) & "[Mesaj1]" & Chr(34) & "," & Chr(34) & "RequestGuid" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "CanSendSmsToDuplicateMsisdn" & Chr(34) & ":false," & Chr(34) & "SmsSendingType" & Chr(34) & ":" & Chr(34) & "ByNumber" & Chr(34) & "," & Chr(34) & "SmsCoding" & Chr(34) & ":" & Chr(34) & "String" & Chr(34) & "," & Chr(34) & "SenderName" & Chr(34) & ":" & Chr(34) & Gonderen_Adi & Chr(34) & "," & Chr(34) & "Route" & Chr(34) & ":0," & Chr(34) & "ValidityPeriod" & Chr(34) & ":0," & Chr(34) & "DataCoding" & Chr(34) & ":" & Chr(34) & "Default" & Chr(34) & "}}"
 
@@ -452,10 +452,17 @@ Public Class Form61
         ' "200" goes on to send, "401" is reported as wrong account details, and any other code is
         ' reported as a temporary problem.
         post = CreateObject("MSXML2.ServerXMLHTTP")
-        post.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        post.setRequestHeader("Content-Type", "application/json")
-        post.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
-        Dim Sonuc_Kodu As String = Kod_Bul(post.ResponseText)
+        Dim Sonuc_Kodu As String
+        Try
+            post.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            post.setRequestHeader("Content-Type", "application/json")
+            post.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
+            Sonuc_Kodu = Kod_Bul(post.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         If Sonuc_Kodu = "200" Then
 

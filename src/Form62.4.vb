@@ -104,11 +104,18 @@ Partial Public Class Form62
             Sifresi = Trim(Kullanici_bilgileriDataGridView.Rows(0).Cells(1).Value)
         End If
         Dim r As Object = CreateObject("MSXML2.ServerXMLHTTP")
-        r.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
-        r.setRequestHeader("Content-Type", "application/json")
-        r.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
+        Dim Kod As String
+        Try
+            r.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            r.setRequestHeader("Content-Type", "application/json")
+            r.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
 
-        Dim Kod As String = Kod_Bul(r.ResponseText)
+            Kod = Kod_Bul(r.ResponseText)
+        Catch ex As Exception
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
 
         If Kod <> "200" Then
             If Kod = "401" Then
