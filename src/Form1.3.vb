@@ -359,7 +359,11 @@ buraya:
         objHTTP.send(XML)
         JSONcevap = objHTTP.ResponseText
 
-        Mesaj_ID = JSONcevap.Substring(13, JSONcevap.IndexOf(",") - 13)
+        If JSONcevap.IndexOf(",") >= 13 Then
+            Mesaj_ID = JSONcevap.Substring(13, JSONcevap.IndexOf(",") - 13)
+        Else
+            Mesaj_ID = ""
+        End If
         Return Kod_Bul(JSONcevap)
     End Function
 

@@ -592,6 +592,7 @@ Public Class Form2
 
         OpenFD2.InitialDirectory = 0
         OpenFD2.Title = "OGRETMEN CARSAF Excel Dosyanizi Seciniz"
+        OpenFD2.RestoreDirectory = True
         OpenFD2.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim DR As DialogResult = OpenFD2.ShowDialog()
         If DR = Windows.Forms.DialogResult.OK Then
@@ -722,6 +723,7 @@ Public Class Form2
         ' class timetable.
         OpenFD2.InitialDirectory = 0
         OpenFD2.Title = "SINIF CARSAF Excel Dosyanizi Seciniz"
+        OpenFD2.RestoreDirectory = True
         OpenFD2.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim DR As DialogResult = OpenFD2.ShowDialog()
         If DR = Windows.Forms.DialogResult.OK Then
@@ -740,6 +742,7 @@ Public Class Form2
         ' Same browse steps again, filling TextBox11 for the primary-school class timetable.
         OpenFD2.InitialDirectory = 0
         OpenFD2.Title = "SINIF CARSAF Excel Dosyanizi Seciniz"
+        OpenFD2.RestoreDirectory = True
         OpenFD2.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim DR As DialogResult = OpenFD2.ShowDialog()
         If DR = Windows.Forms.DialogResult.OK Then
@@ -928,6 +931,7 @@ Public Class Form2
         OpenFD2.InitialDirectory = 0
         ' Only .jpg and .jpeg files are offered. The chosen path goes to TextBox12 for Button11.
         OpenFD2.Title = "KURUM LOGONUZU Seciniz (LOGONUZ jpg veya jpeg FORMATINDA OLMALIDIR)"
+        OpenFD2.RestoreDirectory = True
         OpenFD2.Filter = "Dosya Formati (*.jpg;*.jpeg)|*.jpg;*.jpeg"
         Dim DR As DialogResult = OpenFD2.ShowDialog()
         If DR = Windows.Forms.DialogResult.OK Then

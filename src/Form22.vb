@@ -263,8 +263,12 @@ Public Class Form22
             Cevap = .ResponseText
             indisKomaBir = Cevap.IndexOf(",")
             ' Mesaj_ID is the reply text from index 13 up to the first comma. A reply shorter than
-            ' that, or one with its first comma before index 13, makes Substring throw.
-            Mesaj_ID = Cevap.Substring(13, indisKomaBir - 13)
+            ' that, or one with its first comma before index 13, leaves Mesaj_ID empty.
+            If indisKomaBir >= 13 Then
+                Mesaj_ID = Cevap.Substring(13, indisKomaBir - 13)
+            Else
+                Mesaj_ID = ""
+            End If
             ' The code is read from six characters after the start of "Code". For example, in a
             ' reply containing "Code":200, the offset skips the word, its closing quote and the
             ' colon, then takes 200. If "Code" is absent, IndexOf returns -1 and the read starts

@@ -94,8 +94,12 @@ Public Class Form26
         ' The message ID is read by position, not by parsing the JSON. It runs from fixed offset
         ' 13 up to the first comma in the reply.
         IDBulunacakYer = JSONcevap.IndexOf(",")
-        ' If the first comma comes before offset 13, the length is negative and Substring throws.
-        Mesaj_ID = JSONcevap.Substring(13, IDBulunacakYer - 13)
+        ' If the first comma comes before offset 13 or is missing, Mesaj_ID is left empty.
+        If IDBulunacakYer >= 13 Then
+            Mesaj_ID = JSONcevap.Substring(13, IDBulunacakYer - 13)
+        Else
+            Mesaj_ID = ""
+        End If
 
         '================================================================================================================================
 

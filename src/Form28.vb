@@ -81,8 +81,12 @@ Public Class Form28
 
         pos1 = strPageSource.IndexOf(",")
         ' Mesaj_ID is the response text from index 13 up to, but not including, the first comma. A
-        ' reply with no comma gives a negative length and throws.
-        Mesaj_ID = strPageSource.Substring(13, pos1 - 13)
+        ' reply with no comma at or after index 13 leaves Mesaj_ID empty.
+        If pos1 >= 13 Then
+            Mesaj_ID = strPageSource.Substring(13, pos1 - 13)
+        Else
+            Mesaj_ID = ""
+        End If
         ' Same parsing as Kod_Bul. The +6 skips the four letters of Code and the two characters
         ' after it, so for "Code":200 the Substring reads 200.
         pos1 = strPageSource.IndexOf("Code") + 6

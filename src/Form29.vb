@@ -89,9 +89,12 @@ Partial Public Class Form29
         Dim code As String
         i = gelen.IndexOf(",")
         ' The id is read as raw text from index 13 up to the first comma. If there is no comma
-        ' (IndexOf returns -1) or the comma sits before index 13, the length is negative and
-        ' Substring throws.
-        Mesaj_ID = gelen.Substring(13, i - 13)
+        ' (IndexOf returns -1) or the comma sits before index 13, the id is left empty.
+        If i >= 13 Then
+            Mesaj_ID = gelen.Substring(13, i - 13)
+        Else
+            Mesaj_ID = ""
+        End If
 
         Dim kod_yazisi As Integer
         ' The offset 6 skips the four letters of "Code" plus the two characters after them. If

@@ -87,7 +87,11 @@ Public Class Form37
         ' The message identifier is taken from a fixed start at character 13 up to the first
         ' comma, so it depends on the reply always starting with the identifier field.
         iStart = Gelen.IndexOf(",")
-        Mesaj_ID = Gelen.Substring(13, iStart - 13)
+        If iStart >= 13 Then
+            Mesaj_ID = Gelen.Substring(13, iStart - 13)
+        Else
+            Mesaj_ID = ""
+        End If
 
         ' Same code parsing as Kod_Bul. The offset of 6 skips the four letters of Code plus the
         ' closing quote and colon, so a reply containing "Code":402 yields "402".
@@ -190,6 +194,7 @@ Public Class Form37
 
         OpenFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.RestoreDirectory = True
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim Sonuc As DialogResult = OpenFD.ShowDialog()
 

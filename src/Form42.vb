@@ -67,7 +67,11 @@ Public Class Form42
         Virgul = Alinan_Cevap.IndexOf(",")
         ' The message ID is taken as the text from character 13 up to the first comma in the
         ' reply. This relies on the reply's fixed layout.
-        Mesaj_ID = Alinan_Cevap.Substring(13, Virgul - 13)
+        If Virgul >= 13 Then
+            Mesaj_ID = Alinan_Cevap.Substring(13, Virgul - 13)
+        Else
+            Mesaj_ID = ""
+        End If
         ' Skips the four letters of "Code" plus two more characters, then reads three characters.
         ' For example, if "Code" starts at index 40, the code is read from indexes 46 to 48.
         Kod_Baslangic = Alinan_Cevap.IndexOf("Code") + 6
@@ -157,6 +161,7 @@ Public Class Form42
         Dim Sonuc As DialogResult
         OpenFD.InitialDirectory = 0
         OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.RestoreDirectory = True
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Sonuc = OpenFD.ShowDialog
         If Sonuc = DialogResult.OK Then

@@ -549,7 +549,11 @@ Public Class Form44
         objHTTP.setRequestHeader("Content-Type", "application/json")
         objHTTP.send(Govde)
         Dim Cevap As String = objHTTP.ResponseText
-        Mesaj_ID = Cevap.Substring(13, Cevap.IndexOf(",") - 13)
+        If Cevap.IndexOf(",") >= 13 Then
+            Mesaj_ID = Cevap.Substring(13, Cevap.IndexOf(",") - 13)
+        Else
+            Mesaj_ID = ""
+        End If
         Return Cevap.Substring(Cevap.IndexOf("Code") + 6, 3)
     End Function
 End Class

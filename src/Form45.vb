@@ -17,6 +17,7 @@ Public Class Form45
         ' Personal maps to the user's Documents folder, so the dialog opens there.
         OpenFD2.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
         OpenFD2.Title = "Eski Versiyon Veritabani (smsdata.mdb) Dosyanizi Seciniz"
+        OpenFD2.RestoreDirectory = True
         OpenFD2.Filter = "Dosya Formati (*.mdb)|*.mdb"
         Dim result As DialogResult = OpenFD2.ShowDialog
         If result = Windows.Forms.DialogResult.OK Then

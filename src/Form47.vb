@@ -38,7 +38,11 @@ Public Class Form47
         Dim KodBulunduguYer As Integer
         Yanittext = xmlhttp.ResponseText
         VirguleKadar = Yanittext.IndexOf(",")
-        Mesaj_ID = Yanittext.Substring(13, VirguleKadar - 13)
+        If VirguleKadar >= 13 Then
+            Mesaj_ID = Yanittext.Substring(13, VirguleKadar - 13)
+        Else
+            Mesaj_ID = ""
+        End If
         KodBulunduguYer = Yanittext.IndexOf("Code") + 6
         Kod = Yanittext.Substring(KodBulunduguYer, 3)
         Return Kod

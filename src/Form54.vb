@@ -10,6 +10,7 @@ Public Class Form54
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         OpenFD.InitialDirectory = 0
         OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.RestoreDirectory = True
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim res2 = OpenFD.ShowDialog()
 

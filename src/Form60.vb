@@ -68,7 +68,11 @@ Public Class Form60
         Ara = httprequest.ResponseText
 
         III = Ara.IndexOf(",")
-        Mesaj_ID = Ara.Substring(13, III - 13)
+        If III >= 13 Then
+            Mesaj_ID = Ara.Substring(13, III - 13)
+        Else
+            Mesaj_ID = ""
+        End If
 
         II = Ara.IndexOf("Code") + 6
         Ara2 = Ara.Substring(II, 3)
@@ -104,7 +108,11 @@ Public Class Form60
         Ara = httprequest.ResponseText
 
         III = Ara.IndexOf(",")
-        Mesaj_ID = Ara.Substring(13, III - 13)
+        If III >= 13 Then
+            Mesaj_ID = Ara.Substring(13, III - 13)
+        Else
+            Mesaj_ID = ""
+        End If
 
         II = Ara.IndexOf("Code") + 6
         Ara2 = Ara.Substring(II, 3)

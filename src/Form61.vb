@@ -100,7 +100,11 @@ Public Class Form61
         ' comma in the reply. If that comma is at index 20, the seven characters at indexes 13 to
         ' 19 become Mesaj_ID.
         Dim nn As Integer = Result.IndexOf(",")
-        Mesaj_ID = Result.Substring(13, nn - 13)
+        If nn >= 13 Then
+            Mesaj_ID = Result.Substring(13, nn - 13)
+        Else
+            Mesaj_ID = ""
+        End If
 
         ' The result code is the three characters starting six places after the first "Code" in
         ' the reply, which is two characters past the word. With "Code" at index 40, this reads
@@ -149,7 +153,11 @@ Public Class Form61
         post.send(thepost & Mesajlar_Yazisi & SMSS)
         Result = post.ResponseText
         Dim nn As Integer = Result.IndexOf(",")
-        Mesaj_ID = Result.Substring(13, nn - 13)
+        If nn >= 13 Then
+            Mesaj_ID = Result.Substring(13, nn - 13)
+        Else
+            Mesaj_ID = ""
+        End If
 
         Dim len As Integer = Result.IndexOf("Code") + 6
         Mesaj = Result.Substring(len, 3)
