@@ -157,7 +157,8 @@ Public Class RehberTests
         Assert.Equal(1L, Sorgula("SELECT COUNT(*) FROM diger_kisiler"))
     End Sub
 
-    ' Form19 deletes the ticked student and every teacher; with no contact ticked it deletes none.
+    ' Form19 deletes the ticked student (a click on the column header after it ticks nothing) and every teacher; with no
+    ' contact ticked it deletes none.
     <Fact>
     Public Sub TopluSilme()
         Call New OgrencilerTableAdapter().Insert("1203", "Zeynep Sahin", "9-A", Today, "", "", "", Today, "")
@@ -170,6 +171,7 @@ Public Class RehberTests
                                               Dim satir = ogr.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "1511")
                                               ogr.CurrentCell = satir.Cells(2)
                                               Calistir(f, "OgrencilerDataGridView_CellContentClick", ogr, New DataGridViewCellEventArgs(0, satir.Index))
+                                              Calistir(f, "OgrencilerDataGridView_CellContentClick", ogr, New DataGridViewCellEventArgs(0, -1))
                                               f.Button11.PerformClick()
                                               f.Button4.PerformClick()
                                               f.Button7.PerformClick()
@@ -184,7 +186,8 @@ Public Class RehberTests
         Assert.Equal(1L, Sorgula("SELECT COUNT(*) FROM diger_kisiler"))
     End Sub
 
-    ' Form67 lists the students without a parent's number and saves the numbers typed into the list.
+    ' Form67 lists the students without a parent's number (also one with no parent's name) and saves the numbers typed
+    ' into the list.
     <Fact>
     Public Sub HizliTelefonGuncelleme()
         Call New OgrencilerTableAdapter().Insert("1203", "Zeynep Sahin", "9-A", Today, "", "Ali Sahin", "Babasi", Today, "")
@@ -203,6 +206,10 @@ Public Class RehberTests
         Assert.Equal({"Zeynep Sahin"}, BeldaZa.My.MyProject.Forms.Form67.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
         Assert.Equal("5321112233|5309998877|Ali Sahin", Sorgula("SELECT veli_cep || '|' || ogrenci_cep || '|' || veli_adi_soyadi FROM Ogrenciler WHERE ogrenci_kodu = '1203'"))
         Assert.Equal("5334445566", Sorgula("SELECT veli_cep FROM Ogrenciler WHERE ogrenci_kodu = '1511'"))
+        Call New OgrencilerTableAdapter().Insert("1620", "Ece Ak", "11-C", Today, "", Nothing, Nothing, Today, "")
+        Dim f67 = BeldaZa.My.MyProject.Forms.Form67
+        Calistir(f67, "Button2_Click", f67.Button2, EventArgs.Empty)
+        Assert.Equal({"Ece Ak"}, f67.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
     End Sub
 
     ' Form68 moves the ticked students to the chosen class.

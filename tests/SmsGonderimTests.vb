@@ -53,7 +53,7 @@ Public Class SmsGonderimTests
         ogt.Insert("t2", "Hakan Öz", "Türkçe", Today, "5051112234", "22222222222")
         Using d As New Diyalog
             d.Acilinca(Of BeldaZa.Form26)(Sub(f)
-                                              f.TextBox1.Text = "Sayın [AdSoyad], öğretmenler kurulu yarın saat 15:00'te & salonda."
+                                              f.TextBox1.Text = "Sayın [AdSoyad], öğretmenler kurulu yarın saat 15:00'te & 2\B salonunda."
                                               f.Button5.PerformClick()
                                               f.Close()
                                           End Sub)
@@ -64,7 +64,7 @@ Public Class SmsGonderimTests
             f25.Button7.PerformClick()
             Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", d.SonMesaj)
         End Using
-        Assert.Equal({"5051112233|ORNEKOKUL|Sayin Gul Isik, ogretmenler kurulu yarin saat 15:00'te & salonda."}, Gelenler(SonMesajId()))
+        Assert.Equal({"5051112233|ORNEKOKUL|Sayin Gul Isik, ogretmenler kurulu yarin saat 15:00'te & 2\B salonunda."}, Gelenler(SonMesajId()))
         Assert.Equal("Ogretmen Cebine|" & SonMesajId() & "|1", SonGecmis())
     End Sub
 
