@@ -87,7 +87,7 @@ Partial Public Class Form62
 
         Dim id As String
         Dim adi As String
-        Dim soy As String
+        Dim numara As String
         Dim gri_grup As String
 
         Dim secilen_ogrsayi As Integer = 0
@@ -190,10 +190,10 @@ Partial Public Class Form62
 
                 If DataGridView3.Rows(i).Cells(0).Value = True Then
                     id = DataGridView3.Rows(i).Cells(1).Value
-                    soy = DataGridView3.Rows(i).Cells(2).Value
+                    numara = DataGridView3.Rows(i).Cells(2).Value
                     adi = DataGridView3.Rows(i).Cells(3).Value
                     gri_grup = DataGridView3.Rows(i).Cells(4).Value
-                    DataGridView1.Rows.Add(id, False, soy, adi, gri_grup, "0", "0", "0", "0", "0", "0", "../../....")
+                    DataGridView1.Rows.Add(id, False, numara, adi, gri_grup, "0", "0", "0", "0", "0", "0", "../../....")
 
                 End If
 
@@ -216,7 +216,7 @@ Partial Public Class Form62
 
                 If DataGridView3.Rows(i).Cells(0).Value = True Then
                     id = DataGridView3.Rows(i).Cells(1).Value
-                    soy = DataGridView3.Rows(i).Cells(2).Value
+                    numara = DataGridView3.Rows(i).Cells(2).Value
                     adi = DataGridView3.Rows(i).Cells(3).Value
                     gri_grup = DataGridView3.Rows(i).Cells(4).Value
                     ' Rebuilds DataGridView2 so that it holds one row per date for this student
@@ -349,12 +349,12 @@ Partial Public Class Form62
                         ' Column layout: 5 holds days from OZURLU lessons, 6 days from OZURSUZ
                         ' lessons, 7 the late count and 8 their sum. Columns 9 to 11 are later
                         ' overwritten when imported totals match this row.
-                        DataGridView1.Rows.Add(id, False, soy, adi, gri_grup, toplam_gelis, ozurlu_gelis, alis, ozursuz_varsa, "0", "0", "../../....")
+                        DataGridView1.Rows.Add(id, False, numara, adi, gri_grup, toplam_gelis, ozurlu_gelis, alis, ozursuz_varsa, "0", "0", "../../....")
 
                     Else
                         ' A ticked student with no records in the response still gets a zero row,
                         ' so every ticked student appears.
-                        DataGridView1.Rows.Add(id, False, soy, adi, gri_grup, "0", "0", "0", "0", "0", "0", "../../....")
+                        DataGridView1.Rows.Add(id, False, numara, adi, gri_grup, "0", "0", "0", "0", "0", "0", "../../....")
                     End If
 
                 End If
