@@ -113,8 +113,8 @@ Public Class Form64
         DataGridView1.Rows.Clear()
         Label9.Text = "0"
         Do While devam
-            adisoyadi = Trim(excel.Cells(ilksatir, 1).Value)
-            no = Trim(excel.Cells(ilksatir, 3).Value)
+            no = Trim(excel.Cells(ilksatir, 1).Value)
+            adisoyadi = Trim(excel.Cells(ilksatir, 3).Value)
             sinir = 0
             If Trim(excel.Cells(ilksatir + 1, 6).Value) = "Toplamlar:" Then
                 ozursuz = excel.Cells(ilksatir + 1, 12).Value
@@ -134,7 +134,7 @@ Public Class Form64
             If sinir = 0 Then
                 devam = False
             Else
-                DataGridView1.Rows.Add(False, adisoyadi, no, ozursuz, ozurlu, toplam)
+                DataGridView1.Rows.Add(False, no, adisoyadi, ozursuz, ozurlu, toplam)
             End If
 
         Loop
