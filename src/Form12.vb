@@ -13,6 +13,7 @@ Public Class Form12
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         OpenFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.RestoreDirectory = True
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim Sonuc As DialogResult = OpenFD.ShowDialog()
         If Sonuc = Windows.Forms.DialogResult.OK Then

@@ -71,6 +71,7 @@ Public Class Form64
         'sadece exceller
         OpenFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.RestoreDirectory = True
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
 
         Dim cevap As DialogResult = OpenFD.ShowDialog

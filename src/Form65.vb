@@ -107,6 +107,7 @@ Public Class Form65
 
         OpenFD.InitialDirectory = 0
         OpenFD.Title = "Excel Dosyanizi Seciniz"
+        OpenFD.RestoreDirectory = True
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
         Dim dosya As DialogResult
         dosya = OpenFD.ShowDialog
