@@ -193,11 +193,11 @@ Public Class Form45
             For xxx = 0 To Diger_kisilerDataGridView.Rows.Count - 1
                 rs.AddNew()
                 ' Assigning the trimmed text to a Date parses it with the current culture; a value
-                ' that does not parse throws at this line.
-                dd = Trim(Diger_kisilerDataGridView.Rows(xxx).Cells(2).Value)
+                ' that does not parse throws at this line. An empty date is copied empty.
+                If Not IsDBNull(Diger_kisilerDataGridView.Rows(xxx).Cells(2).Value) Then dd = Trim(Diger_kisilerDataGridView.Rows(xxx).Cells(2).Value)
                 f(0).Value = Trim(Diger_kisilerDataGridView.Rows(xxx).Cells(0).Value)
                 f(1).Value = Trim(Diger_kisilerDataGridView.Rows(xxx).Cells(1).Value)
-                f(2).Value = dd
+                f(2).Value = IIf(IsDBNull(Diger_kisilerDataGridView.Rows(xxx).Cells(2).Value), DBNull.Value, dd)
                 f(3).Value = Trim(Diger_kisilerDataGridView.Rows(xxx).Cells(3).Value)
                 f(4).Value = Trim(Diger_kisilerDataGridView.Rows(xxx).Cells(4).Value)
                 rs.Update()
@@ -296,17 +296,17 @@ Public Class Form45
             For xxx = 0 To OgrencilerDataGridView.Rows.Count - 1
                 rs.AddNew()
                 ' Both dates are parsed before any field is set, so a bad parent birth date throws
-                ' before this row's other values are assigned.
-                dd = Trim(OgrencilerDataGridView.Rows(xxx).Cells(3).Value)
-                ddd = Trim(OgrencilerDataGridView.Rows(xxx).Cells(7).Value)
+                ' before this row's other values are assigned. An empty date is copied empty.
+                If Not IsDBNull(OgrencilerDataGridView.Rows(xxx).Cells(3).Value) Then dd = Trim(OgrencilerDataGridView.Rows(xxx).Cells(3).Value)
+                If Not IsDBNull(OgrencilerDataGridView.Rows(xxx).Cells(7).Value) Then ddd = Trim(OgrencilerDataGridView.Rows(xxx).Cells(7).Value)
                 f(0).Value = Trim(OgrencilerDataGridView.Rows(xxx).Cells(0).Value)
                 f(1).Value = Trim(OgrencilerDataGridView.Rows(xxx).Cells(1).Value)
                 f(2).Value = Trim(OgrencilerDataGridView.Rows(xxx).Cells(2).Value)
-                f(3).Value = dd
+                f(3).Value = IIf(IsDBNull(OgrencilerDataGridView.Rows(xxx).Cells(3).Value), DBNull.Value, dd)
                 f(4).Value = Trim(OgrencilerDataGridView.Rows(xxx).Cells(4).Value)
                 f(5).Value = Trim(OgrencilerDataGridView.Rows(xxx).Cells(5).Value)
                 f(6).Value = Trim(OgrencilerDataGridView.Rows(xxx).Cells(6).Value)
-                f(7).Value = ddd
+                f(7).Value = IIf(IsDBNull(OgrencilerDataGridView.Rows(xxx).Cells(7).Value), DBNull.Value, ddd)
                 f(8).Value = Trim(OgrencilerDataGridView.Rows(xxx).Cells(8).Value)
                 rs.Update()
             Next
@@ -326,11 +326,11 @@ Public Class Form45
 
             For xxx = 0 To OgretmenlerDataGridView.Rows.Count - 1
                 rs.AddNew()
-                dd = Trim(OgretmenlerDataGridView.Rows(xxx).Cells(3).Value)
+                If Not IsDBNull(OgretmenlerDataGridView.Rows(xxx).Cells(3).Value) Then dd = Trim(OgretmenlerDataGridView.Rows(xxx).Cells(3).Value)
                 f(0).Value = Trim(OgretmenlerDataGridView.Rows(xxx).Cells(0).Value)
                 f(1).Value = Trim(OgretmenlerDataGridView.Rows(xxx).Cells(1).Value)
                 f(2).Value = Trim(OgretmenlerDataGridView.Rows(xxx).Cells(2).Value)
-                f(3).Value = dd
+                f(3).Value = IIf(IsDBNull(OgretmenlerDataGridView.Rows(xxx).Cells(3).Value), DBNull.Value, dd)
                 f(4).Value = Trim(OgretmenlerDataGridView.Rows(xxx).Cells(4).Value)
                 f(5).Value = ""
                 rs.Update()

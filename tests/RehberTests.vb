@@ -273,6 +273,8 @@ Public Class RehberTests
         End Using
         Dim eskiBaglanti As String = "Data Source=" & eski
         Call New OgrencilerTableAdapter With {.Connection = New SqliteConnection(eskiBaglanti)}.Insert("7", "Eski Ogrenci", "8-C", #1/2/2012#, "5301234567", "Eski Veli", "Annesi", #3/4/1985#, "5327654321")
+        ' An old record may have no birth dates: it is copied with them empty.
+        Call New OgrencilerTableAdapter With {.Connection = New SqliteConnection(eskiBaglanti)}.Insert("8", "Tarihsiz Ogrenci", "8-C", DBNull.Value, "", "Tarihsiz Veli", "Babasi", DBNull.Value, "5320001122")
         Call New ogretmenlerTableAdapter With {.Connection = New SqliteConnection(eskiBaglanti)}.Insert("t9", "Eski Ogretmen", "Tarih", #5/6/1975#, "5051112233", "")
         Call New diger_kisilerTableAdapter With {.Connection = New SqliteConnection(eskiBaglanti)}.Insert("k9", "Eski Kisi", #7/8/1990#, "5061112233", "Veliler")
         Call New SiniflarTableAdapter With {.Connection = New SqliteConnection(eskiBaglanti)}.Insert("s9", "8-C")
@@ -292,7 +294,8 @@ Public Class RehberTests
             Calistir(ana, "Label23_Click", Nothing, EventArgs.Empty)
             Assert.Equal("Eski Veritabaninizdaki Veriler, Basariyla Alindi.!", d.SonMesaj)
         End Using
-        Assert.Equal("7|Eski Ogrenci|8-C|5327654321", Sorgula("SELECT group_concat(ogrenci_kodu || '|' || adi_soyadi || '|' || sinif_adi || '|' || veli_cep) FROM Ogrenciler"))
+        Assert.Equal("7|Eski Ogrenci|8-C|5327654321,8|Tarihsiz Ogrenci|8-C|5320001122", Sorgula("SELECT group_concat(ogrenci_kodu || '|' || adi_soyadi || '|' || sinif_adi || '|' || veli_cep) FROM Ogrenciler"))
+        Assert.Equal(1L, Sorgula("SELECT COUNT(*) FROM Ogrenciler WHERE dogum_tarihi IS NULL AND veli_dogum_tarihi IS NULL"))
         Dim ds As New BeldaZa.smsdataDataSet
         Call New OgrencilerTableAdapter().Fill(ds.Ogrenciler)
         Assert.Equal(#1/2/2012#, ds.Ogrenciler.Rows(0)("dogum_tarihi"))
