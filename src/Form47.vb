@@ -189,6 +189,7 @@ Public Class Form47
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "HATA")
             Me.Dispose()
+            Return 1
         End If
         ' EoY listeleri aliniyor
         EoYs = ACEVAP.Split("|")
@@ -234,6 +235,7 @@ Public Class Form47
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()
+            If IsDisposed OrElse Not Visible Then Exit Sub
             ogrenci_getir()
             islemyap = True
         Else

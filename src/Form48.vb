@@ -82,6 +82,7 @@ Public Class Form48
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "HATA")
             Me.Dispose()
+            Return 1
         End If
         ' The reply is a "|"-separated list of years; Split always returns at least one element,
         ' so the Length check always passes. Example: "A|B|C" gives three items in each combo and
@@ -442,7 +443,7 @@ Public Class Form48
             Label7.Visible = False
         End If
         Dim ws As Object
-        ' Late-bound COM automation starts a hidden Excel instance; Quit is called after each
+        ' Late-bound COM automation starts a hidden Excel instance; Quit is called after the last
         ' file, directly when neither file exists, or on an error.
         ws = CreateObject("Excel.Application")
         Try
@@ -468,7 +469,7 @@ Public Class Form48
                 tmp = Trim(ws.Cells(i, 3).Value)
             Loop
             ws.Workbooks.Close()
-            ws.Quit()
+            If cevap2 = False Then ws.Quit()
         End If
         If cevap2 = True Then
             ws.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory & "\Guncel\guncel_ilk.xlsx")
@@ -513,6 +514,7 @@ Public Class Form48
         If My.Computer.Network.IsAvailable Then
             islemyap = False
             eoy_getir()
+            If IsDisposed OrElse Not Visible Then Exit Sub
             Ogretmen_Getir()
             If Not Visible Then Exit Sub
             If Label7.Visible = False Then

@@ -257,7 +257,7 @@ Partial Public Class Form62
         If My.Computer.Network.IsAvailable = True Then
             islemyap = False
             eoy_getir()
-            If Me.IsDisposed Then Exit Sub
+            If IsDisposed OrElse Not Visible Then Exit Sub
             ogrenci_getir()
             islemyap = True
             DataGridView1.Columns(0).Visible = False

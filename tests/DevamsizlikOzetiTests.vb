@@ -29,6 +29,8 @@ Public Class DevamsizlikOzetiTests
     Public Sub AcilistaHesapVeAbonelikDurumu()
         Dim ana = BeldaZa.My.MyProject.Forms.Form1
         Using d As New Diyalog
+            ' Left open: the form closes itself.
+            d.Acilinca(Of BeldaZa.Form62)(Sub(f) f.Tag = Nothing)
             Tikla(ana.Label20)
             Assert.Equal(1, d.Mesajlar.Count)
             Assert.StartsWith("Henuz Online Sistem Kullanici Bilgilerinizi Programa Tanitmamissiniz", d.SonMesaj)
@@ -38,7 +40,10 @@ Public Class DevamsizlikOzetiTests
             OnlineHesapKaydet("1001", "ornekokul", "yoklama1001")
             Tikla(ana.Label20)
             Assert.StartsWith("Online Yoklama Kullanimi Lisans Sureniz Dolmustur", d.SonMesaj)
-            Assert.Equal(3, d.Mesajlar.Count)
+            OnlineHesapKaydet("9999", "ornekokul", "yoklama1001")
+            Tikla(ana.Label20)
+            Assert.StartsWith("Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu", d.SonMesaj)
+            Assert.Equal(4, d.Mesajlar.Count)
         End Using
     End Sub
 

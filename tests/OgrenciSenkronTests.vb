@@ -59,6 +59,8 @@ Public Class OgrenciSenkronTests
     Public Sub AcilistaHesapVeAbonelikDurumu()
         Dim ana = BeldaZa.My.MyProject.Forms.Form1
         Using d As New Diyalog
+            ' Left open: the form closes itself.
+            d.Acilinca(Of BeldaZa.Form47)(Sub(f) f.Tag = Nothing)
             Tikla(ana.Label16)
             Assert.Equal(1, d.Mesajlar.Count)
             Assert.StartsWith("Henuz Online Sistem Kullanici Bilgilerinizi Programa Tanitmamissiniz", d.Mesajlar(0))
@@ -68,6 +70,11 @@ Public Class OgrenciSenkronTests
             OnlineHesapKaydet("1001", "ornekokul", "yoklama1001")
             Tikla(ana.Label16)
             Assert.StartsWith("Online Yoklama Kullanimi Lisans Sureniz Dolmustur", d.SonMesaj)
+            ' An institution the service does not know: no years (HATA), and the form stops there.
+            OnlineHesapKaydet("9999", "ornekokul", "yoklama1001")
+            Tikla(ana.Label16)
+            Assert.StartsWith("Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu", d.SonMesaj)
+            Assert.Equal(4, d.Mesajlar.Count)
         End Using
     End Sub
 

@@ -10,14 +10,16 @@ Public Class SinifAtamaTests
     Private Const Basarili As String = "Sinif Atama Isleminiz Basariyla Gerceklestirildi."
 
     ' The main window's menu opens Form48; the service lists the years, then answers the teacher list with the
-    ' subscription state: BITTI for the valid account, YOK for a wrong password. Either way the form closes.
+    ' subscription state: BITTI for the valid account, YOK for a wrong password; an institution it does not know gets
+    ' no years (HATA). Each way the form closes after its one message.
     <Fact>
     Public Sub AnaPenceredenAbonelikDenetimindeDurur()
         SaveSetting("MyCol", "Datas", "Sis2", "H")
         Dim ana = BeldaZa.My.MyProject.Forms.Form1
         ana.Show()
-        For Each hesap In {New String() {"yoklama1001", Bitti}, New String() {"yanlis", "Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz."}}
-            YoklamaHesabi("1001", "ornekokul", hesap(0))
+        For Each hesap In {New String() {"yoklama1001", Bitti, "1001"}, New String() {"yanlis", "Kullanici Adi ve Sifre Bilgileriniz Hatali. Lutfen, Ana Sayfadaki Kullanici Servis Bilgileri Bolumunden Dogru Bilgilerinizi Programa Giriniz.", "1001"},
+                               New String() {"yoklama1001", "Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", "9999"}}
+            YoklamaHesabi(hesap(2), "ornekokul", hesap(0))
             Using d As New Diyalog
                 ' Left open: the form closes itself.
                 d.Acilinca(Of BeldaZa.Form48)(Sub(f) f.Tag = Nothing)
