@@ -1,9 +1,8 @@
 Public Class Form2
 
     ''' <summary>
-    ''' Institution id read from the first yoklama_bilgi row in Form2_Shown. Button11 uses it as the
-    ''' logo's file name. Button3 does not update it, so it keeps the value loaded when the form was
-    ''' shown.
+    ''' Institution id read from the first yoklama_bilgi row in Form2_Shown, and set again when
+    ''' Button3 saves a verified institution. Button11 uses it as the logo's file name.
     ''' </summary>
     Private kurumidd As String
     ''' <summary>
@@ -314,9 +313,13 @@ Public Class Form2
         ' Builds the body {"Credential":{"Username":"...","Password":"...","ResellerID":2}} by
         ' hand. The trimmed user name and password pass through JsonMetni, so quotes or
         ' backslashes in them cannot end the string early.
-        y.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & JsonMetni(Trim(TextBox1.Text)) & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & JsonMetni(Trim(TextBox2.Text)) & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
-
-        HTTP = y.ResponseText
+        ' A provider that cannot be reached throws here; it is then treated as an empty reply.
+        Try
+            y.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & JsonMetni(Trim(TextBox1.Text)) & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & JsonMetni(Trim(TextBox2.Text)) & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
+            HTTP = y.ResponseText
+        Catch ex As Exception
+            HTTP = ""
+        End Try
 
         ' A reply under three characters cannot hold a status code, so it is reported as the
         ' provider not answering.
@@ -578,6 +581,7 @@ Public Class Form2
             ' stored trimmed, but the user name and password are stored as typed.
             Yoklama_bilgiTableAdapter.TumunuSil()
             Yoklama_bilgiTableAdapter.Insert(KurumID, Trim(TextBox9.Text), TextBox3.Text, TextBox7.Text)
+            kurumidd = KurumID
             ExcelBekle.Visible = False
             MsgBox("          Kullanici Adiniz ve Sifreniz Kontrol Edilip Onaylandi ve Programiniza Basariyla Kaydedildi.", MsgBoxStyle.OkOnly, "ISLEM BASARILI")
 
@@ -917,8 +921,15 @@ Public Class Form2
         End Try
 
         ' Sends the copy with an empty user name and password, without the upload dialog: Mono's progress dialog
-        ' fails in its constructor (it never builds its controls). The connection timeout is 1000 milliseconds.
-        My.Computer.Network.UploadFile(KopyalanacakLogo, Hedef_Yolu, "", "", False, 1000)
+        ' fails in its constructor (it never builds its controls). The connection timeout is 1000 milliseconds; a
+        ' server that does not answer in time, or refuses the file, stops the upload with a message.
+        Try
+            My.Computer.Network.UploadFile(KopyalanacakLogo, Hedef_Yolu, "", "", False, 1000)
+        Catch ex As Exception
+            ExcelBekle.Visible = False
+            MsgBox("          Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Hata Olustu")
+            Exit Sub
+        End Try
 
         ExcelBekle.Visible = False
         MsgBox("          Logonuz Sisteme Basariyla Yuklenmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")

@@ -18,5 +18,29 @@ Public Class LogoTests
         End Using
         Dim logo = Satirlar("kurum_logo").Single(Function(r) r("dosya") = "1001.jpg")
         Assert.Equal(resim, Convert.FromBase64String(logo("icerik")))
+
+        ' Another institution verified and saved (Button3) in the same window: its logo goes under its own id.
+        Using d As New Diyalog
+            f.TextBox9.Text = "Deneme Anadolu Lisesi"
+            f.TextBox3.Text = "denemelise"
+            f.TextBox7.Text = "yoklama1002"
+            f.Button3.PerformClick()
+            f.Button11.PerformClick()
+            Assert.Equal("Logonuz Sisteme Basariyla Yuklenmistir.", d.SonMesaj)
+        End Using
+        Assert.Single(Satirlar("kurum_logo"), Function(r) r("dosya") = "1002.jpg")
+
+        ' A server that cannot be reached: the upload stops with a message and the wait label goes.
+        Dim vekil = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+        Try
+            Using d As New Diyalog
+                f.Button11.PerformClick()
+                Assert.Equal("Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", d.SonMesaj)
+                Assert.False(f.ExcelBekle.Visible)
+            End Using
+        Finally
+            Net.WebRequest.DefaultWebProxy = vekil
+        End Try
     End Sub
 End Class
