@@ -343,7 +343,7 @@ buraya:
         Dim i As Integer
 
         For i = 0 To Mesaj_Adeti - 1
-            Numara_Listesi = Numara_Listesi & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(i), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
+            Numara_Listesi = Numara_Listesi & "{""Msisdn"":""" & Replace(Replace(Numaralar(i), "\", "\\"), """", "\""") & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(i), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next i
         Numara_Listesi = Numara_Listesi.Remove(Numara_Listesi.Length - 1)
         Numara_Listesi = """Sms"":{""ToMsisdns"":[" & Numara_Listesi & "],"

@@ -235,10 +235,10 @@ Public Class Form22
         GonderimParca1 = "{""Credential"":{""Username"":""" + JsonMetin(Kullanici_Adi) + """,""Password"":""" + JsonMetin(Sifresi) + """,""ResellerID"":2" + "},"
 
         For i = 0 To Mesaj_Adeti - 1
-            ' One recipient object per message. Msisdn is written without quotes, so the stored
-            ' number enters the JSON as a bare value. Each personalised text travels in
+            ' One recipient object per message. Msisdn is written as a quoted, escaped string, so an
+            ' empty or spaced number is refused on its own. Each personalised text travels in
             ' CustomField1 behind the "[Mesaj1]:" prefix, and Name and Surname are sent empty.
-            GonderimParca2 = GonderimParca2 & "{""Msisdn"":" & Numaralar(i) & ",""Name"":""" & """" & ",""Surname"":""" & """" & ",""CustomField1"":""" & "[Mesaj1]:" & JsonMetin(Mesajlar(i)) & """},"
+            GonderimParca2 = GonderimParca2 & "{""Msisdn"":""" & JsonMetin(Numaralar(i)) & """,""Name"":""" & """" & ",""Surname"":""" & """" & ",""CustomField1"":""" & "[Mesaj1]:" & JsonMetin(Mesajlar(i)) & """},"
         Next
 
         ' Drops the trailing comma after the last recipient object. With Mesaj_Adeti 0 the string

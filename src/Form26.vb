@@ -65,10 +65,10 @@ Public Class Form26
         ' message.
         Numara_Listesi = ""
 
-        ' Msisdn is written without quotes, so the number goes in as a JSON number. For two
+        ' Msisdn is written as a quoted, escaped string. For two
         ' teachers the loop yields two objects, each followed by a comma.
         For i = 0 To Mesaj_Adeti - 1
-            Numara_Listesi = Numara_Listesi & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetin(Mesajlar(i)) & """},"
+            Numara_Listesi = Numara_Listesi & "{""Msisdn"":""" & JsonMetin(Numaralar(i)) & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetin(Mesajlar(i)) & """},"
         Next i
         ' Drops the final comma left by the loop. This needs Mesaj_Adeti of at least 1, because on
         ' an empty string Remove(-1) throws ArgumentOutOfRangeException.

@@ -53,10 +53,10 @@ Public Class Form28
 
 
         For j1 = 0 To Mesaj_Adeti - 1
-            ' Each recipient becomes one object. The number is inserted without quotes, so it goes
-            ' out as a JSON number. The personalised text is carried in CustomField1 behind the
+            ' Each recipient becomes one object. The number is inserted as a quoted, escaped
+            ' string. The personalised text is carried in CustomField1 behind the
             ' "[Mesaj1]:" prefix, while SmsContent below is just "[Mesaj1]".
-            text = text & "{""Msisdn"":" & Numaralar(j1) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetin(Mesajlar(j1)) & """},"
+            text = text & "{""Msisdn"":""" & JsonMetin(Numaralar(j1)) & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetin(Mesajlar(j1)) & """},"
         Next
         ' Drops the comma left after the last object. With Mesaj_Adeti = 0 the text is empty,
         ' Length - 1 is -1, and Remove throws.

@@ -66,7 +66,7 @@ Partial Public Class Form29
         gonder = "{""Credential"":{""Username"":""" & JsonMetni(Kullanici_Adi) & """,""Password"":""" & JsonMetni(Sifresi) & """,""ResellerID"":2},"
         cevir = ""
         For i = 0 To Mesaj_Adeti - 1
-            cevir = cevir + "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetni(Mesajlar(i)) & """},"
+            cevir = cevir + "{""Msisdn"":""" & JsonMetni(Numaralar(i)) & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetni(Mesajlar(i)) & """},"
         Next
         ' With Mesaj_Adeti of zero, cevir is empty and Remove(-1) throws, so callers must pass at
         ' least one recipient.

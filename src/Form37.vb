@@ -56,10 +56,10 @@ Public Class Form37
         Ust = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2},"
 
         Ust_Ekle = ""
-        ' One recipient object per message. The number is written without quotes as a JSON number,
+        ' One recipient object per message. The number is written as a quoted, escaped string,
         ' and the text goes into CustomField1 after the "[Mesaj1]:" tag.
         For kacinci = 0 To Mesaj_Adeti - 1
-            Ust_Ekle = Ust_Ekle & "{""Msisdn"":" & Numaralar(kacinci) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(kacinci), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
+            Ust_Ekle = Ust_Ekle & "{""Msisdn"":""" & Replace(Replace(Numaralar(kacinci), "\", "\\"), """", "\""") & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(kacinci), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next
         ' Drops the comma that follows the last recipient object, so the array closes as valid
         ' JSON.

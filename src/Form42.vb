@@ -43,11 +43,11 @@ Public Class Form42
         Sorgu_Metni = "{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2},"
         Sorgu_Metninin_Bir_Kismi = ""
         For Sayac = 0 To Mesaj_Adeti - 1
-            ' Each recipient gets its own entry. The number goes in unquoted, so it must be digits
-            ' only to form valid JSON. The text goes into CustomField1 after the prefix
+            ' Each recipient gets its own entry. The number goes in as a quoted, escaped string,
+            ' so any text forms valid JSON. The text goes into CustomField1 after the prefix
             ' "[Mesaj1]:", and double quotes were already turned into single quotes by
             ' OzelKarakterTemizle; backslashes and line breaks are escaped here.
-            Sorgu_Metninin_Bir_Kismi = Sorgu_Metninin_Bir_Kismi & "{""Msisdn"":" & Numaralar(Sayac) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(Sayac), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
+            Sorgu_Metninin_Bir_Kismi = Sorgu_Metninin_Bir_Kismi & "{""Msisdn"":""" & Replace(Replace(Numaralar(Sayac), "\", "\\"), """", "\""") & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Mesajlar(Sayac), "\", "\\"), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next
         ' Drops the comma left after the last recipient entry.
         Sorgu_Metninin_Bir_Kismi = Sorgu_Metninin_Bir_Kismi.Remove(Sorgu_Metninin_Bir_Kismi.Length - 1)

@@ -21,7 +21,7 @@ Public Class Form47
         Dim Telefonlar As String
         Telefonlar = ""
         For i As Integer = 0 To Mesaj_Adeti - 1
-            Telefonlar = Telefonlar & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Replace(Mesajlar(i), "\", "\\"), """", "\"""), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
+            Telefonlar = Telefonlar & "{""Msisdn"":""" & Replace(Replace(Numaralar(i), "\", "\\"), """", "\""") & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Replace(Replace(Replace(Replace(Replace(Mesajlar(i), "\", "\\"), """", "\"""), vbCr, "\r"), vbLf, "\n"), vbTab, "\t") & """},"
         Next
         Telefonlar = Telefonlar.Remove(Telefonlar.Length - 1)
         Telefonlar = """Sms"":{""ToMsisdns"":[" & Telefonlar & "],"

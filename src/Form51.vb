@@ -40,13 +40,13 @@ Public Class Form51
 
         For i = 0 To Mesaj_Adeti - 1
             ' Each recipient object ends in "}," and is appended to the running string. The phone
-            ' number goes in unquoted, and the text is escaped after the "[Mesaj1]:" prefix in
+            ' number goes in quoted and escaped, and the text is escaped after the "[Mesaj1]:" prefix in
             ' CustomField1.
             Dim y(5) As String
             y(0) = Numara
-            y(1) = "{""Msisdn"":"
-            y(2) = Numaralar(i)
-            y(3) = ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:"
+            y(1) = "{""Msisdn"":"""
+            y(2) = JsonMetin(Numaralar(i))
+            y(3) = """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:"
             y(4) = JsonMetin(Mesajlar(i))
             y(5) = """},"
             Numara = String.Concat(y)

@@ -52,7 +52,7 @@ Public Class Form60
 
         Gonderilecekler = ""
         For I = 0 To Mesaj_Adeti - 1
-            Gonderilecekler = Gonderilecekler & "{""Msisdn"":" & Numaralar(I) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Json_Metin(Mesajlar(I)) & """},"
+            Gonderilecekler = Gonderilecekler & "{""Msisdn"":""" & Json_Metin(Numaralar(I)) & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Json_Metin(Mesajlar(I)) & """},"
         Next
         Gonderilecekler = Gonderilecekler.Remove(Gonderilecekler.Length - 1)
 
@@ -92,7 +92,7 @@ Public Class Form60
 
         Gonderilecekler = ""
         For I = 0 To Mesaj_Adeti - 1
-            Gonderilecekler = Gonderilecekler & "{""Msisdn"":" & Numaralar(I) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Json_Metin(Mesajlar2(I)) & """},"
+            Gonderilecekler = Gonderilecekler & "{""Msisdn"":""" & Json_Metin(Numaralar(I)) & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Json_Metin(Mesajlar2(I)) & """},"
         Next
         Gonderilecekler = Gonderilecekler.Remove(Gonderilecekler.Length - 1)
 

@@ -63,10 +63,10 @@ Public Class Form61
 
         For i = 0 To Mesaj_Adeti - 1
 
-            ' Builds one recipient object per number. The number goes in unquoted as Msisdn, and
+            ' Builds one recipient object per number. The number goes in quoted as Msisdn, and
             ' Name and Surname are empty strings. The recipient's own text goes in CustomField1
             ' after a "[Mesaj1]:" prefix that matches the SmsContent placeholder set in SMSS.
-            Mesajlar_Yazisi = Mesajlar_Yazisi & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Numaralar(i) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" & Mesajlar(i).Replace("\", "\\").Replace(Chr(34), "\" & Chr(34)) & Chr(34) & "}" & ","
+            Mesajlar_Yazisi = Mesajlar_Yazisi & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Chr(34) & Replace(Replace(Numaralar(i), "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" & Mesajlar(i).Replace("\", "\\").Replace(Chr(34), "\" & Chr(34)) & Chr(34) & "}" & ","
 
         Next
 
@@ -135,7 +135,7 @@ Public Class Form61
 
         For i = 0 To Mesaj_Adeti - 1
 
-            Mesajlar_Yazisi = Mesajlar_Yazisi & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Numaralar(i) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" & Mesajlar2(i).Replace("\", "\\").Replace(Chr(34), "\" & Chr(34)) & Chr(34) & "}" & ","
+            Mesajlar_Yazisi = Mesajlar_Yazisi & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Chr(34) & Replace(Replace(Numaralar(i), "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" & Mesajlar2(i).Replace("\", "\\").Replace(Chr(34), "\" & Chr(34)) & Chr(34) & "}" & ","
 
         Next
 

@@ -42,7 +42,7 @@ Partial Public Class Form62
         mesajlar_icin = "{""Credential"":{""Username"":""" & JsonMetni(Kullanici_Adi) & """,""Password"":""" & JsonMetni(Sifresi) & """,""ResellerID"":2},"
         Dim Turk_Karakterli As String = ""
         For MK = 0 To Mesaj_Adeti - 1
-            Turk_Karakterli = Turk_Karakterli & "{""Msisdn"":" & Numaralar(MK) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetni(Mesajlar(MK)) & """},"
+            Turk_Karakterli = Turk_Karakterli & "{""Msisdn"":""" & JsonMetni(Numaralar(MK)) & """,""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonMetni(Mesajlar(MK)) & """},"
         Next
         Turk_Karakterli = Turk_Karakterli.Remove(Turk_Karakterli.Length - 1)
         Turk_Karakterli = """Sms"":{""ToMsisdns"":[" & Turk_Karakterli & "],"

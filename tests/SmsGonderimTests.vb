@@ -15,6 +15,8 @@ Public Class SmsGonderimTests
         ogr.Insert("1203", "Zeynep Şahin", "9-A", Today, "5301112233", "Ali Şahin", "Babasi", Today, "5321112233")
         ogr.Insert("1204", "Mert Çelik", "9-A", Today, "5301112234", "Ayşe Çelik", "Annesi", Today, "5321112234")
         ogr.Insert("1511", "Can Ak", "10-B", Today, "5301112235", "Veli Ak", "Babasi", Today, "5321112235")
+        ' A parent phone typed with its leading zero.
+        ogr.Insert("1205", "Ece Kaya", "9-A", Today, "", "Can Kaya", "Babasi", Today, "05321112236")
         Dim onizleme As String() = {}
         Using d As New Diyalog
             d.Acilinca(Of BeldaZa.Form23)(Sub(s) s.Button4.PerformClick())
@@ -38,10 +40,11 @@ Public Class SmsGonderimTests
             Assert.StartsWith("BASARILI : MESAJ(LAR)INIZ BASARIYLA GONDERILDI!", d.SonMesaj)
         End Using
         Dim beklenen = {"5321112233|Sayın Ali Şahin, öğrenciniz Zeynep Şahin yarın gezide & dönüş 17:00'de.",
-                        "5321112234|Sayın Ayşe Çelik, öğrenciniz Mert Çelik yarın gezide & dönüş 17:00'de."}
+                        "5321112234|Sayın Ayşe Çelik, öğrenciniz Mert Çelik yarın gezide & dönüş 17:00'de.",
+                        "05321112236|Sayın Can Kaya, öğrenciniz Ece Kaya yarın gezide & dönüş 17:00'de."}
         Assert.Equal(beklenen, onizleme)
         Assert.Equal(beklenen, Gelenler(SonMesajId()).Select(Function(m) m.Replace("|ORNEKOKUL|", "|")))
-        Assert.Equal("Velinin Cebine|" & SonMesajId() & "|2", SonGecmis())
+        Assert.Equal("Velinin Cebine|" & SonMesajId() & "|3", SonGecmis())
     End Sub
 
     ' Form25 (branches) -> Form26: teachers of the ticked branch, NORMAL SMS (Turkish letters sent as plain ones).

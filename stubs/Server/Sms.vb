@@ -168,7 +168,7 @@ Module Sms
         Return 3 + CInt(Math.Ceiling((toplam - 459) / 153.0))
     End Function
 
-    ''' <summary>A forgiving JSON reader: objects, arrays, strings; a bare value (number, true) is kept as its text.</summary>
+    ''' <summary>A JSON reader: objects, arrays, strings; a bare value (number, true) is kept as its text.</summary>
     Private Class JsonOkuyucu
         Private ReadOnly s As String
         Private i As Integer
@@ -237,7 +237,10 @@ Module Sms
                     Do While i < s.Length AndAlso ",}]".IndexOf(s(i)) < 0
                         i += 1
                     Loop
-                    Return s.Substring(basla, i - basla).Trim()
+                    Dim yazi = s.Substring(basla, i - basla).Trim()
+                    ' Outside quotes only a JSON number or literal may stand: "Msisdn":0532... or "Msisdn":, is refused.
+                    If Not RegularExpressions.Regex.IsMatch(yazi, "^(-?(0|[1-9][0-9]*)(\.[0-9]+)?([eE][+-]?[0-9]+)?|true|false|null)$") Then Throw New FormatException("Gecersiz JSON degeri: " & yazi)
+                    Return yazi
             End Select
         End Function
 
