@@ -249,7 +249,7 @@ buraya:
 
 
             bsdat = CreateObject("MSXML2.ServerXMLHTTP")
-            bsdat.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            bsdat.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             bsdat.setRequestHeader("Content-Type", "application/json")
             bsdat.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
             Dim Gelen_Durum As String = Kod_Bul(bsdat.ResponseText) ' 200 ise bir sorun yok

@@ -137,7 +137,7 @@ Partial Public Class Form29
         Dim baglanti As String
         Try
             request_BakiyeSorgulama = CreateObject("MSXML2.ServerXMLHTTP")
-            request_BakiyeSorgulama.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            request_BakiyeSorgulama.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             request_BakiyeSorgulama.setRequestHeader("Content-Type", "application/json")
             request_BakiyeSorgulama.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""" & "Password" & """:""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
             baglanti = Kod_Bul(request_BakiyeSorgulama.ResponseText)

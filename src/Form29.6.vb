@@ -53,7 +53,7 @@ Partial Public Class Form29
 
         Dim Xmlhttp = CreateObject("MSXML2.ServerXMLHTTP")
         Try
-            Xmlhttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            Xmlhttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             Xmlhttp.setRequestHeader("Content-Type", "application/json")
             Xmlhttp.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
             Oturum = Kod_Bul(Xmlhttp.ResponseText)

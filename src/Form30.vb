@@ -16,7 +16,7 @@ Public Class Form30
         Dim Mesaj As String
         Mesaj = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}," & Chr(34) & "SmsHistoryID" & Chr(34) & ":" & Mesaj_Id_No & "," & Chr(34) & "StartPage" & Chr(34) & ":0," & Chr(34) & "PageSize" & Chr(34) & ":20}"
         Dim objWinHttp = CreateObject("MSXML2.ServerXMLHTTP")
-        objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetSmsHistoryDetails", False)
+        objWinHttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetSmsHistoryDetails", False)
         objWinHttp.setRequestHeader("Content-Type", "application/json")
         objWinHttp.send(Mesaj)
         Return objWinHttp.ResponseText
@@ -54,7 +54,7 @@ Public Class Form30
 
         Dim objWinHttp = CreateObject("MSXML2.ServerXMLHTTP")
         Try
-            objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            objWinHttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             objWinHttp.setRequestHeader("Content-Type", "application/json")
             objWinHttp.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
 
@@ -157,7 +157,7 @@ Public Class Form30
         Dim Kredi_Mesaji As String
         Dim objWinHttp = CreateObject("MSXML2.ServerXMLHTTP")
         Try
-            objWinHttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            objWinHttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             objWinHttp.setRequestHeader("Content-Type", "application/json")
             objWinHttp.send("{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2}}")
             Kredi_Mesaji = objWinHttp.ResponseText

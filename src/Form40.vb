@@ -7,9 +7,9 @@ Public Class Form40
     Dim HardDiskNo As String
 
     Dim Kaynak_Yolu As String = My.Computer.FileSystem.CurrentDirectory & "\"
-    Dim Hedef_Yolu As String = "http://cloud-backup.example/yukle_sms.php"
-    Dim Eski_Yedek_Bul_Adres As String = "http://cloud-backup.example/yedek_al_sms.php"
-    Dim Yedekler_Adres As String = "http://cloud-backup.example/yedekler/sms/"
+    Dim Hedef_Yolu As String = "https://cloud-backup.example/yukle_sms.php"
+    Dim Eski_Yedek_Bul_Adres As String = "https://cloud-backup.example/yedek_al_sms.php"
+    Dim Yedekler_Adres As String = "https://cloud-backup.example/yedekler/sms/"
     Public Declare Sub SetLicenseKey Lib "GetDiskSerial.dll" (ByVal RegCode As String)
     Public Declare Function GetSerialNumber Lib "GetDiskSerial.dll" (ByVal DriveIndex As Byte) As String
     Public Function HDNBUL()

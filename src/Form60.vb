@@ -61,7 +61,7 @@ Public Class Form60
         SmsIcerik = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Json_Metin(Gonderen_Adi) & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Json_Metin(Gonderen_Adi) & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
 
         Dim httprequest = CreateObject("MSXML2.ServerXMLHTTP")
-        httprequest.Open("POST", "http://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+        httprequest.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
         httprequest.setRequestHeader("Content-Type", "application/json")
         httprequest.send(PostString & Gonderilecekler & SmsIcerik)
 
@@ -101,7 +101,7 @@ Public Class Form60
         SmsIcerik = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Json_Metin(Gonderen_Adi) & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Json_Metin(Gonderen_Adi) & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
 
         Dim httprequest = CreateObject("MSXML2.ServerXMLHTTP")
-        httprequest.Open("POST", "http://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+        httprequest.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
         httprequest.setRequestHeader("Content-Type", "application/json")
         httprequest.send(PostString & Gonderilecekler & SmsIcerik)
 
@@ -386,7 +386,7 @@ Public Class Form60
 
         Dim httprequest = CreateObject("MSXML2.ServerXMLHTTP")
         Try
-            httprequest.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            httprequest.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             httprequest.setRequestHeader("Content-Type", "application/json")
             httprequest.send("{""Credential"":{""Username"":""" & Json_Metin(Kullanici_Adi) & """,""Password"":""" & Json_Metin(Sifresi) & """,""ResellerID"":2}}")
 

@@ -106,7 +106,7 @@ Partial Public Class Form62
         Dim r As Object = CreateObject("MSXML2.ServerXMLHTTP")
         Dim Kod As String
         Try
-            r.Open("POST", "http://api2.ekomesaj.com/json/syncreply/GetCredit", False)
+            r.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
             r.setRequestHeader("Content-Type", "application/json")
             r.send("{""Credential"":{""Username"":""" & Replace(Replace(Kullanici_Adi, "\", "\\"), """", "\""") & """,""Password"":""" & Replace(Replace(Sifresi, "\", "\\"), """", "\""") & """,""ResellerID"":2}}")
 

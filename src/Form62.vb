@@ -57,7 +57,7 @@ Partial Public Class Form62
         Dim sunucunun_cevabı As String
         Dim id_bas, id_son As Integer
         Dim Objhttp = CreateObject("MSXML2.ServerXMLHTTP")
-        Objhttp.Open("POST", "http://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
+        Objhttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
         Objhttp.setRequestHeader("Content-Type", "application/json")
         Objhttp.send(mesajlar_icin)
         sonuc_yazi = Objhttp.ResponseText
