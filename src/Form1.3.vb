@@ -160,11 +160,14 @@ buraya:
 
         Dim Son_Deger_1, Son_Deger_2 As String
         Son_Deger_1 = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             Son_Deger_1 = WebBrowser2.Document.GetElementById("durum").InnerText
 
             Application.DoEvents()
-        Loop Until Len(Son_Deger_1) > 0
+        Loop Until Len(Son_Deger_1) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(Son_Deger_1) = 0 Then Son_Deger_1 = "HATA"
 
         If Son_Deger_1 = "HATA" Then
             MsgBox("          Yoklama Gonderen Ogretmen Bilgileri Alinmaya Calisirken Bir Hata Olustu. Bu Sebeple Yoklamasini Henuz Gondermemis Olan Ogretmenlere Uyari Mesaji Gonderilemiyor.", vbOKOnly, "UYARI")

@@ -63,12 +63,14 @@ Public Class Form49
 
         sonuc = ""
         ' Keeps pumping messages so the page script can run, until it writes any non-empty text.
-        ' "HATA" and "YOK" are failures and any other text counts as success. If the page never
-        ' answers, this loop does not end.
+        ' "HATA" and "YOK" are failures and any other text counts as success.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             sonuc = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(sonuc) > 0
+        Loop Until Len(sonuc) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(sonuc) = 0 Then sonuc = "HATA"
 
         If sonuc = "HATA" Then
             MsgBox("          Bilgileriniz Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", _
@@ -109,10 +111,13 @@ Public Class Form49
         WebBrowser1.Document.All.Item("tikla2").InvokeMember("click")
 
         sonuc = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             sonuc = WebBrowser1.Document.GetElementById("getir_durum").InnerText
             Application.DoEvents()
-        Loop Until Len(sonuc) > 0
+        Loop Until Len(sonuc) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(sonuc) = 0 Then sonuc = "HATA"
 
         If sonuc = "HATA" Then
             MsgBox("          Saatler Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", _
@@ -529,10 +534,13 @@ Public Class Form49
         WebBrowser1.Document.All.Item("tikla1").InvokeMember("click")
 
         sonuc = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             sonuc = WebBrowser1.Document.GetElementById("kayit_durum").InnerText
             Application.DoEvents()
-        Loop Until Len(sonuc) > 0
+        Loop Until Len(sonuc) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(sonuc) = 0 Then sonuc = "HATA"
 
         If sonuc = "HATA" Then
             ExcelBekle.Visible = False

@@ -309,13 +309,16 @@ Partial Public Class Form52
         ' the page. The outcome is expected to show up as text in "durum".
         WebBrowser1.Document.All("tikla3").InvokeMember("click")
         sonuc = ""
-        ' Polling loop whose only exit is "durum" gaining text. DoEvents lets the browser control
+        ' Polling loop that ends when "durum" gains text or after a minute. DoEvents lets the browser control
         ' and the form process messages, so page scripts can update the element. Other UI events,
         ' including ones that call these functions, can also run during the wait.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             sonuc = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(sonuc) > 0
+        Loop Until Len(sonuc) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(sonuc) = 0 Then sonuc = "HATA"
 
         ' Only the exact text "HATA" counts as failure. Any other non-empty status, even
         ' whitespace, returns True.
@@ -618,12 +621,15 @@ Partial Public Class Form52
         ' Raises the click on the element named or identified as "tikla3" inside the loaded page.
         WebBrowser1.Document.All("tikla3").InvokeMember("click")
         sonuc = ""
-        ' Repeats until "durum" holds any text. DoEvents keeps the message pump running so the
+        ' Repeats until "durum" holds any text, for at most a minute. DoEvents keeps the message pump running so the
         ' page can write it.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             sonuc = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(sonuc) > 0
+        Loop Until Len(sonuc) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(sonuc) = 0 Then sonuc = "HATA"
 
         ' Any status other than the exact text "HATA" returns True.
         If sonuc = "HATA" Then
