@@ -152,10 +152,10 @@ Public Class Form65
 
             Do While devam
 
-                ' Column 3 is read as the name and column 4 as the number. Trim of an empty cell
-                ' gives "".
-                soyisimadi = Trim(ExcelApp.Cells(satirid, 3).Value)
-                numarasi = Trim(ExcelApp.Cells(satirid, 4).Value)
+                ' Column 3 is read as the number and column 4 as the name, as the grid's Numarasi
+                ' and Adi Soyadi headers show them. Trim of an empty cell gives "".
+                numarasi = Trim(ExcelApp.Cells(satirid, 3).Value)
+                soyisimadi = Trim(ExcelApp.Cells(satirid, 4).Value)
                 ' Column 10 is read as the unexcused absence count and column 13 as the excused
                 ' count. An empty cell converts to 0.
                 ozursuz_yok = CType(ExcelApp.Cells(satirid, 10).Value, Decimal)
@@ -165,7 +165,7 @@ Public Class Form65
                 ' Cell order in the grid: check box, then the value from column 3, the value from
                 ' column 4, unexcused, excused and total. Button5_Click takes cell 1, which is the
                 ' value from Excel column 3, as the student number.
-                DataGridView1.Rows.Add(False, soyisimadi, numarasi, ozursuz_yok, ozurlu_yok, toplam_yokluk)
+                DataGridView1.Rows.Add(False, numarasi, soyisimadi, ozursuz_yok, ozurlu_yok, toplam_yokluk)
                 ' Looks ahead at column 3 of the next three rows.
                 Dim soy As String = CType(ExcelApp.Cells(satirid + 1, 3).Value, String)
                 Dim sayi As String = CType(ExcelApp.Cells(satirid + 2, 3).Value, String)
