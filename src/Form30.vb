@@ -100,10 +100,13 @@ Public Class Form30
         WebBrowser1.Document.GetElementById("kontrol_smsid").InnerText = Trim(Gonderim_gecmisiDataGridView.CurrentRow.Cells(4).Value)
         WebBrowser1.Document.All.Item("tikla").InvokeMember("click")
         Sonuc = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             Sonuc = WebBrowser1.Document.GetElementById("kontrol_sonuc").InnerText
             Application.DoEvents()
-        Loop Until Len(Sonuc) > 0
+        Loop Until Len(Sonuc) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(Sonuc) = 0 Then Sonuc = "HATA"
         If Not Sonuc = "BASARI" Then
             ExcelBekle.Visible = False
             MsgBox("          Detaylariniz Alinirken Hata Olustu. SMS Servis Saglayicinizdan Gelen Aciklama: " & Chr(13) & Chr(13) & Sonuc, , "HATA")

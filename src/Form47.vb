@@ -109,10 +109,13 @@ Public Class Form47
         WebBrowser1.Document.GetElementById("sifresi").InnerText = sifre
         WebBrowser1.Document.All.Item("tikla1").InvokeMember("click")
         ACEVAP = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             ACEVAP = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(ACEVAP) > 0
+        Loop Until Len(ACEVAP) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(ACEVAP) = 0 Then ACEVAP = "HATA"
         If ACEVAP = "HATA" Then
             MsgBox("          Ogrenci Bilgileriniz Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "OGRENCILER ALINAMADI")
             ExcelBekle.Visible = False
@@ -181,10 +184,13 @@ Public Class Form47
         WebBrowser1.Document.GetElementById("sifresi").InnerText = sifre
         WebBrowser1.Document.All.Item("tikla").InvokeMember("click")
         ACEVAP = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             ACEVAP = WebBrowser1.Document.GetElementById("eoyler").InnerText
             Application.DoEvents()
-        Loop Until Len(ACEVAP) > 0
+        Loop Until Len(ACEVAP) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(ACEVAP) = 0 Then ACEVAP = "HATA"
         If ACEVAP = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "HATA")
@@ -442,10 +448,13 @@ Public Class Form47
             Dim ACEVAP As String
             Dim KadiCakismasi As String
             ACEVAP = ""
+            Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
             Do
                 ACEVAP = WebBrowser1.Document.GetElementById("yeni_guncel_sonuc").InnerText
                 Application.DoEvents()
-            Loop Until Len(ACEVAP) > 0
+            Loop Until Len(ACEVAP) > 0 Or Now > Bekleme_Sonu
+            ' A page that gives no answer within a minute counts as a failed request.
+            If Len(ACEVAP) = 0 Then ACEVAP = "HATA"
             If ACEVAP = "HATA" Then
                 ExcelBekle.Visible = False
                 MsgBox("          Online Sisteme Kayit Esnasinda Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")
@@ -486,10 +495,13 @@ Public Class Form47
         WebBrowser1.Document.All.Item("tikla3").InvokeMember("click")
         Dim ACEVAP As String
         ACEVAP = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             ACEVAP = WebBrowser1.Document.GetElementById("sil_cevap").InnerText
             Application.DoEvents()
-        Loop Until Len(ACEVAP) > 0
+        Loop Until Len(ACEVAP) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(ACEVAP) = 0 Then ACEVAP = "HATA"
         If ACEVAP = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Online Sistemeden Ogrenci Silme Esnasinda, Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")
@@ -515,10 +527,13 @@ Public Class Form47
         WebBrowser1.Document.All.Item("tikla4").InvokeMember("click")
         Dim ACEVAP As String
         ACEVAP = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             ACEVAP = WebBrowser1.Document.GetElementById("tumunu_sil_cevap").InnerText
             Application.DoEvents()
-        Loop Until Len(ACEVAP) > 0
+        Loop Until Len(ACEVAP) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(ACEVAP) = 0 Then ACEVAP = "HATA"
         If ACEVAP = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Online Sistemeden Tum Ogrencilerinizi Silme Esnasinda, Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")
@@ -623,10 +638,13 @@ Public Class Form47
         WebBrowser1.Document.All.Item("tikla5").InvokeMember("click")
         ' sonucu bekleniyor
         ACEVAP = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             ACEVAP = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(ACEVAP) > 0
+        Loop Until Len(ACEVAP) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(ACEVAP) = 0 Then ACEVAP = "HATA"
         If ACEVAP = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Ogrencinizin Sifre Sifirlamasi Esnasinda, Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")

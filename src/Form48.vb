@@ -74,10 +74,13 @@ Public Class Form48
         WebBrowser1.Document.GetElementById("sifresi").InnerText = sifre
         WebBrowser1.Document.All.Item("tikla").InvokeMember("click")
         Dim deger As String = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             deger = WebBrowser1.Document.GetElementById("eoyler").InnerText
             Application.DoEvents()
-        Loop While Len(deger) <= 0
+        Loop While Len(deger) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(deger) = 0 Then deger = "HATA"
         If deger = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "HATA")
@@ -114,10 +117,13 @@ Public Class Form48
         DataGridView1.Rows.Clear()
         WebBrowser1.Document.GetElementById("durum").InnerText = ""
         WebBrowser1.Document.All.Item("tikla2").InvokeMember("click")
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             deger = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop While Len(deger) <= 0
+        Loop While Len(deger) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(deger) = 0 Then deger = "HATA"
         ' Reply codes: "HATA" for a failure, "YOK" for wrong credentials, "BITTI" for an expired
         ' licence; each shows a message and disposes the form. Any other non-empty value means the
         ' teacher lists are ready in separate elements.
@@ -202,10 +208,13 @@ Public Class Form48
         WebBrowser1.Document.GetElementById("bak_eoy").InnerText = ComboBox1.Text
         WebBrowser1.Document.All.Item("tikla3").InvokeMember("click")
         Dim deger As String = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             deger = WebBrowser1.Document.GetElementById("siniflar").InnerText
             Application.DoEvents()
-        Loop While Len(deger) <= 0
+        Loop While Len(deger) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(deger) = 0 Then deger = "HATA"
         If deger = "HATA" Then
             MsgBox("          Sinif Bilgileriniz Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "OGRETMENLER ALINAMADI")
             ExcelBekle.Visible = False
@@ -332,10 +341,13 @@ Public Class Form48
         WebBrowser1.Document.GetElementById("bak_eoy").InnerText = ComboBox2.Text
         WebBrowser1.Document.All.Item("tikla8").InvokeMember("click")
         Dim deger As String = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             deger = WebBrowser1.Document.GetElementById("es_kasifler").InnerText
             Application.DoEvents()
-        Loop While Len(deger) <= 0
+        Loop While Len(deger) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(deger) = 0 Then deger = "HATA"
         If deger = "HATA" Then
             MsgBox("          Sinif Eslestirme Bilgileriniz Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", , "ESLESMELER ALINAMADI")
             ExcelBekle.Visible = False
@@ -649,10 +661,13 @@ Public Class Form48
             WebBrowser1.Document.GetElementById("kayit_cevap").InnerText = ""
             WebBrowser1.Document.All.Item("tikla5").InvokeMember("click")
             tmp = ""
+            Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
             Do
                 tmp = WebBrowser1.Document.GetElementById("kayit_cevap").InnerText
                 Application.DoEvents()
-            Loop While Len(tmp) <= 0
+            Loop While Len(tmp) <= 0 And Now <= Bekleme_Sonu
+            ' A page that gives no answer within a minute counts as a failed request.
+            If Len(tmp) = 0 Then tmp = "HATA"
             If tmp = "HATA" Then
                 ExcelBekle.Visible = False
                 MsgBox("          Online Sisteme Kayit Esnasinda Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")
@@ -665,10 +680,13 @@ Public Class Form48
             WebBrowser1.Document.GetElementById("sil_cevap").InnerText = ""
             WebBrowser1.Document.All.Item("tikla6").InvokeMember("click")
             tmp = ""
+            Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
             Do
                 tmp = WebBrowser1.Document.GetElementById("sil_cevap").InnerText
                 Application.DoEvents()
-            Loop While Len(tmp) <= 0
+            Loop While Len(tmp) <= 0 And Now <= Bekleme_Sonu
+            ' A page that gives no answer within a minute counts as a failed request.
+            If Len(tmp) = 0 Then tmp = "HATA"
             If tmp = "HATA" Then
                 ExcelBekle.Visible = False
                 MsgBox("          Online Sisteme Kayit Esnasinda Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")
@@ -729,10 +747,13 @@ Public Class Form48
         WebBrowser1.Document.GetElementById("oto_kayit_cevap").InnerText = ""
         tmp = ""
         WebBrowser1.Document.All.Item("tikla7").InvokeMember("click")
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             tmp = WebBrowser1.Document.GetElementById("oto_kayit_cevap").InnerText
             Application.DoEvents()
-        Loop While Len(tmp) <= 0
+        Loop While Len(tmp) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(tmp) = 0 Then tmp = "HATA"
         If tmp = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Kayit Esnasinda Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")

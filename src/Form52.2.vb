@@ -52,10 +52,13 @@ Partial Class Form52
         Dim durum As String = ""
         ' Pumps messages until the page writes any non-empty status. The status text alone decides
         ' which branch runs next.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             durum = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(durum) > 0
+        Loop Until Len(durum) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(durum) = 0 Then durum = "HATA"
         ' Each failure status (HATA, YOK, BITTI) shows its message, hides the wait label and
         ' closes the form with Dispose.
         If durum = "HATA" Then

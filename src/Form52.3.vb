@@ -318,10 +318,13 @@ Partial Public Class Form52
         Dim fr As String = ""
         ' DoEvents lets the browser run the page's handler while this loops, until the page writes
         ' any non-empty status.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             fr = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(fr) > 0
+        Loop Until Len(fr) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(fr) = 0 Then fr = "HATA"
 
         ' Only the exact text "HATA" counts as failure.
         If fr = "HATA" Then Return False

@@ -76,10 +76,13 @@ Public Class Form57
         kontrol = ""
         ' The loop exits only when the page writes a non-empty durum. Until then, DoEvents keeps
         ' the form responsive and lets the page's script run.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             kontrol = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(kontrol) > 0
+        Loop Until Len(kontrol) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(kontrol) = 0 Then kontrol = "HATA"
 
         If kontrol = "HATA" Then
             ExcelBekle.Visible = False
@@ -217,10 +220,13 @@ Public Class Form57
         WebBrowser1.Document.GetElementById("sinif_adi").InnerText = ComboBox3.Text
         WebBrowser1.Document.All.Item("tikla9").InvokeMember("click")
         kontrol = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             kontrol = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(kontrol) > 0
+        Loop Until Len(kontrol) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(kontrol) = 0 Then kontrol = "HATA"
 
         If kontrol = "HATA" Then
             ExcelBekle.Visible = False
@@ -284,10 +290,13 @@ Public Class Form57
 
         WebBrowser1.Document.All.Item("tikla10").InvokeMember("click")
         kontrol = ""
+        Bekleme_Sonu = Now.AddMinutes(1)
         Do
             kontrol = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(kontrol) > 0
+        Loop Until Len(kontrol) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(kontrol) = 0 Then kontrol = "HATA"
 
         If kontrol = "HATA" Then
             ExcelBekle.Visible = False
@@ -514,10 +523,13 @@ Public Class Form57
         ' failure; any other non-empty durum is reported as success.
         WebBrowser1.Document.All.Item("tikla11").InvokeMember("click")
         gayy = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             gayy = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop Until Len(gayy) > 0
+        Loop Until Len(gayy) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(gayy) = 0 Then gayy = "HATA"
 
         If gayy = "HATA" Then
             ExcelBekle.Visible = False

@@ -132,12 +132,15 @@ Partial Public Class Form62
 
         alinan_cevap1 = ""
 
-        ' Pumps the message loop so the page can run while this handler waits. There is no
-        ' timeout, so the loop spins until the page writes some answer.
+        ' Pumps the message loop so the page can run while this handler waits, until the page
+        ' writes some answer or a minute has passed.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             alinan_cevap1 = WebBrowser1.Document.GetElementById("yok_gelen_cevap").InnerText
             Application.DoEvents()
-        Loop Until Len(alinan_cevap1) > 0
+        Loop Until Len(alinan_cevap1) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(alinan_cevap1) = 0 Then alinan_cevap1 = "HATA"
 
         ' "HATA" and "YOK2" are the only answers handled as errors. Any other non-empty text is
         ' taken as success.
@@ -635,10 +638,13 @@ Partial Public Class Form62
 
         ' Waits without a timeout until the page writes an answer, keeping the form responsive
         ' through DoEvents.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             alinan_cevap = WebBrowser1.Document.GetElementById("detaybak_cevap").InnerText
             Application.DoEvents()
-        Loop Until Len(alinan_cevap) > 0
+        Loop Until Len(alinan_cevap) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(alinan_cevap) = 0 Then alinan_cevap = "HATA"
 
         If alinan_cevap = "HATA" Then
             ExcelBekle.Visible = False

@@ -148,10 +148,13 @@ Partial Public Class Form62
 
         WebBrowser1.Document.All("tikla").InvokeMember("click")
         icerik_eoy = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             icerik_eoy = WebBrowser1.Document.GetElementById("eoyler").InnerText
             Application.DoEvents()
-        Loop While Len(icerik_eoy) <= 0
+        Loop While Len(icerik_eoy) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(icerik_eoy) = 0 Then icerik_eoy = "HATA"
         If icerik_eoy = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", 0, "HATA")
@@ -181,10 +184,13 @@ Partial Public Class Form62
         WebBrowser1.Document.All("tikla1").InvokeMember("click")
 
         icerik_numara = ""
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             icerik_numara = WebBrowser1.Document.GetElementById("durum").InnerText
             Application.DoEvents()
-        Loop While Len(icerik_numara) <= 0
+        Loop While Len(icerik_numara) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(icerik_numara) = 0 Then icerik_numara = "HATA"
         If icerik_numara = "HATA" Then
             MsgBox("          Ogrenci Bilgileriniz Alinmaya Calisirken Bir Hata Olustu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Musteri Hizmetlerimizi Arayiniz.", 0, "OGRENCILER ALINAMADI")
             ExcelBekle.Visible = False

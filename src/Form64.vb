@@ -46,10 +46,13 @@ Public Class Form64
         WebBrowser1.Document.GetElementById("kullanici_adi").InnerText = kullaniciadi
         WebBrowser1.Document.GetElementById("sifresi").InnerText = sifre
         WebBrowser1.Document.All("tikla").InvokeMember("click")
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             icerik = WebBrowser1.Document.GetElementById("eoyler").InnerText
             Application.DoEvents()
-        Loop While Len(icerik) <= 0
+        Loop While Len(icerik) <= 0 And Now <= Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(icerik) = 0 Then icerik = "HATA"
         If icerik = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Online Sisteme Ait Egitim-Ogretim Yillari Alinmaya Calisirken " + _
@@ -351,10 +354,13 @@ Public Class Form64
             donus = ""
             WebBrowser1.Document.All("tikla8").InvokeMember("click")
 
+            Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
             Do
                 donus = WebBrowser1.Document.GetElementById("eski_cevap").InnerText
                 Application.DoEvents()
-            Loop While Len(donus) <= 0
+            Loop While Len(donus) <= 0 And Now <= Bekleme_Sonu
+            ' A page that gives no answer within a minute counts as a failed request.
+            If Len(donus) = 0 Then donus = "HATA"
             ExcelBekle.Visible = False
             If donus = "HATA" Then
                 MsgBox("          Verilerin Gonderilmesi Sirasinda Bir Hata Olustu. lutfen " + _

@@ -74,12 +74,14 @@ Public Class Form65
         ' The request runs inside the page; the reply comes back by changing the text of the
         ' "eoyler" element.
         WebBrowser1.Document.All("tikla").InvokeMember("click")
-        ' Polls with DoEvents so the page script can run; there is no timeout, so an empty reply
-        ' keeps the form waiting here.
+        ' Polls with DoEvents so the page script can run, for at most a minute.
+        Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
         Do
             eoy_yazi = WebBrowser1.Document.GetElementById("eoyler").InnerText
             Application.DoEvents()
-        Loop Until Len(eoy_yazi) > 0
+        Loop Until Len(eoy_yazi) > 0 Or Now > Bekleme_Sonu
+        ' A page that gives no answer within a minute counts as a failed request.
+        If Len(eoy_yazi) = 0 Then eoy_yazi = "HATA"
         ' The page signals failure by writing the literal text "HATA".
         If eoy_yazi = "HATA" Then
             ExcelBekle.Visible = False
@@ -435,11 +437,14 @@ Public Class Form65
                     ' Clicking "tikla8" makes the page script send the fields and fill
                     ' "eski_cevap".
                     WebBrowser1.Document.All("tikla8").InvokeMember("click")
-                    ' Waits with no timeout until the page writes any reply.
+                    ' Waits until the page writes any reply, for at most a minute.
+                    Dim Bekleme_Sonu As Date = Now.AddMinutes(1)
                     Do
                         ilk = WebBrowser1.Document.GetElementById("eski_cevap").InnerText
                         Application.DoEvents()
-                    Loop Until Len(ilk) > 0
+                    Loop Until Len(ilk) > 0 Or Now > Bekleme_Sonu
+                    ' A page that gives no answer within a minute counts as a failed request.
+                    If Len(ilk) = 0 Then ilk = "HATA"
                     ExcelBekle.Visible = False
                     ' "HATA" means failure; any other non-empty reply is treated as success.
                     If ilk = "HATA" Then
