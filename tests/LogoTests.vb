@@ -31,16 +31,10 @@ Public Class LogoTests
         Assert.Single(Satirlar("kurum_logo"), Function(r) r("dosya") = "1002.jpg")
 
         ' A server that cannot be reached: the upload stops with a message and the wait label goes.
-        Dim vekil = Net.WebRequest.DefaultWebProxy
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
-        Try
-            Using d As New Diyalog
-                f.Button11.PerformClick()
-                Assert.Equal("Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", d.SonMesaj)
-                Assert.False(f.ExcelBekle.Visible)
-            End Using
-        Finally
-            Net.WebRequest.DefaultWebProxy = vekil
-        End Try
+        Using d As New Diyalog
+            SunucusuzCalistir(Sub() f.Button11.PerformClick())
+            Assert.Equal("Gecici Olarak Bir Sorun Olustu. Lutfen Daha Sonra Tekrar Deneyin.", d.SonMesaj)
+            Assert.False(f.ExcelBekle.Visible)
+        End Using
     End Sub
 End Class

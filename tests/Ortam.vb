@@ -56,6 +56,17 @@ Public Module Ortam
         Return Xml.Linq.XDocument.Load(yol).Root.Elements(tablo).Select(Function(e) e.Attributes().ToDictionary(Function(a) a.Name.LocalName, Function(a) a.Value)).ToList()
     End Function
 
+    ' Runs islem with every request sent to a proxy that refuses the connection, as when the servers cannot be reached.
+    Public Sub SunucusuzCalistir(ByVal islem As Action)
+        Dim vekil = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+        Try
+            islem()
+        Finally
+            Net.WebRequest.DefaultWebProxy = vekil
+        End Try
+    End Sub
+
     ' One value read straight from the database file, to check what a form or adapter wrote.
     Public Function Sorgula(ByVal sql As String) As Object
         Using baglanti As New SqliteConnection("Data Source=smsdata.MDB")

@@ -10,13 +10,7 @@ Public Class SmsAyarTests
             f.TextBox1.Text = "okulsms"
             f.TextBox2.Text = "yanlis"
             ' The gateway cannot be reached: the provider-not-answering message, and the wait label goes.
-            Dim vekil = Net.WebRequest.DefaultWebProxy
-            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
-            Try
-                f.Button1.PerformClick()
-            Finally
-                Net.WebRequest.DefaultWebProxy = vekil
-            End Try
+            SunucusuzCalistir(Sub() f.Button1.PerformClick())
             Assert.Equal("Sms Servis Saglayiciniz Su An Cevap Veremiyor, Lutfen Tekrar Deneyin.", d.SonMesaj)
             Assert.False(f.ExcelBekle.Visible)
             f.Button1.PerformClick()
