@@ -372,7 +372,7 @@ buraya:
 
     Public Function Kod_Bul(ByVal Yazi As String)
         Dim Baslangic_Yeri As Integer = Yazi.IndexOf("Code") + 6
-        Return Yazi.Substring(Baslangic_Yeri, 3)
+        Return Mid(Yazi, Baslangic_Yeri + 1, 3)
     End Function
 
     Function TRKarakterTemizle(ByVal GelenStr As String) As String

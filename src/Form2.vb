@@ -39,7 +39,7 @@ Public Class Form2
     ''' Returns the three characters that start six positions after the first "Code" in the
     ''' response. For a body holding "Code":200, the match sits at index i, i+4 is the closing
     ''' quote, i+5 the colon, so i+6 to i+8 gives "200". If "Code" is absent, IndexOf returns -1 and
-    ''' the read starts at index 5. A text too short for the span makes Substring throw. Button1
+    ''' the read starts at index 5. A text too short for the span gives fewer characters. Button1
     ''' compares the result as a string with "200" and "401".
     ''' </summary>
     Public Function Kod_Al(ByVal Yazi As String)
@@ -48,7 +48,7 @@ Public Class Form2
         Dim Kodd As String
 
         kod = Yazi.IndexOf("Code") + 6
-        Kodd = Yazi.Substring(kod, 3)
+        Kodd = Mid(Yazi, kod + 1, 3)
 
         Return Kodd
 

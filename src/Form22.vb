@@ -274,7 +274,7 @@ Public Class Form22
             ' colon, then takes 200. If "Code" is absent, IndexOf returns -1 and the read starts
             ' at index 5.
             kodBaslangic = Cevap.IndexOf("Code") + 6
-            Cevap_Kodu = Cevap.Substring(kodBaslangic, 3)
+            Cevap_Kodu = Mid(Cevap, kodBaslangic + 1, 3)
         End With
 
         Mesaj_Gonder = Cevap_Kodu
@@ -291,7 +291,7 @@ Public Class Form22
         Dim Cevap_Kodu As String
 
         kodBaslangic = Yazi.IndexOf("Code") + 6
-        Cevap_Kodu = Yazi.Substring(kodBaslangic, 3)
+        Cevap_Kodu = Mid(Yazi, kodBaslangic + 1, 3)
         Kod_Bul = Cevap_Kodu
 
     End Function

@@ -108,7 +108,7 @@ Public Class Form26
         Baslangic_Yeri = JSONcevap.IndexOf("Code") + 6  ' "Code": yazisi bulunarak giden kod daki clear alanin yeri bulunuyor. 6 hane ekleniyor bir sonraki karaktere gecmek icin
         ' Same technique as Kod_Bul: IndexOf("Code") plus 6 skips the four letters, the closing
         ' quote and the colon. For ..."Code":402,... this reads "402".
-        Mesaj_kabul_Kodu = JSONcevap.Substring(Baslangic_Yeri, 3) ' "Code": yazisindan hemen sonra gelen clear alan yazdiriliyor.
+        Mesaj_kabul_Kodu = Mid(JSONcevap, Baslangic_Yeri + 1, 3) ' "Code": yazisindan hemen sonra gelen clear alan yazdiriliyor.
 
         '================================================================================================================================
         Return Mesaj_kabul_Kodu ' Mesaj Kabul Kodu Fonksiyona gondariliyor.
@@ -134,9 +134,9 @@ Public Class Form26
         '================================================================================================================================
 
         Baslangic_Yeri = Yazi.IndexOf("Code") + 6  ' "Code": yazisi bulunarak giden kredisorgula sms inin sonucundaki kod yazisinin yeri bulunuyor. 6 hane ekleniyor bir sonraki karaktere gecmek icin
-        ' A fixed width of three assumes a three-digit code, and fewer than three remaining
-        ' characters make Substring throw.
-        Kredi_String = Yazi.Substring(Baslangic_Yeri, 3)
+        ' A fixed width of three assumes a three-digit code; fewer than three remaining
+        ' characters give a shorter text, which no caller takes for a known code.
+        Kredi_String = Mid(Yazi, Baslangic_Yeri + 1, 3)
 
 
         '================================================================================================================================

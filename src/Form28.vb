@@ -88,9 +88,9 @@ Public Class Form28
             Mesaj_ID = ""
         End If
         ' Same parsing as Kod_Bul. The +6 skips the four letters of Code and the two characters
-        ' after it, so for "Code":200 the Substring reads 200.
+        ' after it, so for "Code":200 the Mid reads 200.
         pos1 = strPageSource.IndexOf("Code") + 6
-        kod = strPageSource.Substring(pos1, 3)
+        kod = Mid(strPageSource, pos1 + 1, 3)
         Return kod
 
     End Function
@@ -120,7 +120,7 @@ Public Class Form28
         Dim Konum As Integer
         Dim Kod As String
         Konum = Yazi.IndexOf("Code") + 6
-        Kod = Yazi.Substring(Konum, 3)
+        Kod = Mid(Yazi, Konum + 1, 3)
         Return Kod
     End Function
 

@@ -101,7 +101,7 @@ Partial Public Class Form29
         ' "Code" is absent, IndexOf gives -1, so the start becomes 5 and three unrelated
         ' characters are returned without error.
         kod_yazisi = gelen.IndexOf("Code") + 6
-        code = gelen.Substring(kod_yazisi, 3)
+        code = Mid(gelen, kod_yazisi + 1, 3)
 
         Return code
 
@@ -129,7 +129,7 @@ Partial Public Class Form29
         Dim kod_yazisi As Integer
         Dim code As String
         kod_yazisi = Yazi.IndexOf("Code") + 6
-        code = Yazi.Substring(kod_yazisi, 3)
+        code = Mid(Yazi, kod_yazisi + 1, 3)
         Return code
     End Function
 

@@ -33,7 +33,7 @@ Public Class Form30
         Dim Baslangic As Integer
         Baslangic = Yazi.IndexOf("Code") + 6
         Dim Sonuc As String
-        Sonuc = Yazi.Substring(Baslangic, 3)
+        Sonuc = Mid(Yazi, Baslangic + 1, 3)
         Return Sonuc
     End Function
     Private Sub Form30_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -96,7 +96,7 @@ Public Class Form37
         ' Same code parsing as Kod_Bul. The offset of 6 skips the four letters of Code plus the
         ' closing quote and colon, so a reply containing "Code":402 yields "402".
         iStart = Gelen.IndexOf("Code") + 6
-        Donen_Kod = Gelen.Substring(iStart, 3)
+        Donen_Kod = Mid(Gelen, iStart + 1, 3)
 
         Return Donen_Kod
     End Function
@@ -110,7 +110,7 @@ Public Class Form37
         Dim Donen_Kod As String
 
         iStart = Yazi.IndexOf("Code") + 6
-        Donen_Kod = Yazi.Substring(iStart, 3)
+        Donen_Kod = Mid(Yazi, iStart + 1, 3)
 
         Return Donen_Kod
     End Function

@@ -75,7 +75,7 @@ Public Class Form42
         ' Skips the four letters of "Code" plus two more characters, then reads three characters.
         ' For example, if "Code" starts at index 40, the code is read from indexes 46 to 48.
         Kod_Baslangic = Alinan_Cevap.IndexOf("Code") + 6
-        Gonderilen_Kod = Alinan_Cevap.Substring(Kod_Baslangic, 3)
+        Gonderilen_Kod = Mid(Alinan_Cevap, Kod_Baslangic + 1, 3)
         Alinan_Kod = Gonderilen_Kod
         Return Alinan_Kod
     End Function
@@ -86,7 +86,7 @@ Public Class Form42
     Public Function Kod_Bul(ByVal Yazi As String)
         Dim Kod_Baslangic As Integer, Gonderilen_Kod As String, Alinan_Kod As String
         Kod_Baslangic = Yazi.IndexOf("Code") + 6
-        Gonderilen_Kod = Yazi.Substring(Kod_Baslangic, 3)
+        Gonderilen_Kod = Mid(Yazi, Kod_Baslangic + 1, 3)
         Alinan_Kod = Gonderilen_Kod
         Return Alinan_Kod
     End Function

@@ -554,6 +554,6 @@ Public Class Form44
         Else
             Mesaj_ID = ""
         End If
-        Return Cevap.Substring(Cevap.IndexOf("Code") + 6, 3)
+        Return Mid(Cevap, Cevap.IndexOf("Code") + 7, 3)
     End Function
 End Class

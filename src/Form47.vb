@@ -44,14 +44,14 @@ Public Class Form47
             Mesaj_ID = ""
         End If
         KodBulunduguYer = Yanittext.IndexOf("Code") + 6
-        Kod = Yanittext.Substring(KodBulunduguYer, 3)
+        Kod = Mid(Yanittext, KodBulunduguYer + 1, 3)
         Return Kod
     End Function
     Function Kod_Bul(ByVal Yazi As String)
         Dim KodBulunduguYer As Integer
         Dim Kod As String
         KodBulunduguYer = Yazi.IndexOf("Code") + 6
-        Kod = Yazi.Substring(KodBulunduguYer, 3)
+        Kod = Mid(Yazi, KodBulunduguYer + 1, 3)
         Return Kod
     End Function
     Function TRKarakterTemizle(ByVal GelenStr As String) As String

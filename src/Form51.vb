@@ -83,7 +83,7 @@ Public Class Form51
         End If
         ' Reads the status code the same way Kod_Bul does.
         n = Sonuc.IndexOf("Code") + 6
-        Mesaj = Sonuc.Substring(n, 3)
+        Mesaj = Mid(Sonuc, n + 1, 3)
 
         Return Mesaj
 
@@ -119,7 +119,7 @@ Public Class Form51
         Dim Kod As String
 
         n = Yazi.IndexOf("Code") + 6
-        Kod = Yazi.Substring(n, 3)
+        Kod = Mid(Yazi, n + 1, 3)
         Return Kod
     End Function
 

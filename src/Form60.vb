@@ -75,7 +75,7 @@ Public Class Form60
         End If
 
         II = Ara.IndexOf("Code") + 6
-        Ara2 = Ara.Substring(II, 3)
+        Ara2 = Mid(Ara, II + 1, 3)
 
         Return Ara2
 
@@ -115,7 +115,7 @@ Public Class Form60
         End If
 
         II = Ara.IndexOf("Code") + 6
-        Ara2 = Ara.Substring(II, 3)
+        Ara2 = Mid(Ara, II + 1, 3)
 
         Return Ara2
 
@@ -126,7 +126,7 @@ Public Class Form60
         Dim Ara2 As String, II As Integer
 
         II = Yazi.IndexOf("Code") + 6
-        Ara2 = Yazi.Substring(II, 3)
+        Ara2 = Mid(Yazi, II + 1, 3)
 
         Return Ara2
 

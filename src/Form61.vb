@@ -110,7 +110,7 @@ Public Class Form61
         ' the reply, which is two characters past the word. With "Code" at index 40, this reads
         ' indexes 46 to 48.
         Dim len As Integer = Result.IndexOf("Code") + 6
-        Mesaj = Result.Substring(len, 3)
+        Mesaj = Mid(Result, len + 1, 3)
 
         Return Mesaj
 
@@ -160,7 +160,7 @@ Public Class Form61
         End If
 
         Dim len As Integer = Result.IndexOf("Code") + 6
-        Mesaj = Result.Substring(len, 3)
+        Mesaj = Mid(Result, len + 1, 3)
 
         Return Mesaj
 
@@ -173,7 +173,7 @@ Public Class Form61
     ''' </summary>
     Public Function Kod_Bul(Yazi As String)
         Dim len As Integer = Yazi.IndexOf("Code") + 6
-        Dim Mesaj As String = Yazi.Substring(len, 3)
+        Dim Mesaj As String = Mid(Yazi, len + 1, 3)
         Return Mesaj
     End Function
 

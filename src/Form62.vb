@@ -92,7 +92,7 @@ Partial Public Class Form62
     Function Kod_Bul(Yazi As String)
         'ÇIKAN YAZI @@@@@ Status:c7e18fe4-259a-4933-ae6d-7d6cbfe5ffcd,Code:001,Data:
         Dim id_bas As Integer = Yazi.IndexOf("Code") + 6
-        Dim sonuc As String = Yazi.Substring(id_bas, 3)
+        Dim sonuc As String = Mid(Yazi, id_bas + 1, 3)
         Return sonuc
 
     End Function
