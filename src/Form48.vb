@@ -507,10 +507,10 @@ Public Class Form48
         End Try
         DataGridView2.Columns.Add(cmb)
         ' Each Ogrenciler row carries a class name, so sinif_varmi keeps one row per name; names
-        ' are trimmed when added.
+        ' are trimmed before the check and when added.
         If OgrencilerDataGridView.Rows.Count > 0 Then
             For i = 0 To OgrencilerDataGridView.Rows.Count - 1
-                If sinif_varmi(OgrencilerDataGridView.Rows(i).Cells(0).Value) = False Then
+                If sinif_varmi(Trim(OgrencilerDataGridView.Rows(i).Cells(0).Value)) = False Then
                     DataGridView2.Rows.Add(Trim(OgrencilerDataGridView.Rows(i).Cells(0).Value))
                 End If
             Next

@@ -88,13 +88,14 @@ Public Class SinifAtamaTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' The local classes (from the students) are mapped to the timetable workbooks' class names per year: a year
+    ' The local classes (from the students, one row per trimmed name) are mapped to the timetable workbooks' class names per year: a year
     ' with no saved mapping gives every class the first timetable name; a saved mapping comes back for its year.
     <Fact>
     Public Sub SinifAdlariEslesir()
         Dim ogr As New OgrencilerTableAdapter
         ogr.Insert("101", "Ayse Yilmaz", "5. Sinif / A Subesi", Today, "", "Ali Yilmaz", "Babasi", Today, "5321000101")
         ogr.Insert("901", "Ece Ak", "9. Sinif / A Subesi", Today, "", "Ilker Ak", "Babasi", Today, "5321000901")
+        ogr.Insert("902", "Can Ak", "9. Sinif / A Subesi ", Today, "", "Ilker Ak", "Babasi", Today, "5321000902")
         Guncel("sinif_carsaf_ortaogretim.xlsx", "guncel_ort.xlsx")
         Guncel("sinif_carsaf_ilkogretim.xlsx", "guncel_ilk.xlsx")
         Dim f = Form48()
