@@ -789,18 +789,18 @@ Public Class Form48
         For eleman = 0 To DataGridView2.Rows.Count - 1
             tmp = DataGridView2.Rows(eleman).Cells(0).Value
             tmp2 = DataGridView2.Rows(eleman).Cells(1).Value
-            If kasifler = "" Then
+            If eleman = 0 Then
                 kasifler = tmp
             Else
                 kasifler = kasifler + "|" + tmp
             End If
-            If ekler = "" Then
+            If eleman = 0 Then
                 ekler = tmp2
             Else
                 ekler = ekler + "|" + tmp2
             End If
         Next
-        If ekler <> "" Then
+        If Replace(ekler, "|", "") <> "" Then
             WebBrowser1.Document.GetElementById("gidecek_kasifler").InnerText = ekler
             WebBrowser1.Document.GetElementById("gidecek_eokullar").InnerText = kasifler
             WebBrowser1.Document.GetElementById("esleme_kayit_kodu").InnerText = kayit_kodu

@@ -117,5 +117,15 @@ Public Class SinifAtamaTests
         f.ComboBox2.SelectedIndex = 0
         f.eslesme_getir()
         Assert.Equal({"9-A", "9-A"}, Sutun(f.DataGridView2, 1))
+
+        ' A class with no timetable name yet (one the saved mapping does not name) is sent empty, in its place.
+        f.DataGridView2.Rows(0).Cells(1).Value = Nothing
+        f.DataGridView2.Rows(1).Cells(1).Value = "9-B"
+        Using d As New Diyalog
+            Tikla(f.Button6)
+            Assert.Equal("Sinif Eslestirmeleriniz Online Sisteme Basariyla Kaydedildi.!", d.SonMesaj)
+        End Using
+        Assert.Equal({"9. Sinif / A Subesi=9-B"}, Satirlar("yoklama_sinif_esleme").Where(Function(r) r("eoy") = f.ComboBox2.Text).
+                     Select(Function(r) r("eokul_sinif") & "=" & r("program_sinif")))
     End Sub
 End Class
