@@ -813,6 +813,11 @@ Public Class Form48
                 tmp2 = WebBrowser1.Document.GetElementById("esleme_kayit_cevap").InnerText
                 Application.DoEvents()
             Loop While Len(tmp2) <= 0
+            If tmp2 = "HATA" Then
+                ExcelBekle.Visible = False
+                MsgBox("          Online Sisteme Kayit Esnasinda Sistemden Kaynakli Bir Sorun Olustu. Bu Sorun Gecici Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz. Eger Sorun Devam Edecek Olursa Lutfen Musteri Hizmetlerimizi Arayiniz.", , "HATA")
+                Exit Sub
+            End If
             ExcelBekle.Visible = False
             MsgBox("          Sinif Eslestirmeleriniz Online Sisteme Basariyla Kaydedildi.!", , "ISLEM BASARILI")
         End If
