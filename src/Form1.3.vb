@@ -59,7 +59,10 @@ Partial Public Class Form1
         Dim Deger1, Deger1t, Ogretmen As String
 
         If Len(Trim(Excelisi2.Cells(6, 2).Value)) = 0 Then
+            ' The timer waits while the message is open, so ticks that fall due meanwhile stack no more messages.
+            Timer1.Stop()
             MsgBox("          Ice Aktarmis Oldugunuz, Ogretmene Gore Carsaf Liste Excel Dosyasi Hatali veya Nordazo Programi Tarafindan Olusturulmus Bir Dosya Degil. Bu Sebeple Yoklamasini Henuz Gondermemis Olan Ogretmenlere Uyari Mesaji Gonderilemiyor.", vbOKOnly, "UYARI")
+            Timer1.Start()
             Excelisi2.Workbooks.Close()
             Excelisi2.Quit()
             Excelisi2 = Nothing
@@ -237,7 +240,10 @@ buraya:
             Next
 
             If gönder1 = True And Mesaj0 <> "" Then
+                ' As above; a tick run meanwhile would also send these reminders a second time.
+                Timer1.Stop()
                 MsgBox("          Asagida Adi Gecen Ogretmenleriniz " & j & ". Ders Yoklamalarini Henuz Gondermediler. Ancak Bu Ogretmenlere Ait Cep Telefonu Bilgisi Programda Kayitli Olmadigi Icin Hatirlatma SMS i Gonderilemiyor. (Ogretmenlerin Online Sistemdeki Ismi Ile Programinizdaki Isimlerinin Ayni Oldugundan ve Programinizda Bu Ogretmenlerinizin Cep Telefonu Numaralarinin Kayitli Oldugundan Emin Olun)" & vbCr & vbCr & Mesaj0, vbOKOnly, "UYARI")
+                Timer1.Start()
             End If
 
         End If

@@ -10,6 +10,8 @@ Public Class Diyalog
     Public ReadOnly Mesajlar As New List(Of String)
     Public ReadOnly Acilanlar As New List(Of Type)
     Public Cevap As DialogResult = DialogResult.Yes
+    ' Run when a message box is seen, while it is still open.
+    Public MesajGelince As Action
 
     Public Sub New()
         saat.Start()
@@ -32,6 +34,7 @@ Public Class Diyalog
             If f.GetType().Name = "MessageBoxForm" Then
                 gorulenler.Add(f)
                 Mesajlar.Add(CStr(Alan(f, "msgbox_text")).Trim())
+                If MesajGelince IsNot Nothing Then MesajGelince()
                 Dim butonlar As MessageBoxButtons = CType(Alan(f, "msgbox_buttons"), MessageBoxButtons)
                 f.DialogResult = If(butonlar = MessageBoxButtons.OK, DialogResult.OK, Cevap)
             ElseIf f.Modal Then

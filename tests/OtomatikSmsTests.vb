@@ -77,5 +77,27 @@ Public Class OtomatikSmsTests
                      Gelenler(id))
         Assert.Equal("Ogretmen Cebine|" & id & "|" & hatirlatilan.Count, SonGecmis())
         Assert.Equal("1", GetSetting("MyCol", "Datas", "Sis4", ""))
+
+        ' While a warning is open the timer waits, so a tick that falls due meanwhile neither stacks a second warning nor
+        ' sends the reminders twice; it runs again after. First a reminded teacher with no phone in the program, then a
+        ' workbook that is not the teacher timetable (the class one).
+        For Each uyari In {"Asagida Adi Gecen Ogretmenleriniz 1. Ders", "Ice Aktarmis Oldugunuz, Ogretmene Gore Carsaf Liste"}
+            If uyari.StartsWith("Asagida") Then
+                ogretmenler.Sil(numara(hatirlatilan(0)(0)).Substring(7))
+            Else
+                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "Veri", "sinif_carsaf_ortaogretim.xlsx"), IO.Path.Combine("Guncel", "guncel.xlsx"), True)
+            End If
+            SaveSetting("MyCol", "Datas", "Sis3", CStr(Today.AddDays(-1)))
+            ana.Timer1.Start()
+            Using d As New Diyalog
+                Dim acikken As Boolean = True
+                d.MesajGelince = Sub() acikken = ana.Timer1.Enabled
+                Calistir(ana, "Timer1_Tick", ana, EventArgs.Empty)
+                Assert.StartsWith(uyari, d.Mesajlar.Single())
+                Assert.False(acikken)
+            End Using
+            Assert.True(ana.Timer1.Enabled)
+            ana.Timer1.Stop()
+        Next
     End Sub
 End Class
