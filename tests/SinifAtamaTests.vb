@@ -88,8 +88,9 @@ Public Class SinifAtamaTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' The local classes (from the students, one row per trimmed name) are mapped to the timetable workbooks' class names per year: a year
-    ' with no saved mapping gives every class the first timetable name; a saved mapping comes back for its year.
+    ' The local classes (from the students, one row per trimmed name) are mapped to the timetable workbooks' class
+    ' names per year: a year with no saved mapping gives every class the first timetable name; a saved mapping comes
+    ' back for its year.
     <Fact>
     Public Sub SinifAdlariEslesir()
         Dim ogr As New OgrencilerTableAdapter
